@@ -1,0 +1,4 @@
+Partial Public Class Shityu_6_1_S
+    Inherits Base_ShityuSI
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class Shityu_6_2_M
+    Inherits junkan.Base_ShityuSI
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class Shityu_6_2_M
+    Inherits Base_ShityuSI
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class Shityu_6_2_M_TALNENIX
+    Inherits junkan.Base_ShityuTALNENIX
+
+End Class

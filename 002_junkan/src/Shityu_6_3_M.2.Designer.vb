@@ -1,0 +1,8 @@
+Partial Public Class Shityu_6_3_M
+    Inherits junkan.Base_ShityuSI
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+    Private WithEvents Detail As DataDynamics.ActiveReports.Detail
+End Class

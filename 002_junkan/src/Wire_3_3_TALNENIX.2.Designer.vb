@@ -1,0 +1,8 @@
+Partial Public Class Wire_3_3_TALNENIX
+    Inherits junkan.Base_WireTALNENIX
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+    Private WithEvents Detail As DataDynamics.ActiveReports.Detail
+End Class

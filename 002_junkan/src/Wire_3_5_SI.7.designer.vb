@@ -1,0 +1,3 @@
+Partial Public Class Wire_3_5_SI
+    Inherits junkan.Base_WireSI
+End Class

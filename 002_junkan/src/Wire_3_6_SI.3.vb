@@ -1,0 +1,4 @@
+Partial Public Class Wire_3_6_SI
+    Inherits junkan.Base_WireSI
+
+End Class

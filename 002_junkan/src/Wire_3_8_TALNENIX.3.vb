@@ -1,0 +1,3 @@
+Partial Public Class Wire_3_8_TALNENIX
+    Inherits junkan.Base_WireTALNENIX
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class Wire_4_3_TALNENIX
+    Inherits Global.junkan.Base_WireTALNENIX
+
+End Class

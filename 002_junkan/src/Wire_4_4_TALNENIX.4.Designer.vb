@@ -1,0 +1,87 @@
+Imports DataDynamics.ActiveReports
+Imports DataDynamics.ActiveReports.Document
+
+Partial Public Class Wire_4_4_TALNENIX
+    Inherits Base_WireTALNENIX
+
+    Friend WithEvents Label72 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label73 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label74 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label75 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label76 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label77 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label78 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label79 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label80 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label81 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label124 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label106 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label107 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label108 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label82 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label213 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label83 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label84 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label85 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label109 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label86 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label111 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label112 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label113 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label115 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label118 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label214 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label88 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label89 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label90 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label91 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line6 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Label110 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label114 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label206 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line14 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Label116 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label119 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label92 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label93 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line7 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Label96 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label98 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label99 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line8 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Label100 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label101 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label102 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label103 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label104 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label105 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label120 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label121 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label122 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label123 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label127 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label128 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label129 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label131 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label132 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label133 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label134 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label135 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label136 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line17 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Label199 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label70 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line2 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Label50 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line4 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line9 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Label38 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label60 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label140 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Label37 As DataDynamics.ActiveReports.Label
+    Friend WithEvents Line3 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line10 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line11 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line12 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line13 As DataDynamics.ActiveReports.Line
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class Wire_4_5_SI
+    Inherits junkan.Base_WireSI
+
+End Class

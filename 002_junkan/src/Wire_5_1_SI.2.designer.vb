@@ -1,0 +1,4 @@
+Partial Public Class Wire_5_1_SI
+    Inherits junkan.Base_WireSI
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class Wire_5_3_TALNENIX
+    Inherits junkan.Base_WireTALNENIX
+
+End Class

@@ -1,0 +1,9 @@
+Partial Public Class Wire_4_3_SI
+    Inherits junkan.Base_WireSI
+
+    Private WithEvents Detail As DataDynamics.ActiveReports.Detail
+
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+End Class
