@@ -8,8 +8,6 @@ Partial Public Class RikakuMain
 
     Inherits junkan.BaseForm
 
-    Private Const WM_SYSCOMMAND As Integer = &H112
-    Private Const SC_CLOSE As Integer = &HF060
 
     Private Sub dgvRikaku_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles dgvRikaku.CellValidating
 

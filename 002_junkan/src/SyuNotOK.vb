@@ -190,7 +190,7 @@ Public Class SyuNotOK
 #Region "Xボタン"
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Protected Overrides Sub WndProc(ByRef m As Message)
+    Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         Select Case m.Msg
             Case WM_SYSCOMMAND
                 ' Only the close command is taken over; other system commands fall through to the

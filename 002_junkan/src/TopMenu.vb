@@ -257,7 +257,7 @@ Public Partial Class TopMenu
     '''          プロシージャ上でのコントロールBox無効（終了の無効)
     ''' </remarks>
     <System.Diagnostics.DebuggerStepThrough()> _
-    Protected Overrides Sub WndProc(ByRef m As Message)
+    Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         'メッセージの内容によって処理を変える
         Select Case m.Msg
             Case WM_SYSCOMMAND
