@@ -1,0 +1,24 @@
+' Stand-in for DDCssLib, the style-sheet part of the ActiveReports report engine, which is not
+' available here: a named style in the CSS text that the report controls' Style uses.
+Namespace DDCssLib
+
+    ''' <summary>A named style; a rule with a base name adds its settings to those of the base rule.</summary>
+    Public Class StyleSheetRule
+
+        Friend ReadOnly Style As String
+        Friend ReadOnly Name As String
+        Friend ReadOnly BaseName As String
+
+        Public Sub New(ByVal style As String, ByVal name As String)
+            Me.New(style, name, Nothing)
+        End Sub
+
+        Public Sub New(ByVal style As String, ByVal name As String, ByVal baseName As String)
+            Me.Style = style
+            Me.Name = name
+            Me.BaseName = baseName
+        End Sub
+
+    End Class
+
+End Namespace
