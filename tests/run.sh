@@ -1,0 +1,9 @@
+#!/usr/bin/env bash
+# Builds the program, the library, the stand-ins and the tests, then runs the tests under Mono.
+# Needs a display (DISPLAY set, e.g. from Xvfb).
+set -eo pipefail
+cd "$(dirname "$0")/.."
+dotnet build tests/tests.vbproj -nologo -v q
+export MONO_IOMAP=all
+runner=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+mono "$runner" tests/bin/Debug/net48/tests.dll -parallel none -noshadow "$@"
