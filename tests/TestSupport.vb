@@ -1,0 +1,47 @@
+''' <summary>
+''' Test support shared by the tests: answers the stand-ins' messages and drives forms that a
+''' program's own code shows with ShowDialog.
+''' </summary>
+Public Class Messages
+    Implements IDisposable
+
+    ''' <summary>Every message shown through the stand-ins while this object lives: "caption|text".</summary>
+    Public ReadOnly Shown As New List(Of String)
+    ''' <summary>The answer to Yes/No questions; OK-only messages are answered OK.</summary>
+    Public Property Reply As DialogResult
+
+    Public Sub New(Optional ByVal reply As DialogResult = DialogResult.Yes)
+        Me.Reply = reply
+        Stubs.MessagePoint.Answer = Function(text As String, caption As String, buttons As MessageBoxButtons)
+                                        Shown.Add(caption & "|" & text)
+                                        If buttons = MessageBoxButtons.OK Then Return DialogResult.OK
+                                        Return Me.Reply
+                                    End Function
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Stubs.MessagePoint.Answer = Nothing
+    End Sub
+End Class
+
+Public Module FormDriver
+
+    ''' <summary>
+    ''' Runs the action, once, on the next visible form of type T, from the message loop of the
+    ''' dialog that shows it. The action is expected to close the form (or one it opens).
+    ''' </summary>
+    Public Sub WhenShown(Of T As Form)(ByVal action As Action(Of T))
+        Dim handler As EventHandler = Nothing
+        handler = Sub(sender As Object, e As EventArgs)
+                      For Each f As Form In Application.OpenForms
+                          If TypeOf f Is T AndAlso f.Visible Then
+                              RemoveHandler Application.Idle, handler
+                              action(DirectCast(f, T))
+                              Exit For
+                          End If
+                      Next
+                  End Sub
+        AddHandler Application.Idle, handler
+    End Sub
+
+End Module
