@@ -54,6 +54,7 @@ Partial Class FrmConSansyo
         Me.Label4 = New System.Windows.Forms.Label
         Me.lblsakuName = New System.Windows.Forms.Label
         Me.lblFile = New System.Windows.Forms.Label
+        Me.btnSentaku = New System.Windows.Forms.Button
         Me.btnMenu = New System.Windows.Forms.Button
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -377,10 +378,21 @@ Partial Class FrmConSansyo
         Me.lblFile.Size = New System.Drawing.Size(218, 12)
         Me.lblFile.TabIndex = 5
         '
+        'btnSentaku
+        '
+        Me.btnSentaku.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.btnSentaku.Location = New System.Drawing.Point(7, 10)
+        Me.btnSentaku.Name = "btnSentaku"
+        Me.btnSentaku.Size = New System.Drawing.Size(100, 25)
+        Me.btnSentaku.TabIndex = 61
+        Me.btnSentaku.Tag = "1"
+        Me.btnSentaku.Text = "選択"
+        Me.btnSentaku.UseVisualStyleBackColor = True
+        '
         'btnMenu
         '
         Me.btnMenu.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.btnMenu.Location = New System.Drawing.Point(7, 10)
+        Me.btnMenu.Location = New System.Drawing.Point(121, 10)
         Me.btnMenu.Name = "btnMenu"
         Me.btnMenu.Size = New System.Drawing.Size(100, 25)
         Me.btnMenu.TabIndex = 62
@@ -390,10 +402,11 @@ Partial Class FrmConSansyo
         '
         'GroupBox2
         '
+        Me.GroupBox2.Controls.Add(Me.btnSentaku)
         Me.GroupBox2.Controls.Add(Me.btnMenu)
-        Me.GroupBox2.Location = New System.Drawing.Point(247, 400)
+        Me.GroupBox2.Location = New System.Drawing.Point(133, 400)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(114, 39)
+        Me.GroupBox2.Size = New System.Drawing.Size(228, 39)
         Me.GroupBox2.TabIndex = 64
         Me.GroupBox2.TabStop = False
         '
@@ -507,6 +520,7 @@ Partial Class FrmConSansyo
     Friend WithEvents lblTmmax As System.Windows.Forms.Label
     Friend WithEvents lblTomax As System.Windows.Forms.Label
     Friend WithEvents lblTsmax As System.Windows.Forms.Label
+    Friend WithEvents btnSentaku As System.Windows.Forms.Button
     Friend WithEvents btnMenu As System.Windows.Forms.Button
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -74,7 +74,7 @@ Public Class FrmConSansyo
     ''' <remarks></remarks>
     Public SansyoTani As Boolean
 
-    Private Sub MenuBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMenu.Click
+    Private Sub MenuBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSentaku.Click, btnMenu.Click
         Select Case sender.tag
             Case 1
                 'データのインポートに成功したとき 
