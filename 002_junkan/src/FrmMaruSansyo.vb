@@ -148,7 +148,7 @@ Public Class FrmMaruSansyo
     End Sub
     Private Sub setLblTani()
         If Me.m_unitType = 1 Then
-            If Me.Owner.Name = My.Forms.FrmConc.Name Then
+            If TypeOf Me.Owner Is FrmConc Then
                 Me.lblTani1.Text = "[tf]"
                 Me.lblTani2.Text = "[tf]"
                 Me.lblTani3.Text = "[tf]"
@@ -209,7 +209,7 @@ Public Class FrmMaruSansyo
             End If
         Else
             If Sum1 > Sum2 Then
-                If Me.Owner.Name = My.Forms.FrmConc.Name Then
+                If TypeOf Me.Owner Is FrmConc Then
                     ' Under FrmConc the TALNENIX values are divided by 1000 to get tf, so 2500 kgf
                     ' shows as 2.50.
                     Me.lblTsmax.Text = Format(Me.m_fileData(r_Index).Ts1Max_TALNENIX / 1000, "0.00")
@@ -223,7 +223,7 @@ Public Class FrmMaruSansyo
                     Me.lblKaju.Text = Format(Sum1, "0.0")
                 End If
             Else
-                If Me.Owner.Name = My.Forms.FrmConc.Name Then
+                If TypeOf Me.Owner Is FrmConc Then
                     Me.lblTsmax.Text = Format(Me.m_fileData(r_Index).TsiMax_TALNENIX / 1000, "0.00")
                     Me.lblTomax.Text = Format(Me.m_fileData(r_Index).TfiMax_TALNENIX / 1000, "0.00")
                     Me.lblTmmax.Text = Format(Me.m_fileData(r_Index).TeiMax_TALNENIX / 1000, "0.00")

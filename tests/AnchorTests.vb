@@ -1,0 +1,148 @@
+Imports System.Runtime.Serialization.Formatters.Binary
+Imports System.Xml.Serialization
+Imports junkan
+
+''' <summary>
+''' Anchor foundations (軌索の引留め基礎): the log anchor screen and its total load lookup, and the
+''' concrete block screen with its reference, report, save and load. Every job starts at KisakuMenu,
+''' created with an owner form as TopMenu creates it.
+''' </summary>
+Public Class AnchorTests
+
+    Private Shared Function NewFolder() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "anchor-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(folder)
+        Return folder
+    End Function
+
+    ''' <summary>
+    ''' A .jsk as RikakuResult saves it (DataSetJunkan as XML; row 0 SI, row 1 TALNENIX), with the
+    ''' maximum tensions of the main, return and haul ropes: the "1" set and the "i" set.
+    ''' </summary>
+    Private Shared Sub WriteJsk(ByVal file As String)
+        Dim ds As New DataSetJunkan
+        ds.RikakuInput(0).Name = "テスト索道"
+        ' Ts, Tf, Te of set 1, then of set i: SI [kN], TALNENIX [kgf]
+        Dim t As Double()() = {New Double() {20, 15, 10, 21, 14, 11}, New Double() {2000, 1500, 1000, 2100, 1400, 1100}}
+        For r As Integer = 0 To 1
+            ds.WireKekaSyu(r).Tmax1_s = t(r)(0) : ds.WireKekaSyu(r).Tmaxi_s = t(r)(3)
+            ds.WireKekaFuku(r).Tmax1_f = t(r)(1) : ds.WireKekaFuku(r).Tmaxi_f = t(r)(4)
+            ds.WireKekaEi(r).Tmax1_e = t(r)(2) : ds.WireKekaEi(r).Tmaxi_e = t(r)(5)
+        Next
+        Using fs As New FileStream(file, FileMode.Create)
+            Call New XmlSerializer(GetType(DataSetJunkan)).Serialize(fs, ds)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' An .ent as FrmConSansyo reads it: a DataSet through BinaryFormatter with the cableway name and
+    ''' the rope tensions Tsmax, Tomax, Tmmax (row 0 TALNENIX [kgf], row 1 SI [kN]).
+    ''' </summary>
+    Private Shared Sub WriteEnt(ByVal file As String)
+        Dim ds As New DataSet
+        ds.Tables.Add("索道名").Columns.Add("索道名")
+        ds.Tables("索道名").Rows.Add("テスト索道")
+        Dim tbl As DataTable = ds.Tables.Add("ワイヤ検討結果")
+        tbl.Columns.Add("HSAKUTMAX", GetType(Double))
+        tbl.Columns.Add("TSMAX1", GetType(Double))
+        tbl.Columns.Add("TNMAX", GetType(Double))
+        tbl.Rows.Add(2000, 1500, 1000)
+        tbl.Rows.Add(19.6, 14.7, 9.8)
+        Using fs As New FileStream(file, FileMode.Create)
+            Call New BinaryFormatter().Serialize(fs, ds)
+        End Using
+    End Sub
+
+    Private Shared Function MenuItem(ByVal frm As Form, ByVal name As String) As ToolStripItem
+        For Each top As ToolStripMenuItem In frm.MainMenuStrip.Items
+            For Each it As ToolStripItem In top.DropDownItems
+                If it.Name = name Then Return it
+            Next
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Answers the next folder or file dialog with OK; for a file dialog, after typing the file name.
+    ''' (A folder dialog opens at the folder the program's setting holds.)
+    ''' </summary>
+    Private Shared Sub WhenDialog(Optional ByVal fileName As String = Nothing)
+        Dim handler As EventHandler = Nothing
+        handler = Sub(sender As Object, e As EventArgs)
+                      For Each f As Form In Application.OpenForms
+                          If f.Visible AndAlso f.GetType.Name = "DialogForm" Then
+                              RemoveHandler Application.Idle, handler
+                              For Each c As Control In f.Controls
+                                  If fileName IsNot Nothing AndAlso c.GetType Is GetType(ComboBox) AndAlso _
+                                     CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then c.Text = fileName
+                              Next
+                              f.AcceptButton.PerformClick()
+                              Exit For
+                          End If
+                      Next
+                  End Sub
+        AddHandler Application.Idle, handler
+    End Sub
+
+    ''' <summary>
+    ''' Opens KisakuMenu as TopMenu does and, through its button, the anchor screen T; the action ends
+    ''' with that screen's 前へ, which must bring KisakuMenu back.
+    ''' </summary>
+    Private Shared Sub FromKisakuMenu(Of T As Form)(ByVal action As Action(Of T))
+        Dim backAgain As Boolean
+        Using owner As New Form, menu As New KisakuMenu
+            owner.Show()
+            FormDriver.WhenShown(Of KisakuMenu)(
+                Sub(k)
+                    FormDriver.WhenShown(Of T)(action)
+                    If GetType(T) Is GetType(FrmMaruta) Then k.btnMaruta.PerformClick() Else k.btnConc.PerformClick()
+                    backAgain = k.Visible
+                    k.btnPre.PerformClick()
+                End Sub)
+            menu.ShowDialog(owner)
+        End Using
+        Assert.True(backAgain)
+    End Sub
+
+    <Fact>
+    Public Sub LogAnchorScreenOpensWithItsHelpItems()
+        Dim items As New List(Of String)
+        FromKisakuMenu(Of FrmMaruta)(
+            Sub(m)
+                For Each top As ToolStripMenuItem In m.MainMenuStrip.Items
+                    If top.DropDownItems.Contains(MenuItem(m, "tsmSansyo")) Then
+                        For Each it As ToolStripItem In top.DropDownItems
+                            If it.Available AndAlso Not TypeOf it Is ToolStripSeparator Then items.Add(it.Text)
+                        Next
+                    End If
+                Next
+                m.btnPre.PerformClick()
+            End Sub)
+        Assert.Equal(New String() {"根枷に加わる全荷重Ｔ参照", "バージョン情報(&A)..."}, items)
+    End Sub
+
+    <Fact>
+    Public Sub LoadLookupShowsTheLargerSetOfASavedStudy()
+        Dim folder As String = NewFolder()
+        WriteJsk(Path.Combine(folder, "study.jsk"))
+        junkan.My.MySettings.Default.App_Root = folder
+        Dim shown As String = Nothing
+        Dim enabledAgain As Boolean
+        FromKisakuMenu(Of FrmMaruta)(
+            Sub(m)
+                FormDriver.WhenShown(Of FrmMaruSansyo)(
+                    Sub(s)
+                        shown = s.lblsakuName.Text & "|" & s.lblTsmax.Text & "|" & s.lblKaju.Text & s.lblTani4.Text
+                        s.btnMenu.PerformClick()
+                        enabledAgain = MenuItem(m, "tsmSansyo").Enabled
+                        m.btnPre.PerformClick()
+                    End Sub)
+                WhenDialog()
+                MenuItem(m, "tsmSansyo").PerformClick()
+            End Sub)
+        ' TALNENIX: set 1 = 2000+1500+2·1000 = 5500, set i = 2100+1400+2·1100 = 5700
+        Assert.Equal("テスト索道|2100.0|5700.0[kgf]", shown)
+        Assert.True(enabledAgain)
+    End Sub
+
+End Class
