@@ -1,6 +1,7 @@
 Imports System.Runtime.Serialization.Formatters.Binary
 Imports System.Xml.Serialization
 Imports junkan
+Imports DblSakuCal
 
 ''' <summary>
 ''' Anchor foundations (軌索の引留め基礎): the log anchor screen and its total load lookup, and the
@@ -143,6 +144,112 @@ Public Class AnchorTests
         ' TALNENIX: set 1 = 2000+1500+2·1000 = 5500, set i = 2100+1400+2·1100 = 5700
         Assert.Equal("テスト索道|2100.0|5700.0[kgf]", shown)
         Assert.True(enabledAgain)
+    End Sub
+
+    <Fact>
+    Public Sub ConcreteBlockTakesTheLoadOfAReferenceFile()
+        Dim folder As String = NewFolder()
+        WriteEnt(Path.Combine(folder, "design.ent"))
+        DblSakuCal.My.MySettings.Default.FolderPass = folder
+        Dim listed As String = Nothing
+        Dim kaju As String = Nothing
+        FromKisakuMenu(Of FrmConc)(
+            Sub(c)
+                FormDriver.WhenShown(Of FrmConSansyo)(
+                    Sub(s)
+                        With s.DataGridView_Cust1.Rows(0)
+                            listed = .Cells(0).Value & "|" & .Cells(1).Value & "|" & s.lblKaju.Text
+                        End With
+                        s.btnSentaku.PerformClick()
+                        kaju = c.txtKaju.Text
+                        c.btnPre.PerformClick()
+                    End Sub)
+                WhenDialog()
+                MenuItem(c, "tsmConSansyo").PerformClick()
+            End Sub)
+        ' TALNENIX: (2000 + 2·1500 + 1000) / 1000 [tf]
+        Assert.Equal("design.ent|テスト索道|6.00", listed)
+        Assert.Equal("6.00", kaju)
+    End Sub
+
+    <Fact>
+    Public Sub LoadLookupFromTheConcreteBlockScreenIsInTonnes()
+        Dim folder As String = NewFolder()
+        WriteJsk(Path.Combine(folder, "study.jsk"))
+        junkan.My.MySettings.Default.App_Root = folder
+        Dim shown As String = Nothing
+        FromKisakuMenu(Of FrmConc)(
+            Sub(c)
+                FormDriver.WhenShown(Of FrmMaruSansyo)(
+                    Sub(s)
+                        shown = s.lblKaju.Text & s.lblTani4.Text
+                        s.btnMenu.PerformClick()
+                        c.btnPre.PerformClick()
+                    End Sub)
+                WhenDialog()
+                MenuItem(c, "tsmSansyo").PerformClick()
+            End Sub)
+        Assert.Equal("5.70[tf]", shown)
+    End Sub
+
+    <Fact>
+    Public Sub ConcreteBlockInputsComeBackFromASavedCalFile()
+        Dim file As String = Path.Combine(NewFolder(), "block.cal")
+        Dim back As String = Nothing
+        FromKisakuMenu(Of FrmConc)(
+            Sub(c)
+                c.rdoTaniSI.Checked = True
+                c.txtKaju.Text = "58.8"
+                c.chkAnka.Checked = True
+                WhenDialog(file)
+                MenuItem(c, "tsmSave").PerformClick()
+                c.rdoTaniTalnenix.Checked = True
+                c.txtKaju.Text = "1"
+                c.chkAnka.Checked = False
+                WhenDialog(file)
+                MenuItem(c, "tsmOpen").PerformClick()
+                back = c.rdoTaniSI.Checked & "|" & c.txtKaju.Text & "|" & c.chkAnka.Checked
+                c.btnPre.PerformClick()
+            End Sub)
+        Assert.True(IO.File.Exists(file))
+        Assert.Equal("True|58.8|True", back)
+    End Sub
+
+    <Fact>
+    Public Sub DamagedReferenceFilesAreMarked()
+        Dim folder As String = NewFolder()
+        IO.File.WriteAllText(Path.Combine(folder, "broken.jsk"), "broken")
+        IO.File.WriteAllText(Path.Combine(folder, "broken.ent"), "broken")
+        junkan.My.MySettings.Default.App_Root = folder
+        WhenDialog()
+        Using s As New FrmMaruSansyo
+            Assert.Equal("ファイルが壊れています。", s.fileView(1, 0).Value)
+        End Using
+        Using s As New FrmConSansyo
+            Dim cnt As Integer
+            s.SakudouNameShow(s.GetInsideFolderFilePass(folder, cnt), cnt)
+            Assert.Equal("ファイルが壊れています。", s.DataGridView_Cust1(1, 0).Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FolderWithoutReferenceFilesSaysSo()
+        Dim folder As String = NewFolder()
+        junkan.My.MySettings.Default.App_Root = folder
+        DblSakuCal.My.MySettings.Default.FolderPass = folder
+        Using msgs As New Messages
+            WhenDialog()
+            Using s As New FrmMaruSansyo
+            End Using
+            FromKisakuMenu(Of FrmConc)(
+                Sub(c)
+                    WhenDialog()
+                    MenuItem(c, "tsmConSansyo").PerformClick()
+                    c.btnPre.PerformClick()
+                End Sub)
+            Assert.Equal(2, msgs.Shown.Count)
+            Assert.All(msgs.Shown, Sub(m) Assert.StartsWith("参照ファイルなし|", m))
+        End Using
     End Sub
 
 End Class

@@ -66,20 +66,22 @@ Public Class FrmConInput
         Dim folder As String = ModKansuu.FolderDataImport()
         If folder = "" Then Exit Sub
 
-        Using frm As New FrmConSansyo
-            Dim cnt As Integer
-            Dim files() As String = frm.GetInsideFolderFilePass(folder, cnt)
+        Dim frm As New FrmConSansyo
+        Dim cnt As Integer
+        Dim files() As String = frm.GetInsideFolderFilePass(folder, cnt)
+        If cnt = 0 Then
             'フォルダが読めないときはメッセージ表示済み
-            If files(0) = "エラー" Then Exit Sub
-            If cnt = 0 Then
+            If files(0) <> "エラー" Then
                 MessageBoxCust.Show("このフォルダには、参照ファイル（ENTファイル）がありません。", "参照ファイルなし", _
                                     MessageBoxButtons.OK, MessageBoxIcon.Hand)
-                Exit Sub
             End If
-            frm.TaniServe(rdoTaniTalnenix.Checked)
-            frm.SakudouNameShow(files, cnt)
-            frm.ShowDialog(Me)
-        End Using
+            frm.Dispose()
+            Exit Sub
+        End If
+        frm.TaniServe(rdoTaniTalnenix.Checked)
+        frm.SakudouNameShow(files, cnt)
+        '選択すると参照画面は隠れる（閉じない）ため、モードレスで表示する
+        frm.Show(Me)
     End Sub
 
     ''' <summary>
