@@ -1,4 +1,593 @@
 Partial Public Class Shityu_6_3_M_TALNENIX
     Inherits junkan.Base_ShityuTALNENIX
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Shityu_6_3_M_TALNENIX))
+        Me.Ryoutan = New DataDynamics.ActiveReports.GroupHeader
+        Me.Tyuukan = New DataDynamics.ActiveReports.GroupHeader
+        Me.Detail = New DataDynamics.ActiveReports.Detail
+        Me.GroupFooter2 = New DataDynamics.ActiveReports.GroupFooter
+        Me.GroupFooter1 = New DataDynamics.ActiveReports.GroupFooter
+        Me.Label126 = New DataDynamics.ActiveReports.Label
+        Me.Label128 = New DataDynamics.ActiveReports.Label
+        Me.Label109 = New DataDynamics.ActiveReports.Label
+        Me.Label110 = New DataDynamics.ActiveReports.Label
+        Me.Label111 = New DataDynamics.ActiveReports.Label
+        Me.Label112 = New DataDynamics.ActiveReports.Label
+        Me.Label113 = New DataDynamics.ActiveReports.Label
+        Me.Label114 = New DataDynamics.ActiveReports.Label
+        Me.Label115 = New DataDynamics.ActiveReports.Label
+        Me.Label116 = New DataDynamics.ActiveReports.Label
+        Me.Label117 = New DataDynamics.ActiveReports.Label
+        Me.Label118 = New DataDynamics.ActiveReports.Label
+        Me.Label119 = New DataDynamics.ActiveReports.Label
+        Me.Label120 = New DataDynamics.ActiveReports.Label
+        Me.Line13 = New DataDynamics.ActiveReports.Line
+        Me.Label121 = New DataDynamics.ActiveReports.Label
+        Me.Label122 = New DataDynamics.ActiveReports.Label
+        Me.Label124 = New DataDynamics.ActiveReports.Label
+        Me.Label125 = New DataDynamics.ActiveReports.Label
+        Me.Line14 = New DataDynamics.ActiveReports.Line
+        Me.Label129 = New DataDynamics.ActiveReports.Label
+        Me.Label130 = New DataDynamics.ActiveReports.Label
+        Me.Label131 = New DataDynamics.ActiveReports.Label
+        Me.Label134 = New DataDynamics.ActiveReports.Label
+        Me.Label135 = New DataDynamics.ActiveReports.Label
+        Me.Label137 = New DataDynamics.ActiveReports.Label
+        Me.Label145 = New DataDynamics.ActiveReports.Label
+        Me.Label146 = New DataDynamics.ActiveReports.Label
+        Me.Label147 = New DataDynamics.ActiveReports.Label
+        Me.Label148 = New DataDynamics.ActiveReports.Label
+        Me.Label149 = New DataDynamics.ActiveReports.Label
+        Me.Label150 = New DataDynamics.ActiveReports.Label
+        Me.Label151 = New DataDynamics.ActiveReports.Label
+        Me.Label152 = New DataDynamics.ActiveReports.Label
+        Me.Label153 = New DataDynamics.ActiveReports.Label
+        Me.Label154 = New DataDynamics.ActiveReports.Label
+        Me.Label155 = New DataDynamics.ActiveReports.Label
+        Me.Label156 = New DataDynamics.ActiveReports.Label
+        Me.Label157 = New DataDynamics.ActiveReports.Label
+        Me.Label158 = New DataDynamics.ActiveReports.Label
+        Me.Label159 = New DataDynamics.ActiveReports.Label
+        Me.Line15 = New DataDynamics.ActiveReports.Line
+        Me.Label160 = New DataDynamics.ActiveReports.Label
+        Me.Label161 = New DataDynamics.ActiveReports.Label
+        Me.Label162 = New DataDynamics.ActiveReports.Label
+        Me.Label163 = New DataDynamics.ActiveReports.Label
+        Me.Line16 = New DataDynamics.ActiveReports.Line
+        Me.Label164 = New DataDynamics.ActiveReports.Label
+        Me.Label166 = New DataDynamics.ActiveReports.Label
+        Me.Label167 = New DataDynamics.ActiveReports.Label
+        Me.Label168 = New DataDynamics.ActiveReports.Label
+        Me.Label169 = New DataDynamics.ActiveReports.Label
+        Me.Label170 = New DataDynamics.ActiveReports.Label
+        Me.Label171 = New DataDynamics.ActiveReports.Label
+        Me.Label173 = New DataDynamics.ActiveReports.Label
+        Me.Label174 = New DataDynamics.ActiveReports.Label
+        Me.Label175 = New DataDynamics.ActiveReports.Label
+        Me.Label176 = New DataDynamics.ActiveReports.Label
+        Me.Label177 = New DataDynamics.ActiveReports.Label
+        Me.Label178 = New DataDynamics.ActiveReports.Label
+        Me.Label179 = New DataDynamics.ActiveReports.Label
+        Me.Label180 = New DataDynamics.ActiveReports.Label
+        Me.Label181 = New DataDynamics.ActiveReports.Label
+        Me.Label278 = New DataDynamics.ActiveReports.Label
+        Me.Label182 = New DataDynamics.ActiveReports.Label
+        Me.Label184 = New DataDynamics.ActiveReports.Label
+        Me.Label185 = New DataDynamics.ActiveReports.Label
+        Me.Label186 = New DataDynamics.ActiveReports.Label
+        Me.Label187 = New DataDynamics.ActiveReports.Label
+        Me.Label190 = New DataDynamics.ActiveReports.Label
+        Me.Label195 = New DataDynamics.ActiveReports.Label
+        Me.Label194 = New DataDynamics.ActiveReports.Label
+        Me.Label193 = New DataDynamics.ActiveReports.Label
+        Me.Label196 = New DataDynamics.ActiveReports.Label
+        Me.Label198 = New DataDynamics.ActiveReports.Label
+        Me.Label199 = New DataDynamics.ActiveReports.Label
+        Me.Label200 = New DataDynamics.ActiveReports.Label
+        Me.Label201 = New DataDynamics.ActiveReports.Label
+        Me.Label197 = New DataDynamics.ActiveReports.Label
+        Me.Label202 = New DataDynamics.ActiveReports.Label
+        Me.Label203 = New DataDynamics.ActiveReports.Label
+        Me.Label204 = New DataDynamics.ActiveReports.Label
+        Me.Label205 = New DataDynamics.ActiveReports.Label
+        Me.Label206 = New DataDynamics.ActiveReports.Label
+        Me.Label210 = New DataDynamics.ActiveReports.Label
+        Me.Label211 = New DataDynamics.ActiveReports.Label
+        Me.Label212 = New DataDynamics.ActiveReports.Label
+        Me.Label213 = New DataDynamics.ActiveReports.Label
+        Me.Label214 = New DataDynamics.ActiveReports.Label
+        Me.Label215 = New DataDynamics.ActiveReports.Label
+        Me.Label216 = New DataDynamics.ActiveReports.Label
+        Me.Label217 = New DataDynamics.ActiveReports.Label
+        Me.Label218 = New DataDynamics.ActiveReports.Label
+        Me.Label219 = New DataDynamics.ActiveReports.Label
+        Me.Label220 = New DataDynamics.ActiveReports.Label
+        Me.Label221 = New DataDynamics.ActiveReports.Label
+        Me.Label222 = New DataDynamics.ActiveReports.Label
+        Me.Label223 = New DataDynamics.ActiveReports.Label
+        Me.Label242 = New DataDynamics.ActiveReports.Label
+        Me.Label224 = New DataDynamics.ActiveReports.Label
+        Me.Label225 = New DataDynamics.ActiveReports.Label
+        Me.Label226 = New DataDynamics.ActiveReports.Label
+        Me.Label227 = New DataDynamics.ActiveReports.Label
+        Me.Label228 = New DataDynamics.ActiveReports.Label
+        Me.Label229 = New DataDynamics.ActiveReports.Label
+        Me.Label230 = New DataDynamics.ActiveReports.Label
+        Me.Label231 = New DataDynamics.ActiveReports.Label
+        Me.Label232 = New DataDynamics.ActiveReports.Label
+        Me.Label233 = New DataDynamics.ActiveReports.Label
+        Me.Label1 = New DataDynamics.ActiveReports.Label
+        Me.Label2 = New DataDynamics.ActiveReports.Label
+        Me.Label3 = New DataDynamics.ActiveReports.Label
+        Me.Label19 = New DataDynamics.ActiveReports.Label
+        Me.Label4 = New DataDynamics.ActiveReports.Label
+        Me.Label5 = New DataDynamics.ActiveReports.Label
+        Me.Label6 = New DataDynamics.ActiveReports.Label
+        Me.Label7 = New DataDynamics.ActiveReports.Label
+        Me.Label8 = New DataDynamics.ActiveReports.Label
+        Me.Label57 = New DataDynamics.ActiveReports.Label
+        Me.Label9 = New DataDynamics.ActiveReports.Label
+        Me.Label63 = New DataDynamics.ActiveReports.Label
+        Me.Label29 = New DataDynamics.ActiveReports.Label
+        Me.Label10 = New DataDynamics.ActiveReports.Label
+        Me.Label84 = New DataDynamics.ActiveReports.Label
+        Me.Label11 = New DataDynamics.ActiveReports.Label
+        Me.Label86 = New DataDynamics.ActiveReports.Label
+        Me.Label12 = New DataDynamics.ActiveReports.Label
+        Me.Label13 = New DataDynamics.ActiveReports.Label
+        Me.Label14 = New DataDynamics.ActiveReports.Label
+        Me.Label82 = New DataDynamics.ActiveReports.Label
+        Me.Label16 = New DataDynamics.ActiveReports.Label
+        Me.Label17 = New DataDynamics.ActiveReports.Label
+        Me.Label18 = New DataDynamics.ActiveReports.Label
+        Me.Label20 = New DataDynamics.ActiveReports.Label
+        Me.Label21 = New DataDynamics.ActiveReports.Label
+        Me.Label22 = New DataDynamics.ActiveReports.Label
+        Me.Label23 = New DataDynamics.ActiveReports.Label
+        Me.Label24 = New DataDynamics.ActiveReports.Label
+        Me.Line1 = New DataDynamics.ActiveReports.Line
+        Me.Label25 = New DataDynamics.ActiveReports.Label
+        Me.Label26 = New DataDynamics.ActiveReports.Label
+        Me.Label27 = New DataDynamics.ActiveReports.Label
+        Me.Label28 = New DataDynamics.ActiveReports.Label
+        Me.Label30 = New DataDynamics.ActiveReports.Label
+        Me.Line2 = New DataDynamics.ActiveReports.Line
+        Me.Label31 = New DataDynamics.ActiveReports.Label
+        Me.Label32 = New DataDynamics.ActiveReports.Label
+        Me.Label33 = New DataDynamics.ActiveReports.Label
+        Me.Label34 = New DataDynamics.ActiveReports.Label
+        Me.Label35 = New DataDynamics.ActiveReports.Label
+        Me.Label36 = New DataDynamics.ActiveReports.Label
+        Me.Label37 = New DataDynamics.ActiveReports.Label
+        Me.Label38 = New DataDynamics.ActiveReports.Label
+        Me.Label39 = New DataDynamics.ActiveReports.Label
+        Me.Line3 = New DataDynamics.ActiveReports.Line
+        Me.Label40 = New DataDynamics.ActiveReports.Label
+        Me.Label41 = New DataDynamics.ActiveReports.Label
+        Me.Label42 = New DataDynamics.ActiveReports.Label
+        Me.Label43 = New DataDynamics.ActiveReports.Label
+        Me.Label44 = New DataDynamics.ActiveReports.Label
+        Me.Label45 = New DataDynamics.ActiveReports.Label
+        Me.Line4 = New DataDynamics.ActiveReports.Line
+        Me.Label46 = New DataDynamics.ActiveReports.Label
+        Me.Label47 = New DataDynamics.ActiveReports.Label
+        Me.Label48 = New DataDynamics.ActiveReports.Label
+        Me.Label49 = New DataDynamics.ActiveReports.Label
+        Me.Label50 = New DataDynamics.ActiveReports.Label
+        Me.Label51 = New DataDynamics.ActiveReports.Label
+        Me.Label52 = New DataDynamics.ActiveReports.Label
+        Me.Label123 = New DataDynamics.ActiveReports.Label
+        Me.Label53 = New DataDynamics.ActiveReports.Label
+        Me.Label54 = New DataDynamics.ActiveReports.Label
+        Me.Label55 = New DataDynamics.ActiveReports.Label
+        Me.Label56 = New DataDynamics.ActiveReports.Label
+        Me.Label58 = New DataDynamics.ActiveReports.Label
+        Me.Label59 = New DataDynamics.ActiveReports.Label
+        Me.Label60 = New DataDynamics.ActiveReports.Label
+        Me.lblHani = New DataDynamics.ActiveReports.Label
+        Me.Label61 = New DataDynamics.ActiveReports.Label
+        Me.lblEpK = New DataDynamics.ActiveReports.Label
+        Me.Label62 = New DataDynamics.ActiveReports.Label
+        Me.Label64 = New DataDynamics.ActiveReports.Label
+        Me.Label65 = New DataDynamics.ActiveReports.Label
+        Me.Label66 = New DataDynamics.ActiveReports.Label
+        Me.lblEpK_2 = New DataDynamics.ActiveReports.Label
+        Me.Label67 = New DataDynamics.ActiveReports.Label
+        Me.Label68 = New DataDynamics.ActiveReports.Label
+        Me.Label69 = New DataDynamics.ActiveReports.Label
+        Me.Label70 = New DataDynamics.ActiveReports.Label
+        Me.Label71 = New DataDynamics.ActiveReports.Label
+        Me.Label72 = New DataDynamics.ActiveReports.Label
+        Me.Label73 = New DataDynamics.ActiveReports.Label
+        Me.Label74 = New DataDynamics.ActiveReports.Label
+        Me.Label75 = New DataDynamics.ActiveReports.Label
+        Me.Label76 = New DataDynamics.ActiveReports.Label
+        Me.Label77 = New DataDynamics.ActiveReports.Label
+        Me.Label78 = New DataDynamics.ActiveReports.Label
+        Me.Label79 = New DataDynamics.ActiveReports.Label
+        Me.Label80 = New DataDynamics.ActiveReports.Label
+        Me.Label81 = New DataDynamics.ActiveReports.Label
+        Me.Label83 = New DataDynamics.ActiveReports.Label
+        Me.Label85 = New DataDynamics.ActiveReports.Label
+        Me.Line5 = New DataDynamics.ActiveReports.Line
+        Me.Label87 = New DataDynamics.ActiveReports.Label
+        Me.Label88 = New DataDynamics.ActiveReports.Label
+        Me.Label89 = New DataDynamics.ActiveReports.Label
+        Me.Label90 = New DataDynamics.ActiveReports.Label
+        Me.Label91 = New DataDynamics.ActiveReports.Label
+        Me.Line6 = New DataDynamics.ActiveReports.Line
+        Me.Label92 = New DataDynamics.ActiveReports.Label
+        Me.Label93 = New DataDynamics.ActiveReports.Label
+        Me.Label94 = New DataDynamics.ActiveReports.Label
+        Me.Label95 = New DataDynamics.ActiveReports.Label
+        Me.Label96 = New DataDynamics.ActiveReports.Label
+        Me.Label97 = New DataDynamics.ActiveReports.Label
+        Me.Label98 = New DataDynamics.ActiveReports.Label
+        Me.Label99 = New DataDynamics.ActiveReports.Label
+        Me.Line7 = New DataDynamics.ActiveReports.Line
+        Me.Label100 = New DataDynamics.ActiveReports.Label
+        Me.Label101 = New DataDynamics.ActiveReports.Label
+        Me.Label102 = New DataDynamics.ActiveReports.Label
+        Me.Label103 = New DataDynamics.ActiveReports.Label
+        Me.Label104 = New DataDynamics.ActiveReports.Label
+        Me.Label105 = New DataDynamics.ActiveReports.Label
+        Me.Label106 = New DataDynamics.ActiveReports.Label
+        Me.Line8 = New DataDynamics.ActiveReports.Line
+        Me.Label107 = New DataDynamics.ActiveReports.Label
+        Me.Label108 = New DataDynamics.ActiveReports.Label
+        Me.Label127 = New DataDynamics.ActiveReports.Label
+        Me.Label247 = New DataDynamics.ActiveReports.Label
+        Me.Label248 = New DataDynamics.ActiveReports.Label
+        Me.Label15 = New DataDynamics.ActiveReports.Label
+        Me.Label246 = New DataDynamics.ActiveReports.Label
+        Me.Label249 = New DataDynamics.ActiveReports.Label
+        Me.Label250 = New DataDynamics.ActiveReports.Label
+        Me.Label136 = New DataDynamics.ActiveReports.Label
+        Me.Label172 = New DataDynamics.ActiveReports.Label
+        Me.Label251 = New DataDynamics.ActiveReports.Label
+        Me.Label132 = New DataDynamics.ActiveReports.Label
+        Me.Label133 = New DataDynamics.ActiveReports.Label
+        Me.Label138 = New DataDynamics.ActiveReports.Label
+        Me.Label139 = New DataDynamics.ActiveReports.Label
+        Me.Label140 = New DataDynamics.ActiveReports.Label
+        Me.Label141 = New DataDynamics.ActiveReports.Label
+        Me.Label142 = New DataDynamics.ActiveReports.Label
+        Me.Label143 = New DataDynamics.ActiveReports.Label
+        Me.Label144 = New DataDynamics.ActiveReports.Label
+        Me.Label165 = New DataDynamics.ActiveReports.Label
+        Me.Label183 = New DataDynamics.ActiveReports.Label
+        Me.Label188 = New DataDynamics.ActiveReports.Label
+        Me.lblHys = New DataDynamics.ActiveReports.Label
+        Me.Label189 = New DataDynamics.ActiveReports.Label
+        Me.Label191 = New DataDynamics.ActiveReports.Label
+        Me.Label192 = New DataDynamics.ActiveReports.Label
+        Me.Label207 = New DataDynamics.ActiveReports.Label
+        Me.lblHyf = New DataDynamics.ActiveReports.Label
+        Me.Label208 = New DataDynamics.ActiveReports.Label
+        Me.Label209 = New DataDynamics.ActiveReports.Label
+        Me.Label234 = New DataDynamics.ActiveReports.Label
+        Me.Label235 = New DataDynamics.ActiveReports.Label
+        Me.Label236 = New DataDynamics.ActiveReports.Label
+        Me.Label237 = New DataDynamics.ActiveReports.Label
+        Me.Label238 = New DataDynamics.ActiveReports.Label
+        Me.Label239 = New DataDynamics.ActiveReports.Label
+        Me.Label240 = New DataDynamics.ActiveReports.Label
+        Me.Label241 = New DataDynamics.ActiveReports.Label
+        Me.Label243 = New DataDynamics.ActiveReports.Label
+        Me.Label244 = New DataDynamics.ActiveReports.Label
+        Me.Label245 = New DataDynamics.ActiveReports.Label
+        Me.Line9 = New DataDynamics.ActiveReports.Line
+        Me.Label252 = New DataDynamics.ActiveReports.Label
+        Me.Label253 = New DataDynamics.ActiveReports.Label
+        Me.Label254 = New DataDynamics.ActiveReports.Label
+        Me.Label255 = New DataDynamics.ActiveReports.Label
+        Me.Label256 = New DataDynamics.ActiveReports.Label
+        Me.Label257 = New DataDynamics.ActiveReports.Label
+        Me.Label258 = New DataDynamics.ActiveReports.Label
+        Me.Line10 = New DataDynamics.ActiveReports.Line
+        Me.Line11 = New DataDynamics.ActiveReports.Line
+        Me.Label259 = New DataDynamics.ActiveReports.Label
+        Me.Label260 = New DataDynamics.ActiveReports.Label
+        Me.Label261 = New DataDynamics.ActiveReports.Label
+        Me.Label262 = New DataDynamics.ActiveReports.Label
+        Me.Label263 = New DataDynamics.ActiveReports.Label
+        Me.Label264 = New DataDynamics.ActiveReports.Label
+        Me.Label265 = New DataDynamics.ActiveReports.Label
+        Me.Line12 = New DataDynamics.ActiveReports.Line
+        Me.Line17 = New DataDynamics.ActiveReports.Line
+        Me.Label266 = New DataDynamics.ActiveReports.Label
+        Me.Label267 = New DataDynamics.ActiveReports.Label
+        Me.Label268 = New DataDynamics.ActiveReports.Label
+        CType(Me.Label123, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label53, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label54, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label55, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label56, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label58, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label59, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label60, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblHani, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label61, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblEpK, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label62, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label64, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label65, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label66, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblEpK_2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label67, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label68, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label69, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label70, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label71, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label72, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label73, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label74, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label75, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label76, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label77, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label78, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label79, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label80, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label81, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label83, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label85, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label87, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label88, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label89, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label90, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label91, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label92, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label93, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label94, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label95, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label96, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label97, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label98, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label99, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label100, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label101, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label102, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label103, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label104, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label105, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label106, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label107, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label108, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label127, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label251, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label252, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label253, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label254, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label255, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label256, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label257, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label258, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label259, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label260, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label261, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label262, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label263, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label264, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label265, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label266, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label267, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label126, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label128, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label109, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label110, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label111, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label112, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label113, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label114, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label115, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label116, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label117, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label118, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label119, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label120, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label121, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label122, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label124, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label125, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label129, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label130, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label131, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label134, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label135, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label137, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label145, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label146, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label147, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label148, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label149, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label150, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label151, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label152, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label153, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label154, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label155, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label156, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label157, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label158, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label159, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label160, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label161, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label162, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label163, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label164, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label166, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label167, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label168, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label169, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label170, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label171, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label173, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label174, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label175, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label176, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label177, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label178, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label179, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label180, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label181, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label278, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label182, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label184, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label185, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label186, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label187, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label190, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label247, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label248, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label246, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label136, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label172, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label195, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label194, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label193, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label196, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label198, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label199, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label200, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label201, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label197, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label202, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label203, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label204, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label205, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label206, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label210, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label211, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label212, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label213, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label214, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label215, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label216, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label217, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label218, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label219, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label220, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label221, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label222, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label223, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label242, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label224, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label225, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label226, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label227, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label228, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label229, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label230, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label231, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label232, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label233, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label249, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label250, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label132, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label133, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label138, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label139, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label140, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label141, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label142, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label143, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label144, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label165, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label183, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label188, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblHys, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label189, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label191, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label192, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label207, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblHyf, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label208, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label209, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label234, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label235, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label236, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label237, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label238, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label239, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label240, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label241, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label243, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label244, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label245, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label268, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label19, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label57, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label63, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label29, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label84, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label86, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label13, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label82, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label16, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label17, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label18, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label20, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label21, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label22, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label23, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label24, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label25, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label26, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label27, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label28, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label30, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label31, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label32, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label33, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label34, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label35, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label36, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label37, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label38, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label39, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label40, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label41, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label42, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label43, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label44, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label45, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label46, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label47, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label48, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label49, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label50, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label51, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label52, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail
+        '
+        Me.Detail.ColumnSpacing = 0.0!
+        Me.Detail.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.Label1, Me.Label2, Me.Label3, Me.Label19, Me.Label4, Me.Label5, Me.Label6, Me.Label7, Me.Label8, Me.Label57, Me.Label9, Me.Label63, Me.Label29, Me.Label10, Me.Label84, Me.Label11, Me.Label86, Me.Label12, Me.Label13, Me.Label14, Me.Label82, Me.Label16, Me.Label17, Me.Label18, Me.Label20, Me.Label21, Me.Label22, Me.Label23, Me.Label24, Me.Line1, Me.Label25, Me.Label26, Me.Label27, Me.Label28, Me.Label30, Me.Line2, Me.Label31, Me.Label32, Me.Label33, Me.Label34, Me.Label35, Me.Label36, Me.Label37, Me.Label38, Me.Label39, Me.Line3, Me.Label40, Me.Label41, Me.Label42, Me.Label43, Me.Label44, Me.Label45, Me.Line4, Me.Label46, Me.Label47, Me.Label48, Me.Label49, Me.Label50, Me.Label51, Me.Label52, Me.Label123, Me.Label53, Me.Label54, Me.Label55, Me.Label56, Me.Label58, Me.Label59, Me.Label60, Me.lblHani, Me.Label61, Me.lblEpK, Me.Label62, Me.Label64, Me.Label65, Me.Label66, Me.lblEpK_2, Me.Label67, Me.Label68, Me.Label69, Me.Label70, Me.Label71, Me.Label72, Me.Label73, Me.Label74, Me.Label75, Me.Label76, Me.Label77, Me.Label78, Me.Label79, Me.Label80, Me.Label81, Me.Label83, Me.Label85, Me.Line5, Me.Label87, Me.Label88, Me.Label89, Me.Label90, Me.Label91, Me.Line6, Me.Label92, Me.Label93, Me.Label94, Me.Label95, Me.Label96, Me.Label97, Me.Label98, Me.Label99, Me.Line7, Me.Label100, Me.Label101, Me.Label102, Me.Label103, Me.Label104, Me.Label105, Me.Label106, Me.Line8, Me.Label107, Me.Label108, Me.Label127, Me.Label251, Me.Label252, Me.Label253, Me.Label254, Me.Label255, Me.Label256, Me.Label257, Me.Label258, Me.Line10, Me.Line11, Me.Label259, Me.Label260, Me.Label261, Me.Label262, Me.Label263, Me.Label264, Me.Label265, Me.Line12, Me.Line17, Me.Label266, Me.Label267})
+        Me.Detail.Name = "Detail"
+        Me.InitializeComponentPart2()
+        Me.InitializeComponentPart3()
+        Me.InitializeComponentPart4()
+        Me.InitializeComponentPart5()
+        Me.InitializeComponentPart6()
+        Me.InitializeComponentPart7()
+        Me.InitializeComponentPart8()
+        Me.InitializeComponentPart9()
+    End Sub
 End Class
