@@ -1,6 +1,10 @@
 Partial Public Class Shityu_4
     Inherits Base_ShityuSI
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
