@@ -749,7 +749,6 @@ Partial Class Shityu_6_2_M_TALNENIX
         Call Me.InitializeComponentPart2()
         Call Me.InitializeComponentPart3()
         Call Me.InitializeComponentPart4()
-        Call Me.InitializeComponentPart5()
         Call Me.InitializeComponentPart6()
         Call Me.InitializeComponentPart7()
         Call Me.InitializeComponentPart8()
