@@ -3,7 +3,7 @@
 # Needs a display (DISPLAY set, e.g. from Xvfb).
 set -eo pipefail
 cd "$(dirname "$0")/.."
-dotnet build tests/tests.vbproj -nologo -v q
+dotnet build tests/tests.vbproj -nologo -v q -clp:ErrorsOnly
 export MONO_IOMAP=all
 runner=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 mono "$runner" tests/bin/Debug/net48/tests.dll -parallel none -noshadow "$@"
