@@ -755,7 +755,6 @@ Partial Public Class Wire_4_7_TALNENIX
         InitializeComponentPart2()
         InitializeComponentPart3()
         InitializeComponentPart4()
-        InitializeComponentPart5()
         InitializeComponentPart6()
         InitializeComponentPart7()
     End Sub
