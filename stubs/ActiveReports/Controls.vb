@@ -72,7 +72,7 @@ Namespace DataDynamics.ActiveReports
         Public Property Y1 As Single
         Public Property X2 As Single
         Public Property Y2 As Single
-        ''' <summary>Width of the line in points.</summary>
+        ''' <summary>Width of the line in pixels of a 96 dpi screen.</summary>
         Public Property LineWeight As Single = 1.0!
 
     End Class

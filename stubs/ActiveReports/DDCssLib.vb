@@ -19,6 +19,15 @@ Namespace DDCssLib
             Me.BaseName = baseName
         End Sub
 
+        ''' <summary>Adds the settings of CSS text ("name: value; ...") to settings, over those already there.</summary>
+        Friend Shared Sub Parse(ByVal css As String, ByVal settings As Dictionary(Of String, String))
+            If css Is Nothing Then Return
+            For Each decl As String In css.Split(";"c)
+                Dim colon As Integer = decl.IndexOf(":"c)
+                If colon > 0 Then settings(decl.Substring(0, colon).Trim()) = decl.Substring(colon + 1).Trim()
+            Next
+        End Sub
+
     End Class
 
 End Namespace
