@@ -74,6 +74,11 @@ Namespace DataDynamics.ActiveReports.Document
                     Using fmt As New StringFormat, br As New SolidBrush(t.Color)
                         fmt.Alignment = t.Align
                         fmt.LineAlignment = t.VAlign
+                        ' A box one line tall keeps its text on that line even where the font
+                        ' standing in is a little wider than the one the report was made for.
+                        If t.Height * 72.0! < t.Size * 2.0! AndAlso Not t.Text.Contains(vbLf) Then
+                            fmt.FormatFlags = StringFormatFlags.NoWrap Or StringFormatFlags.NoClip
+                        End If
                         g.DrawString(t.Text, f, br, New RectangleF(t.X * unitsPerInch, t.Y * unitsPerInch, t.Width * unitsPerInch, t.Height * unitsPerInch), fmt)
                     End Using
                 Next

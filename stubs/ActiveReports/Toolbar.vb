@@ -6,17 +6,34 @@ Namespace DataDynamics.ActiveReports.Toolbar
     Public Class Toolbar
 
         Private ReadOnly m_tools As New ToolsCollection
+        Private m_font As Font = Control.DefaultFont
+
+        ''' <summary>Raised when a tool is added, removed or relabelled, or the font changes.</summary>
+        Friend Event Changed As EventHandler
 
         Friend Sub New()
+            AddHandler m_tools.Changed, AddressOf OnChanged
         End Sub
 
-        Public Property Font As Font = Control.DefaultFont
+        Public Property Font() As Font
+            Get
+                Return m_font
+            End Get
+            Set(ByVal value As Font)
+                m_font = value
+                OnChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
 
         Public ReadOnly Property Tools() As ToolsCollection
             Get
                 Return m_tools
             End Get
         End Property
+
+        Private Sub OnChanged(ByVal sender As Object, ByVal e As EventArgs)
+            RaiseEvent Changed(Me, EventArgs.Empty)
+        End Sub
 
     End Class
 
@@ -46,6 +63,9 @@ Namespace DataDynamics.ActiveReports.Toolbar
 
         Friend ReadOnly Items As New List(Of Tool)
 
+        ''' <summary>Raised when a tool is added, removed or relabelled.</summary>
+        Friend Event Changed As EventHandler
+
         Friend Sub New()
             Dim layout As ToolCommand() = { _
                 ToolCommand.Separator, ToolCommand.Separator, ToolCommand.Print, ToolCommand.Separator, _
@@ -55,7 +75,7 @@ Namespace DataDynamics.ActiveReports.Toolbar
                 ToolCommand.PreviousPage, ToolCommand.NextPage, ToolCommand.PageNumber, ToolCommand.Separator, _
                 ToolCommand.Separator, ToolCommand.Separator, ToolCommand.Separator, ToolCommand.Separator}
             For Each cmd As ToolCommand In layout
-                Items.Add(New Tool(cmd))
+                Insert(Items.Count, New Tool(cmd))
             Next
         End Sub
 
@@ -67,10 +87,18 @@ Namespace DataDynamics.ActiveReports.Toolbar
 
         Public Sub Insert(ByVal index As Integer, ByVal tool As Tool)
             Items.Insert(index, tool)
+            AddHandler tool.Changed, AddressOf OnChanged
+            OnChanged(Me, EventArgs.Empty)
         End Sub
 
         Public Sub RemoveAt(ByVal index As Integer)
+            RemoveHandler Items(index).Changed, AddressOf OnChanged
             Items.RemoveAt(index)
+            OnChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Private Sub OnChanged(ByVal sender As Object, ByVal e As EventArgs)
+            RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
 
     End Class
@@ -79,18 +107,55 @@ Namespace DataDynamics.ActiveReports.Toolbar
     Public Class Tool
 
         Friend ReadOnly Command As ToolCommand
+        Private m_caption As String
+        Private m_toolTip As String
+
+        ''' <summary>Raised when the caption or tool tip changes.</summary>
+        Friend Event Changed As EventHandler
 
         Friend Sub New(ByVal command As ToolCommand)
             Me.Command = command
             Me.Id = CInt(command)
-            If command <> ToolCommand.Separator AndAlso command <> ToolCommand.None Then
-                Me.Caption = command.ToString()
-                Me.ToolTip = command.ToString()
-            End If
+            Select Case command
+                Case ToolCommand.Print : SetText("印刷", "印刷")
+                Case ToolCommand.Find : SetText("検索", "検索")
+                Case ToolCommand.SinglePage : SetText("単一", "単一ページ")
+                Case ToolCommand.MultiplePage : SetText("複数", "複数ページ")
+                Case ToolCommand.ContinuousPage : SetText("連続", "連続ページ")
+                Case ToolCommand.ZoomOut : SetText("縮小", "縮小")
+                Case ToolCommand.ZoomIn : SetText("拡大", "拡大")
+                Case ToolCommand.ZoomBox : SetText(Nothing, "ズーム")
+                Case ToolCommand.PreviousPage : SetText("前", "前ページ")
+                Case ToolCommand.NextPage : SetText("次", "次ページ")
+                Case ToolCommand.PageNumber : SetText(Nothing, "現在のページ番号")
+            End Select
         End Sub
 
-        Public Property Caption As String
-        Public Property ToolTip As String
+        Private Sub SetText(ByVal caption As String, ByVal toolTip As String)
+            m_caption = caption
+            m_toolTip = toolTip
+        End Sub
+
+        Public Property Caption() As String
+            Get
+                Return m_caption
+            End Get
+            Set(ByVal value As String)
+                m_caption = value
+                RaiseEvent Changed(Me, EventArgs.Empty)
+            End Set
+        End Property
+
+        Public Property ToolTip() As String
+            Get
+                Return m_toolTip
+            End Get
+            Set(ByVal value As String)
+                m_toolTip = value
+                RaiseEvent Changed(Me, EventArgs.Empty)
+            End Set
+        End Property
+
         Public Property Id As Integer
 
     End Class
