@@ -353,9 +353,10 @@ Namespace DataDynamics.ActiveReports.Viewer
                         End Sub
                     AddHandler pd.PrintPage, _
                         Sub(s, e)
-                            e.Graphics.PageUnit = GraphicsUnit.Inch
-                            e.Graphics.TranslateTransform(-e.PageSettings.HardMarginX / 100.0!, -e.PageSettings.HardMarginY / 100.0!)
-                            pg(index).Draw(e.Graphics, 1.0!)
+                            ' Drawn in points (Mono's printing keeps to them); the hard margins are in hundredths of an inch.
+                            e.Graphics.PageUnit = GraphicsUnit.Point
+                            e.Graphics.TranslateTransform(-e.PageSettings.HardMarginX * 0.72!, -e.PageSettings.HardMarginY * 0.72!)
+                            pg(index).Draw(e.Graphics, 72.0!)
                             index += 1
                             e.HasMorePages = index <= last
                         End Sub
