@@ -14,7 +14,7 @@ Public Class CalcTests
     ''' 曳索 φ12 A55 w0.5 T 80 kN / 8150 kgf, modulus 98.0665 kN/mm² (10000 kgf/mm²);
     ''' one clearance point on span 1 at 100 m, HS1 5, HS2 30.
     ''' </summary>
-    Private Shared Sub NewWireStudy()
+    Friend Shared Sub NewWireStudy()
         ' 新規データ作成 (RikakuMenu.btnShinki_Click)
         junkan.ComData.MyData = New junkan.DataSetJunkan
         With junkan.ComData.MyData
@@ -40,6 +40,7 @@ Public Class CalcTests
                 .WireSyu(i).Ds = 20 : .WireSyu(i)._As = 150 : .WireSyu(i).Ws = 1.5
                 .WireFuku(i).Df = 16 : .WireFuku(i).Af = 100 : .WireFuku(i).Wf = 1.0
                 .WireEi(i).De = 12 : .WireEi(i).Ae = 55 : .WireEi(i).We = 0.5
+                .WireSyu(i).NameS = "主索ロープ" : .WireFuku(i).NameF = "復索ロープ" : .WireEi(i).NameE = "曳索ロープ"
             Next
             .WireSyu(0).Ts = 250 : .WireSyu(1).Ts = 25500
             .WireFuku(0).Tf = 160 : .WireFuku(1).Tf = 16300
@@ -54,7 +55,7 @@ Public Class CalcTests
     ''' Runs the calculation in calcStart's order, SI first, then TALNENIX for the TALNENIX row, and
     ''' gives the result kind of the last one run.
     ''' </summary>
-    Private Shared Function Calculate(ByVal unit As Integer) As String
+    Friend Shared Function Calculate(ByVal unit As Integer) As String
         Dim ret As Object = junkan.RikakuCalcSI.StartCalcSI()
         If unit = junkan.Module1.TALNENIX Then ret = junkan.RikakuCalcTALNENIX.StartCalcTALNENIX()
         Return ret.ToString
@@ -233,7 +234,7 @@ Public Class CalcTests
     ''' the larger pair going to the single-load (S) figures when singleLoad is True, else to the
     ''' multi-load (M) figures.
     ''' </summary>
-    Private Shared Sub SavedStudy(ByVal singleLoad As Boolean)
+    Friend Shared Sub SavedStudy(ByVal singleLoad As Boolean)
         NewWireStudy()
         With junkan.ComData.MyData
             For i As Integer = 0 To 1
@@ -258,7 +259,7 @@ Public Class CalcTests
     End Sub
 
     ''' <summary>計算 in ShityuMain (StartCalc): SI, then TALNENIX, on the pole inputs of ShityuInput row 0.</summary>
-    Private Shared Sub CalculatePole(ByVal type As Integer, ByVal angle As Double, ByVal s1 As Double, ByVal s2 As Double, _
+    Friend Shared Sub CalculatePole(ByVal type As Integer, ByVal angle As Double, ByVal s1 As Double, ByVal s2 As Double, _
                                      ByVal h1 As Double, ByVal h2 As Double)
         With junkan.ComData.MyData.ShityuInput(0)
             .SNO = 3 : .SS = type : .SSITA = angle : .SSW = s1 : .SSO = s2 : .SHW = h1 : .SHO = h2
