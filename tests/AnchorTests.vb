@@ -216,6 +216,30 @@ Public Class AnchorTests
     End Sub
 
     <Fact>
+    Public Sub ConcreteBlockReportRunsToThreePagesWithTheLoad()
+        Dim pages As New List(Of List(Of String))
+        FromKisakuMenu(Of FrmConc)(
+            Sub(c)
+                c.txtKaju.Text = "6.00"
+                c.chkAnka.Checked = True
+                FormDriver.WhenShown(Of FrmConActRpt)(
+                    Sub(r)
+                        For Each page In r.Viewer1.Document.Pages.Items
+                            pages.Add(page.Texts.ConvertAll(Function(t) t.Text))
+                        Next
+                        r.Close()
+                    End Sub)
+                c.btnPrint.PerformClick()
+                c.btnPre.PerformClick()
+            End Sub)
+        ' 1st and 2nd place on a page each; the 3rd place and the anchor (4th) on the last page
+        Assert.Equal(3, pages.Count)
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is dlgWait)
+        Assert.Contains("コンクリートブロックの検討（4カ所目）", pages(2))
+        Assert.All(pages, Sub(p) Assert.Contains("6.00", p))
+    End Sub
+
+    <Fact>
     Public Sub DamagedReferenceFilesAreMarked()
         Dim folder As String = NewFolder()
         IO.File.WriteAllText(Path.Combine(folder, "broken.jsk"), "broken")

@@ -246,7 +246,6 @@ Partial Class FrmConInput
         Me.Controls.Add(Me.grpInput)
         Me.Controls.Add(Me.grpTani)
         Me.Controls.Add(Me.MenuStrip1)
-        Me.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MainMenuStrip = Me.MenuStrip1
         Me.MaximizeBox = False

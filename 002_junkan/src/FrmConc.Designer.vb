@@ -41,7 +41,7 @@ Partial Class FrmConc
         '
         Me.GroupBox1.Controls.Add(Me.btnMenu)
         Me.GroupBox1.Controls.Add(Me.btnPre)
-        Me.GroupBox1.Location = New System.Drawing.Point(387, 410)
+        Me.GroupBox1.Location = New System.Drawing.Point(12, 364)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(225, 40)
         Me.GroupBox1.TabIndex = 27
@@ -58,9 +58,6 @@ Partial Class FrmConc
         '
         'FrmConc
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(624, 458)
         Me.Controls.Add(Me.GroupBox1)
         Me.KeyPreview = True
         Me.Name = "FrmConc"
