@@ -35,6 +35,7 @@ Namespace NegaMaruta
             Me.rtxtMessage = New RichTextBox
             Me.SuspendLayout()
 
+            Me.tsmExit.Name = "tsmExit"
             Me.tsmFile.DropDownItems.Add(Me.tsmExit)
             ' FrmMaruta inserts its reference item at 2 and its own version item at 4.
             Me.ヘルプHToolStripMenuItem.DropDownItems.AddRange(New ToolStripItem() _

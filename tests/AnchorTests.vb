@@ -147,6 +147,28 @@ Public Class AnchorTests
     End Sub
 
     <Fact>
+    Public Sub ExitAnsweredNoLeavesTheAnchorScreensOpen()
+        Dim stillOpen As New List(Of Boolean)
+        Using msgs As New Messages(DialogResult.No)
+            FromKisakuMenu(Of FrmMaruta)(
+                Sub(m)
+                    MenuItem(m, "tsmExit").PerformClick()
+                    stillOpen.Add(m.Visible)
+                    m.btnPre.PerformClick()
+                End Sub)
+            FromKisakuMenu(Of FrmConc)(
+                Sub(c)
+                    MenuItem(c, "tsmExit").PerformClick()
+                    stillOpen.Add(c.Visible)
+                    c.btnPre.PerformClick()
+                End Sub)
+            ' the exit question, once from each screen
+            Assert.Equal(2, msgs.Shown.Count)
+        End Using
+        Assert.Equal(New Boolean() {True, True}, stillOpen)
+    End Sub
+
+    <Fact>
     Public Sub ConcreteBlockTakesTheLoadOfAReferenceFile()
         Dim folder As String = NewFolder()
         WriteEnt(Path.Combine(folder, "design.ent"))
