@@ -110,12 +110,10 @@ Public Class AnchorTests
         Dim items As New List(Of String)
         FromKisakuMenu(Of FrmMaruta)(
             Sub(m)
-                For Each top As ToolStripMenuItem In m.MainMenuStrip.Items
-                    If top.DropDownItems.Contains(MenuItem(m, "tsmSansyo")) Then
-                        For Each it As ToolStripItem In top.DropDownItems
-                            If it.Available AndAlso Not TypeOf it Is ToolStripSeparator Then items.Add(it.Text)
-                        Next
-                    End If
+                Dim help As ToolStripMenuItem = m.MainMenuStrip.Items.OfType(Of ToolStripMenuItem).First(
+                    Function(top) top.DropDownItems.Contains(MenuItem(m, "tsmSansyo")))
+                For Each it As ToolStripItem In help.DropDownItems
+                    If it.Available AndAlso Not TypeOf it Is ToolStripSeparator Then items.Add(it.Text)
                 Next
                 m.btnPre.PerformClick()
             End Sub)
