@@ -132,7 +132,9 @@ Public Class ShityuSansyo
 
     Next
 
-    dgvFiles.SelectedRows(0).Selected = True
+    If dgvFiles.SelectedRows.Count > 0 Then
+      dgvFiles.SelectedRows(0).Selected = True
+    End If
   End Sub
 #End Region
 
