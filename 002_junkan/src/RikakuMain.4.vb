@@ -248,6 +248,14 @@ Partial Public Class RikakuMain
 
     End Sub
 
+    Private Sub RikakuMain_FormClosed(ByVal sender As System.Object, _
+                                      ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+
+        '設定の自動保存
+        autoSaveAppSetting()
+
+    End Sub
+
     Private Sub msAllClear_Click(ByVal sender As System.Object, _
                             ByVal e As System.EventArgs) Handles msAllClear.Click
 
@@ -342,9 +350,9 @@ Partial Public Class RikakuMain
                       ByVal e As System.EventArgs) Handles mmsCut.Click
 
 
-        'コピー
+        '切り取り
         If TypeOf Me.ActiveControl Is System.Windows.Forms.TextBox Then
-            DirectCast(Me.ActiveControl, TextBox).Copy()
+            DirectCast(Me.ActiveControl, TextBox).Cut()
         End If
 
     End Sub
@@ -352,9 +360,9 @@ Partial Public Class RikakuMain
     Private Sub msCopy_Click(ByVal sender As System.Object, _
                   ByVal e As System.EventArgs) Handles msCopy.Click
 
-        '切り取り
+        'コピー
         If TypeOf Me.ActiveControl Is System.Windows.Forms.TextBox Then
-            DirectCast(Me.ActiveControl, TextBox).Cut()
+            DirectCast(Me.ActiveControl, TextBox).Copy()
         End If
 
 

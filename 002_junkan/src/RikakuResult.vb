@@ -33,14 +33,14 @@ Public Class RikakuResult
     ''' <remarks></remarks>
     Friend Sub setUnit(ByVal Unit As Integer)
 
-        ' Setting Checked from code does not raise Click, so this only moves the selection. The
-        ' values and unit labels are not refreshed until changeUnit runs. Any nonzero Unit selects
-        ' TALNENIX.
+        ' Setting Checked from code does not raise Click, so the values and unit labels are shown
+        ' here through changeUnit. Any nonzero Unit selects TALNENIX.
         If Unit = 0 Then
             rdoSI.Checked = True
         Else
             rdoTALNENIX.Checked = True
         End If
+        changeUnit(Unit)
 
     End Sub
 
