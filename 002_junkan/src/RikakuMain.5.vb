@@ -250,6 +250,7 @@ ItemNg:
 
         ComData.MyData.Clear()
         ComData.MyData.Merge(Ds)
+        ComData.g_bsRikakuInput.Position = UNIT
 
         '変更中止
         For Each twf As Binding In ComData.g_bsRikakuInput.CurrencyManager.Bindings

@@ -94,11 +94,11 @@ Public Class RikakuSansyo
         ' This dialog is hidden and passed as owner, so RikakuMain can show it again.
         Me.Visible = False
 
-        ' DB に保存されているデータを引数で渡す
-        YkFrom.setSansyoData(ds)
-
         ' 単位系を引き渡す
         YkFrom.setUnit(unit)
+
+        ' DB に保存されているデータを引数で渡す
+        YkFrom.setSansyoData(ds)
 
         ' 引用モードでダイアログ表示
         YkFrom.ShowDialog(Me)
