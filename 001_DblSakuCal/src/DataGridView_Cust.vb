@@ -61,6 +61,18 @@ Public Class DataGridView_Cust
                (keyCode = Keys.Tab AndAlso Me.TabStopNotReadOnly)
     End Function
 
+    '検証中のセルの確定（検証処理からの EndEdit）では検証をくり返さない
+    Private _CellValidating As Boolean = False
+    Protected Overrides Sub OnCellValidating(ByVal e As DataGridViewCellValidatingEventArgs)
+        If Me._CellValidating Then Exit Sub
+        Me._CellValidating = True
+        Try
+            MyBase.OnCellValidating(e)
+        Finally
+            Me._CellValidating = False
+        End Try
+    End Sub
+
     '編集中のキー
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         If IsMoveKey(keyData And Keys.KeyCode) Then
