@@ -102,7 +102,6 @@ Namespace DMWire
         End Sub
 
         Private Sub btnSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSave.Click
-            If Not Me.Validate() Then Return
             dgvWire.EndEdit()
             ClsDB.Save(m_table)
             Me.DialogResult = DialogResult.Yes
