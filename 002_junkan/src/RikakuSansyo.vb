@@ -95,6 +95,7 @@ Public Class RikakuSansyo
         Me.Visible = False
 
         ' 単位系を引き渡す
+        ' setUnit clears the rope lists' choice, so it comes before the data that sets the rope names.
         YkFrom.setUnit(unit)
 
         ' DB に保存されているデータを引数で渡す
