@@ -94,11 +94,12 @@ Public Class RikakuSansyo
         ' This dialog is hidden and passed as owner, so RikakuMain can show it again.
         Me.Visible = False
 
+        ' 単位系を引き渡す
+        ' setUnit clears the rope lists' choice, so it comes before the data that sets the rope names.
+        YkFrom.setUnit(unit)
+
         ' DB に保存されているデータを引数で渡す
         YkFrom.setSansyoData(ds)
-
-        ' 単位系を引き渡す
-        YkFrom.setUnit(unit)
 
         ' 引用モードでダイアログ表示
         YkFrom.ShowDialog(Me)
