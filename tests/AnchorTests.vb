@@ -54,7 +54,7 @@ Public Class AnchorTests
         End Using
     End Sub
 
-    Private Shared Function MenuItem(ByVal frm As Form, ByVal name As String) As ToolStripItem
+    Friend Shared Function MenuItem(ByVal frm As Form, ByVal name As String) As ToolStripItem
         For Each top As ToolStripMenuItem In frm.MainMenuStrip.Items
             For Each it As ToolStripItem In top.DropDownItems
                 If it.Name = name Then Return it

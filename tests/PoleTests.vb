@@ -9,7 +9,7 @@ Imports junkan
 Public Class PoleTests
 
     ''' <summary>A new folder holding study.jsk: the computed wire study, saved as RikakuResult's 登録 saves it.</summary>
-    Private Shared Function FolderWithStudy() As String
+    Friend Shared Function FolderWithStudy() As String
         Dim folder As String = Path.Combine(Path.GetTempPath(), "pole-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(folder)
         CalcTests.NewWireStudy()

@@ -60,7 +60,7 @@ Module Module1
         Dim mainform As Form = CType(My.Application.ApplicationContext.MainForm, Form)
 
         ' 他の開いているフォームを閉じる
-        For Each f In My.Application.OpenForms
+        For Each f In New ArrayList(My.Application.OpenForms)
             ' The main form and FrmHsck forms stay open, and every other open form is closed.
             If (f Is mainform) OrElse TypeOf f Is gshsck.FrmHsck Then
                 ' メインフォームや連携フォームは閉じない

@@ -1,0 +1,119 @@
+Imports junkan
+
+''' <summary>
+''' The program as one whole: its start, which ends at TopMenu's hardware-key check, and behind that
+''' check the screens TopMenu's buttons open, created as TopMenu creates them, with the ways back
+''' (前へ, メインメニューへ, 終了 and the close box). A plain form stands for the top menu, as the
+''' application's main form.
+''' </summary>
+Public Class TopMenuTests
+
+    ''' <summary>The main form of the application, standing for TopMenu, shown.</summary>
+    Private Shared Function MainMenu() As Form
+        Dim f As New Form
+        junkan.My.MyProject.Application.ApplicationContext.MainForm = f
+        f.Show()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub StartedAsItsUsersStartIt_EndsAtTheKeyCheckWithExitCode1()
+        Dim psi As New ProcessStartInfo("mono", """" & GetType(TopMenu).Assembly.Location & """")
+        psi.UseShellExecute = False
+        psi.RedirectStandardError = True
+        psi.EnvironmentVariables("MONO_IOMAP") = "all"
+        Using p As Process = Process.Start(psi)
+            Dim err As String = p.StandardError.ReadToEnd()
+            Assert.True(p.WaitForExit(60000))
+            Assert.Equal(1, p.ExitCode)
+            ' Nothing thrown: the process ended at the key check.
+            Assert.Equal("", err.Trim())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EachMenuTargetOpensAndGoesBackToTheMenu()
+        Using main As Form = MainMenu(), m As New Messages
+            ' ワイヤ及び離隔検討, 支柱の荷重計算 (with the chosen folder), 軌索の引留め基礎: the menu hides
+            ' itself and 前へ shows it again.
+            Dim targets As New List(Of Form) From {New RikakuMenu, New ShityuSansyo(PoleTests.FolderWithStudy()), New KisakuMenu}
+            For Each target As Form In targets
+                Dim hidden As Boolean
+                FormDriver.WhenShown(Of Form)(Sub(f)
+                                                  hidden = Not main.Visible
+                                                  DirectCast(f.Controls.Find(If(TypeOf f Is ShityuSansyo, "btnBack", "btnPre"), True)(0), Button).PerformClick()
+                                              End Sub)
+                Using target
+                    main.Visible = False
+                    target.ShowDialog(main)
+                End Using
+                Assert.True(hidden)
+                Assert.True(main.Visible, target.Name)
+            Next
+            ' データメンテナンス and バージョン情報 open over the visible menu.
+            FormDriver.WhenShown(Of DMWire.FrmWireMainte)(Sub(f) f.btnClose.PerformClick())
+            Using maente As New DMWire.FrmWireMainte
+                maente.ShowDialog(main)
+            End Using
+            FormDriver.WhenShown(Of AboutBox1)(Sub(f) f.OKButton.PerformClick())
+            Using box As New AboutBox1
+                box.ShowDialog(main)
+            End Using
+            Assert.True(main.Visible)
+            Assert.Empty(m.Shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MainMenuButton_AnsweredNoStays_AnsweredYesClosesEveryScreenAndShowsTheMenu()
+        Using main As Form = MainMenu(), m As New Messages(DialogResult.No)
+            Dim stayed As Boolean
+            FormDriver.WhenShown(Of ShityuSansyo)(
+                Sub(s)
+                    FormDriver.WhenShown(Of ShityuMain)(
+                        Sub(sm)
+                            sm.btnMenu.PerformClick()
+                            stayed = sm.Visible AndAlso Not main.Visible
+                            m.Reply = DialogResult.Yes
+                            sm.btnMenu.PerformClick()
+                        End Sub)
+                    s.btnSelect.PerformClick()
+                End Sub)
+            Using sansyo As New ShityuSansyo(PoleTests.FolderWithStudy())
+                main.Visible = False
+                sansyo.ShowDialog(main)
+            End Using
+            Assert.True(stayed, "stayed")
+            Assert.True(main.Visible, "main visible")
+            Assert.Equal(1, Application.OpenForms.Count)
+            Assert.Equal(2, m.Shown.Count)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The close box goes to AppEnd, which asks first; answered No, everything stays open. (Answered
+    ''' Yes, AppEnd closes the main form, which ends the program; Mono does not close a main form that
+    ''' a modal screen has disabled, so that end is not observed here.)
+    ''' </summary>
+    <Fact>
+    Public Sub CloseBox_AsksFirst_AnsweredNoLeavesTheScreenOpen()
+        Using main As Form = MainMenu(), m As New Messages(DialogResult.No)
+            Dim stayed As Boolean
+            FormDriver.WhenShown(Of KisakuMenu)(
+                Sub(k)
+                    Dim msg As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(k.Handle, &H112, New IntPtr(&HF060), IntPtr.Zero)
+                    GetType(KisakuMenu).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(k, New Object() {msg})
+                    stayed = k.Visible
+                    k.btnPre.PerformClick()
+                End Sub)
+            Using kisaku As New KisakuMenu
+                main.Visible = False
+                kisaku.ShowDialog(main)
+            End Using
+            Assert.True(stayed)
+            Assert.True(main.Visible)
+            Assert.Single(m.Shown)
+        End Using
+    End Sub
+
+End Class
