@@ -64,28 +64,6 @@ Public Class AnchorTests
     End Function
 
     ''' <summary>
-    ''' Answers the next folder or file dialog with OK; for a file dialog, after typing the file name.
-    ''' (A folder dialog opens at the folder the program's setting holds.)
-    ''' </summary>
-    Private Shared Sub WhenDialog(Optional ByVal fileName As String = Nothing)
-        Dim handler As EventHandler = Nothing
-        handler = Sub(sender As Object, e As EventArgs)
-                      For Each f As Form In Application.OpenForms
-                          If f.Visible AndAlso f.GetType.Name = "DialogForm" Then
-                              RemoveHandler Application.Idle, handler
-                              For Each c As Control In f.Controls
-                                  If fileName IsNot Nothing AndAlso c.GetType Is GetType(ComboBox) AndAlso _
-                                     CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then c.Text = fileName
-                              Next
-                              f.AcceptButton.PerformClick()
-                              Exit For
-                          End If
-                      Next
-                  End Sub
-        AddHandler Application.Idle, handler
-    End Sub
-
-    ''' <summary>
     ''' Opens KisakuMenu as TopMenu does and, through its button, the anchor screen T; the action ends
     ''' with that screen's 前へ, which must bring KisakuMenu back.
     ''' </summary>
@@ -136,7 +114,7 @@ Public Class AnchorTests
                         enabledAgain = MenuItem(m, "tsmSansyo").Enabled
                         m.btnPre.PerformClick()
                     End Sub)
-                WhenDialog()
+                FormDriver.WhenDialog()
                 MenuItem(m, "tsmSansyo").PerformClick()
             End Sub)
         ' TALNENIX: set 1 = 2000+1500+2·1000 = 5500, set i = 2100+1400+2·1100 = 5700
@@ -184,7 +162,7 @@ Public Class AnchorTests
                         kaju = c.txtKaju.Text
                         c.btnPre.PerformClick()
                     End Sub)
-                WhenDialog()
+                FormDriver.WhenDialog()
                 MenuItem(c, "tsmConSansyo").PerformClick()
             End Sub)
         ' TALNENIX: (2000 + 2·1500 + 1000) / 1000 [tf]
@@ -206,7 +184,7 @@ Public Class AnchorTests
                         s.btnMenu.PerformClick()
                         c.btnPre.PerformClick()
                     End Sub)
-                WhenDialog()
+                FormDriver.WhenDialog()
                 MenuItem(c, "tsmSansyo").PerformClick()
             End Sub)
         Assert.Equal("5.70[tf]", shown)
@@ -221,12 +199,12 @@ Public Class AnchorTests
                 c.rdoTaniSI.Checked = True
                 c.txtKaju.Text = "58.8"
                 c.chkAnka.Checked = True
-                WhenDialog(file)
+                FormDriver.WhenDialog(file)
                 MenuItem(c, "tsmSave").PerformClick()
                 c.rdoTaniTalnenix.Checked = True
                 c.txtKaju.Text = "1"
                 c.chkAnka.Checked = False
-                WhenDialog(file)
+                FormDriver.WhenDialog(file)
                 MenuItem(c, "tsmOpen").PerformClick()
                 back = c.rdoTaniSI.Checked & "|" & c.txtKaju.Text & "|" & c.chkAnka.Checked
                 c.btnPre.PerformClick()
@@ -265,7 +243,7 @@ Public Class AnchorTests
         IO.File.WriteAllText(Path.Combine(folder, "broken.jsk"), "broken")
         IO.File.WriteAllText(Path.Combine(folder, "broken.ent"), "broken")
         junkan.My.MySettings.Default.App_Root = folder
-        WhenDialog()
+        FormDriver.WhenDialog()
         Using s As New FrmMaruSansyo
             Assert.Equal("ファイルが壊れています。", s.fileView(1, 0).Value)
         End Using
@@ -282,12 +260,12 @@ Public Class AnchorTests
         junkan.My.MySettings.Default.App_Root = folder
         DblSakuCal.My.MySettings.Default.FolderPass = folder
         Using msgs As New Messages
-            WhenDialog()
+            FormDriver.WhenDialog()
             Using s As New FrmMaruSansyo
             End Using
             FromKisakuMenu(Of FrmConc)(
                 Sub(c)
-                    WhenDialog()
+                    FormDriver.WhenDialog()
                     MenuItem(c, "tsmConSansyo").PerformClick()
                     c.btnPre.PerformClick()
                 End Sub)

@@ -138,7 +138,7 @@ Public Class PoleTests
                     svs = m.lblVs.Text
                     WhenPreviewed(pages,
                         Sub(v)
-                            WhenFileDialog(pdf)
+                            FormDriver.WhenDialog(pdf)
                             Dim strip As ToolStrip = v.Viewer1.Controls.OfType(Of ToolStrip).First
                             strip.Items.Cast(Of ToolStripItem).First(Function(it) it.Text = "PDFの保存").PerformClick()
                         End Sub)
@@ -321,18 +321,4 @@ Public Class PoleTests
         Assert.Equal("", cut)
         Assert.Equal("60.0,60.0,5.0,6.0", after)
     End Sub
-
-    ''' <summary>Answers the next file dialog with OK after typing the file name.</summary>
-    Private Shared Sub WhenFileDialog(ByVal fileName As String)
-        Dim handler As EventHandler = Nothing
-        handler = Sub(sender As Object, e As EventArgs)
-                      Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.GetType.Name = "DialogForm")
-                      If f Is Nothing Then Return
-                      RemoveHandler Application.Idle, handler
-                      f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
-                      f.AcceptButton.PerformClick()
-                  End Sub
-        AddHandler Application.Idle, handler
-    End Sub
-
 End Class

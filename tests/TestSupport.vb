@@ -44,4 +44,26 @@ Public Module FormDriver
         AddHandler Application.Idle, handler
     End Sub
 
+    ''' <summary>
+    ''' Answers the next folder or file dialog with OK; for a file dialog, after typing the file name.
+    ''' (A folder dialog opens at the folder the program's setting holds.)
+    ''' </summary>
+    Public Sub WhenDialog(Optional ByVal fileName As String = Nothing)
+        Dim handler As EventHandler = Nothing
+        handler = Sub(sender As Object, e As EventArgs)
+                      For Each f As Form In Application.OpenForms
+                          If f.Visible AndAlso f.GetType.Name = "DialogForm" Then
+                              RemoveHandler Application.Idle, handler
+                              For Each c As Control In f.Controls
+                                  If fileName IsNot Nothing AndAlso c.GetType Is GetType(ComboBox) AndAlso _
+                                     CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then c.Text = fileName
+                              Next
+                              f.AcceptButton.PerformClick()
+                              Exit For
+                          End If
+                      Next
+                  End Sub
+        AddHandler Application.Idle, handler
+    End Sub
+
 End Module

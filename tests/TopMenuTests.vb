@@ -31,25 +31,28 @@ Public Class TopMenuTests
         End Using
     End Sub
 
+    ''' <summary>Opens the screen as TopMenu does, hiding the menu; its 前へ must show the menu again.</summary>
+    Private Shared Sub OpenAndGoBack(Of T As Form)(ByVal main As Form, ByVal target As T, ByVal back As Func(Of T, Button))
+        Dim hidden As Boolean
+        FormDriver.WhenShown(Of T)(Sub(f)
+                                       hidden = Not main.Visible
+                                       back(f).PerformClick()
+                                   End Sub)
+        Using target
+            main.Visible = False
+            target.ShowDialog(main)
+        End Using
+        Assert.True(hidden)
+        Assert.True(main.Visible, target.Name)
+    End Sub
+
     <Fact>
     Public Sub EachMenuTargetOpensAndGoesBackToTheMenu()
         Using main As Form = MainMenu(), m As New Messages
-            ' ワイヤ及び離隔検討, 支柱の荷重計算 (with the chosen folder), 軌索の引留め基礎: the menu hides
-            ' itself and 前へ shows it again.
-            Dim targets As New List(Of Form) From {New RikakuMenu, New ShityuSansyo(PoleTests.FolderWithStudy()), New KisakuMenu}
-            For Each target As Form In targets
-                Dim hidden As Boolean
-                FormDriver.WhenShown(Of Form)(Sub(f)
-                                                  hidden = Not main.Visible
-                                                  DirectCast(f.Controls.Find(If(TypeOf f Is ShityuSansyo, "btnBack", "btnPre"), True)(0), Button).PerformClick()
-                                              End Sub)
-                Using target
-                    main.Visible = False
-                    target.ShowDialog(main)
-                End Using
-                Assert.True(hidden)
-                Assert.True(main.Visible, target.Name)
-            Next
+            ' ワイヤ及び離隔検討, 支柱の荷重計算 (with the chosen folder), 軌索の引留め基礎.
+            OpenAndGoBack(main, New RikakuMenu, Function(f) f.btnPre)
+            OpenAndGoBack(main, New ShityuSansyo(PoleTests.FolderWithStudy()), Function(f) f.btnBack)
+            OpenAndGoBack(main, New KisakuMenu, Function(f) f.btnPre)
             ' データメンテナンス and バージョン情報 open over the visible menu.
             FormDriver.WhenShown(Of DMWire.FrmWireMainte)(Sub(f) f.btnClose.PerformClick())
             Using maente As New DMWire.FrmWireMainte
@@ -68,10 +71,12 @@ Public Class TopMenuTests
     Public Sub MainMenuButton_AnsweredNoStays_AnsweredYesClosesEveryScreenAndShowsTheMenu()
         Using main As Form = MainMenu(), m As New Messages(DialogResult.No)
             Dim stayed As Boolean
+            Dim screens As New List(Of Form)
             FormDriver.WhenShown(Of ShityuSansyo)(
                 Sub(s)
                     FormDriver.WhenShown(Of ShityuMain)(
                         Sub(sm)
+                            screens.AddRange({s, sm})
                             sm.btnMenu.PerformClick()
                             stayed = sm.Visible AndAlso Not main.Visible
                             m.Reply = DialogResult.Yes
@@ -83,9 +88,10 @@ Public Class TopMenuTests
                 main.Visible = False
                 sansyo.ShowDialog(main)
             End Using
-            Assert.True(stayed, "stayed")
-            Assert.True(main.Visible, "main visible")
-            Assert.Equal(1, Application.OpenForms.Count)
+            Assert.True(stayed)
+            Assert.True(main.Visible)
+            Assert.Equal(2, screens.Count)
+            Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) screens.Contains(f))
             Assert.Equal(2, m.Shown.Count)
         End Using
     End Sub

@@ -69,28 +69,6 @@ Public Class WireStudyTests
     End Sub
 
     ''' <summary>
-    ''' Answers the next folder or file dialog with OK; for a file dialog, after typing the file name.
-    ''' (A folder dialog opens at the folder the program's setting holds.)
-    ''' </summary>
-    Private Shared Sub WhenDialog(Optional ByVal fileName As String = Nothing)
-        Dim handler As EventHandler = Nothing
-        handler = Sub(sender As Object, e As EventArgs)
-                      For Each f As Form In Application.OpenForms
-                          If f.Visible AndAlso f.GetType.Name = "DialogForm" Then
-                              RemoveHandler Application.Idle, handler
-                              For Each c As Control In f.Controls
-                                  If fileName IsNot Nothing AndAlso c.GetType Is GetType(ComboBox) AndAlso _
-                                     CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then c.Text = fileName
-                              Next
-                              f.AcceptButton.PerformClick()
-                              Exit For
-                          End If
-                      Next
-                  End Sub
-        AddHandler Application.Idle, handler
-    End Sub
-
-    ''' <summary>
     ''' A study entered as the user enters it in SI: two spans, 250 m rising 20 m and 300 m falling
     ''' 10 m; one clearance point on span 2 at 150 m, h1 as given, h2 5 m; the ropes chosen from the
     ''' master (主索 φ<paramref name="syu"/>, 復索 φ16, 曳索 φ12 6×WS(26)) with modulus 98 kN/mm²;
@@ -230,7 +208,7 @@ Public Class WireStudyTests
                          EnterStudy(main)
                          Assert.Equal("RikakuResult", Calculate(Of RikakuResult)(main,
                              Sub(r)
-                                 WhenDialog(Path.Combine(folder, "試験索道.jsk"))
+                                 FormDriver.WhenDialog(Path.Combine(folder, "試験索道.jsk"))
                                  r.btnTouroku.PerformClick()
                                  r.btnBack.PerformClick()
                              End Sub))
@@ -239,7 +217,7 @@ Public Class WireStudyTests
             junkan.My.Settings.App_Root = folder
             FromRikakuMenu(
                 Sub(menu)
-                    WhenDialog()
+                    FormDriver.WhenDialog()
                     FormDriver.WhenShown(Of RikakuSansyo)(
                         Sub(s)
                             listed = s.lblFileName.Text & "|" & s.lblSakName.Text
@@ -473,7 +451,7 @@ Public Class WireStudyTests
                                          pages = v.Viewer1.Document.Pages.Items.Count
                                          cover = v.Viewer1.Document.Pages.Items(0).Texts.ConvertAll(Function(t) t.Text)
                                          units = v.Viewer1.Document.Pages.Items(3).Texts.ConvertAll(Function(t) t.Text)
-                                         WhenDialog(pdf)
+                                         FormDriver.WhenDialog(pdf)
                                          v.Viewer1.Controls.OfType(Of ToolStrip).First.Items.Cast(Of ToolStripItem).First(Function(b) b.Text = "PDFの保存").PerformClick()
                                          v.Close()
                                      End Sub)
