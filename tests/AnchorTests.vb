@@ -214,22 +214,29 @@ Public Class AnchorTests
     End Sub
 
     <Fact>
-    Public Sub ConcreteBlockReportRunsToThreePagesWithTheLoad()
+    Public Sub ConcreteBlockReportRunsToThreePagesWithTheLoadAndSavesThemAsPdf()
         Dim pages As New List(Of List(Of String))
-        FromKisakuMenu(Of FrmConc)(
-            Sub(c)
-                c.txtKaju.Text = "6.00"
-                c.chkAnka.Checked = True
-                FormDriver.WhenShown(Of FrmConActRpt)(
-                    Sub(r)
-                        For Each page In r.Viewer1.Document.Pages.Items
-                            pages.Add(page.Texts.ConvertAll(Function(t) t.Text))
-                        Next
-                        r.Close()
-                    End Sub)
-                c.btnPrint.PerformClick()
-                c.btnPre.PerformClick()
-            End Sub)
+        Dim pdf As String = Path.Combine(NewFolder(), "con.pdf")
+        Using m As New Messages
+            FromKisakuMenu(Of FrmConc)(
+                Sub(c)
+                    c.txtKaju.Text = "6.00"
+                    c.chkAnka.Checked = True
+                    FormDriver.WhenShown(Of FrmConActRpt)(
+                        Sub(r)
+                            For Each page In r.Viewer1.Document.Pages.Items
+                                pages.Add(page.Texts.ConvertAll(Function(t) t.Text))
+                            Next
+                            FormDriver.WhenDialog(pdf)
+                            r.Viewer1.Controls.OfType(Of ToolStrip).First.Items.Cast(Of ToolStripItem).First(Function(b) b.Text = "PDFの保存").PerformClick()
+                            r.Close()
+                        End Sub)
+                    c.btnPrint.PerformClick()
+                    c.btnPre.PerformClick()
+                End Sub)
+            Assert.Equal({"PDF Export|" & pdf & vbCrLf & "に保存しました。"}, m.Shown)
+        End Using
+        Assert.Equal("%PDF", Text.Encoding.ASCII.GetString(File.ReadAllBytes(pdf), 0, 4))
         ' 1st and 2nd place on a page each; the 3rd place and the anchor (4th) on the last page
         Assert.Equal(3, pages.Count)
         Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is dlgWait)
