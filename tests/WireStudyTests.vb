@@ -173,6 +173,25 @@ Public Class WireStudyTests
         Assert.Equal({"4.4", "～ OK", "2.7", "～ Not OK", "[kN]"}, shown)
     End Sub
 
+    ''' <summary>The return or haul rope failing the safety factor asked of it opens that rope's NotOK screen.</summary>
+    <Theory>
+    <InlineData("txtFukuSF", "FukuNotOK")>
+    <InlineData("txtEiSF", "EiNotOK")>
+    Public Sub WeakReturnOrHaulRopeOpensItsNotOKScreen(ByVal factorBox As String, ByVal screen As String)
+        Dim opened As String = Nothing
+        junkan.My.Settings.App_Unit = 0
+        Using m As New Messages
+            NewStudy(Sub(main)
+                         EnterStudy(main)
+                         DirectCast(main.Controls.Find(factorBox, True)(0), TextBox).Text = "10.0"
+                         main.ValidateChildren()
+                         opened = Calculate(Of Form)(main)
+                     End Sub)
+        End Using
+
+        Assert.Equal(screen, opened)
+    End Sub
+
     ''' <summary>An obstacle too close to the rope opens the clearance NotOK screen with the point's span and clearance.</summary>
     <Fact>
     Public Sub ObstacleTooCloseOpensTheClearanceNotOKScreen()
