@@ -10,12 +10,6 @@ Imports DblSakuCal
 ''' </summary>
 Public Class AnchorTests
 
-    Private Shared Function NewFolder() As String
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "anchor-" & Guid.NewGuid.ToString("N"))
-        Directory.CreateDirectory(folder)
-        Return folder
-    End Function
-
     ''' <summary>
     ''' A .jsk as RikakuResult saves it (DataSetJunkan as XML; row 0 SI, row 1 TALNENIX), with the
     ''' maximum tensions of the main, return and haul ropes: the "1" set and the "i" set.
@@ -100,7 +94,7 @@ Public Class AnchorTests
 
     <Fact>
     Public Sub LoadLookupShowsTheLargerSetOfASavedStudy()
-        Dim folder As String = NewFolder()
+        Dim folder As String = NewFolder("anchor")
         WriteJsk(Path.Combine(folder, "study.jsk"))
         junkan.My.MySettings.Default.App_Root = folder
         Dim shown As String = Nothing
@@ -146,7 +140,7 @@ Public Class AnchorTests
 
     <Fact>
     Public Sub ConcreteBlockTakesTheLoadOfAReferenceFile()
-        Dim folder As String = NewFolder()
+        Dim folder As String = NewFolder("anchor")
         WriteEnt(Path.Combine(folder, "design.ent"))
         DblSakuCal.My.MySettings.Default.FolderPass = folder
         Dim listed As String = Nothing
@@ -172,7 +166,7 @@ Public Class AnchorTests
 
     <Fact>
     Public Sub LoadLookupFromTheConcreteBlockScreenIsInTonnes()
-        Dim folder As String = NewFolder()
+        Dim folder As String = NewFolder("anchor")
         WriteJsk(Path.Combine(folder, "study.jsk"))
         junkan.My.MySettings.Default.App_Root = folder
         Dim shown As String = Nothing
@@ -192,7 +186,7 @@ Public Class AnchorTests
 
     <Fact>
     Public Sub ConcreteBlockInputsComeBackFromASavedCalFile()
-        Dim file As String = Path.Combine(NewFolder(), "block.cal")
+        Dim file As String = Path.Combine(NewFolder("anchor"), "block.cal")
         Dim back As String = Nothing
         FromKisakuMenu(Of FrmConc)(
             Sub(c)
@@ -216,7 +210,7 @@ Public Class AnchorTests
     <Fact>
     Public Sub ConcreteBlockReportRunsToThreePagesWithTheLoadAndSavesThemAsPdf()
         Dim pages As New List(Of List(Of String))
-        Dim pdf As String = Path.Combine(NewFolder(), "con.pdf")
+        Dim pdf As String = Path.Combine(NewFolder("anchor"), "con.pdf")
         Using m As New Messages
             FromKisakuMenu(Of FrmConc)(
                 Sub(c)
@@ -246,7 +240,7 @@ Public Class AnchorTests
 
     <Fact>
     Public Sub DamagedReferenceFilesAreMarked()
-        Dim folder As String = NewFolder()
+        Dim folder As String = NewFolder("anchor")
         IO.File.WriteAllText(Path.Combine(folder, "broken.jsk"), "broken")
         IO.File.WriteAllText(Path.Combine(folder, "broken.ent"), "broken")
         junkan.My.MySettings.Default.App_Root = folder
@@ -263,7 +257,7 @@ Public Class AnchorTests
 
     <Fact>
     Public Sub FolderWithoutReferenceFilesSaysSo()
-        Dim folder As String = NewFolder()
+        Dim folder As String = NewFolder("anchor")
         junkan.My.MySettings.Default.App_Root = folder
         DblSakuCal.My.MySettings.Default.FolderPass = folder
         Using msgs As New Messages

@@ -10,8 +10,7 @@ Public Class PoleTests
 
     ''' <summary>A new folder holding study.jsk: the computed wire study, saved as RikakuResult's 登録 saves it.</summary>
     Friend Shared Function FolderWithStudy() As String
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "pole-" & Guid.NewGuid.ToString("N"))
-        Directory.CreateDirectory(folder)
+        Dim folder As String = NewFolder("pole")
         CalcTests.NewWireStudy()
         Assert.Equal("OK", CalcTests.Calculate(Module1.TALNENIX))
         Using fs As New FileStream(Path.Combine(folder, "study.jsk"), FileMode.Create)

@@ -26,17 +26,24 @@ End Class
 
 Public Module FormDriver
 
+    ''' <summary>A new empty folder under the temporary folder.</summary>
+    Public Function NewFolder(ByVal prefix As String) As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), prefix & "-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(folder)
+        Return folder
+    End Function
+
     ''' <summary>
-    ''' Runs the action, once, on the next visible form of type T, from the message loop of the
-    ''' dialog that shows it. The action is expected to close the form (or one it opens).
+    ''' Runs the action, once, on the next visible form that matches, from the message loop of the
+    ''' dialog that shows it.
     ''' </summary>
-    Public Sub WhenShown(Of T As Form)(ByVal action As Action(Of T))
+    Private Sub WhenVisible(ByVal match As Func(Of Form, Boolean), ByVal action As Action(Of Form))
         Dim handler As EventHandler = Nothing
         handler = Sub(sender As Object, e As EventArgs)
                       For Each f As Form In Application.OpenForms
-                          If TypeOf f Is T AndAlso f.Visible Then
+                          If f.Visible AndAlso match(f) Then
                               RemoveHandler Application.Idle, handler
-                              action(DirectCast(f, T))
+                              action(f)
                               Exit For
                           End If
                       Next
@@ -45,25 +52,26 @@ Public Module FormDriver
     End Sub
 
     ''' <summary>
+    ''' Runs the action, once, on the next visible form of type T. The action is expected to close the
+    ''' form (or one it opens).
+    ''' </summary>
+    Public Sub WhenShown(Of T As Form)(ByVal action As Action(Of T))
+        WhenVisible(Function(f) TypeOf f Is T, Sub(f) action(DirectCast(f, T)))
+    End Sub
+
+    ''' <summary>
     ''' Answers the next folder or file dialog with OK; for a file dialog, after typing the file name.
     ''' (A folder dialog opens at the folder the program's setting holds.)
     ''' </summary>
     Public Sub WhenDialog(Optional ByVal fileName As String = Nothing)
-        Dim handler As EventHandler = Nothing
-        handler = Sub(sender As Object, e As EventArgs)
-                      For Each f As Form In Application.OpenForms
-                          If f.Visible AndAlso f.GetType.Name = "DialogForm" Then
-                              RemoveHandler Application.Idle, handler
-                              For Each c As Control In f.Controls
-                                  If fileName IsNot Nothing AndAlso c.GetType Is GetType(ComboBox) AndAlso _
-                                     CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then c.Text = fileName
-                              Next
-                              f.AcceptButton.PerformClick()
-                              Exit For
-                          End If
-                      Next
-                  End Sub
-        AddHandler Application.Idle, handler
+        WhenVisible(Function(f) f.GetType.Name = "DialogForm",
+                    Sub(f)
+                        For Each c As Control In f.Controls
+                            If fileName IsNot Nothing AndAlso c.GetType Is GetType(ComboBox) AndAlso _
+                               CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then c.Text = fileName
+                        Next
+                        f.AcceptButton.PerformClick()
+                    End Sub)
     End Sub
 
 End Module

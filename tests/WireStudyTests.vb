@@ -7,12 +7,6 @@ Imports junkan
 ''' </summary>
 Public Class WireStudyTests
 
-    Private Shared Function NewFolder() As String
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "wire-" & Guid.NewGuid.ToString("N"))
-        Directory.CreateDirectory(folder)
-        Return folder
-    End Function
-
     Private Shared Sub Check(ByVal failure As Exception)
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
@@ -218,7 +212,7 @@ Public Class WireStudyTests
     ''' </summary>
     <Fact>
     Public Sub SavedStudyReopensAndCalculatesAgain()
-        Dim folder As String = NewFolder()
+        Dim folder As String = NewFolder("wire")
         Dim listed As String = Nothing, reopened As String() = Nothing, unitLocked As Boolean = True
         Dim kgf As String() = Nothing
         junkan.My.Settings.App_Unit = 0
@@ -442,7 +436,7 @@ Public Class WireStudyTests
     ''' </summary>
     <Fact>
     Public Sub PrintPreviewsTheReportAndSavesItAsPdf()
-        Dim pdf As String = Path.Combine(NewFolder(), "wire.pdf")
+        Dim pdf As String = Path.Combine(NewFolder("wire"), "wire.pdf")
         Dim viewers As Integer, pages As Integer, cover As List(Of String) = Nothing, units As List(Of String) = Nothing
         junkan.My.Settings.App_Unit = 0
         Using m As New Messages
