@@ -1,27 +1,12 @@
 ''' <summary>
 ''' コンクリートブロックの検討サブレポート（2カ所目）
 ''' </summary>
-''' <remarks>入力画面が ModKansuu.DS に置いた全荷重とアンカーの有無を印刷する。</remarks>
+''' <remarks>1カ所目（ActReptCon_01）と同じ様式で、見出しだけが違う。</remarks>
 Public Class ActReptCon_02
-    Dim TaniFlg As Boolean
+    Inherits ActReptCon_01
 
-    ''' <summary>単位の設定（True=TALNENIX[tf]  False=SI[kN]）</summary>
-    Public Sub TaniServe(ByRef Tani As Boolean)
-        TaniFlg = Tani
-    End Sub
-
-    Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
-        Dim row As DataRow = ModKansuu.DS.Tables(FrmConInput.TBL_INPUT).Rows(0)
-        txtKaju.Text = row(FrmConInput.CLM_KAJU).ToString
-        If TaniFlg = True Then
-            txtTani.Text = "[tf]"
-        Else
-            txtTani.Text = "[kN]"
-        End If
-        If row(FrmConInput.CLM_ANKA) = True Then
-            txtAnka.Text = "設ける"
-        Else
-            txtAnka.Text = "設けない"
-        End If
+    Public Sub New()
+        MyBase.New()
+        Me.lblTitle.Text = "コンクリートブロックの検討（2カ所目）"
     End Sub
 End Class
