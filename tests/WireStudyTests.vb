@@ -12,14 +12,6 @@ Public Class WireStudyTests
     End Sub
 
     ''' <summary>
-    ''' Mono validates every bound box when a form closes (Windows at most the focused one), and a
-    ''' number box left empty refuses: the screen is let close as it closes on Windows.
-    ''' </summary>
-    Private Shared Sub LetClose(ByVal frm As Form)
-        AddHandler frm.FormClosing, Sub(s, e) e.Cancel = False
-    End Sub
-
-    ''' <summary>
     ''' RikakuMenu as TopMenu opens it; the action works on the menu and must leave it closed. A
     ''' failure inside the action is raised once the menu has closed.
     ''' </summary>
@@ -55,7 +47,6 @@ Public Class WireStudyTests
                 Catch ex As Exception
                     failure = ex
                 End Try
-                LetClose(main)
                 main.btnRet.PerformClick()
             End Sub)
         opener.PerformClick()
