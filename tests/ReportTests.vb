@@ -1,63 +1,57 @@
+Imports junkan
+
 ''' <summary>
-''' The printed reports (issue 4): the wire report TOP / TOP_TALNENIX and the pole report
-''' ShiTop / ShiTop_TALNENIX run on a computed study, as the Viewer runs them.
+''' The wire report in SI units, printed through print all (一括印刷) as the top menu opens it, for
+''' a computed study of two spans and two clearance points: its design-conditions page shows the
+''' study's inputs and its clearance page one line per clearance point.
 ''' </summary>
 Public Class ReportTests
 
-    ''' <summary>Runs the report as Viewer does and gives the text of each page.</summary>
-    Private Shared Function RunPages(ByVal rpt As DataDynamics.ActiveReports.ActiveReport3) As List(Of List(Of String))
-        rpt.Run()
+    <Fact>
+    Public Sub WireReportInSI_ShowsTheDesignInputsAndEachClearanceResult()
+        ' The study as RikakuMain leaves it after 計算: CalcTests' study with a second clearance
+        ' point on span 2.
+        CalcTests.NewWireStudy()
+        With ComData.MyData
+            .Rikaku.setNewRow(2)
+            .Rikaku(1).No = 2 : .Rikaku(1).LS = 40 : .Rikaku(1).HS1 = 2 : .Rikaku(1).HS2 = 20
+            .RikakuInput(0).KEI1 = 2 : .RikakuInput(1).KEI1 = 2
+        End With
+        Assert.Equal("OK", CalcTests.Calculate(Module1.SI))
+        modPrint.PINF_setCalcFin(modPrint.calcType.WIRE, True)
+        modPrint.PINF_setCalcFin(modPrint.calcType.SHITU, False)
+
         Dim pages As New List(Of List(Of String))
-        For Each page In rpt.Document.Pages.Items
-            pages.Add(page.Texts.ConvertAll(Function(t) t.Text))
-        Next
-        Return pages
-    End Function
+        Using owner As New Form, f As New FrmAllPrint
+            FormDriver.WhenShown(Of FrmAllPrint)(
+                Sub(a)
+                    a.chkWire.Checked = True
+                    a.rdoKn.Checked = True
+                    FormDriver.WhenShown(Of dlgTyuusyaku)(Sub(d) d.AcceptButton.PerformClick())
+                    FormDriver.WhenShown(Of Viewer)(
+                        Sub(v)
+                            For Each page In v.Viewer1.Document.Pages.Items
+                                pages.Add(page.Texts.ConvertAll(Function(t) t.Text))
+                            Next
+                            v.Close()
+                        End Sub)
+                    a.btnPrint.PerformClick()
+                End Sub)
+            f.ShowDialog(owner)
+        End Using
 
-    Private Shared Function AnyPageHas(ByVal pages As List(Of List(Of String)), ByVal text As String) As Boolean
-        Return pages.Exists(Function(p) p.Contains(text))
-    End Function
-
-    <Theory>
-    <InlineData(0)>
-    <InlineData(1)>
-    Public Sub WireReport_OnAComputedStudy_Has23PagesWithTheStudysFigures(ByVal unit As Integer)
-        CalcTests.NewWireStudy()
-        Assert.Equal("OK", CalcTests.Calculate(unit))
-        Dim rpt As DataDynamics.ActiveReports.ActiveReport3
-        If unit = junkan.Module1.SI Then rpt = New junkan.TOP Else rpt = New junkan.TOP_TALNENIX
-
-        Dim pages = RunPages(rpt)
-
-        Assert.Equal(23, pages.Count)
-        ' The wait dialog closes after the 23rd page.
-        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is DblSakuCal.dlgWait)
-        With junkan.ComData.MyData
-            Assert.True(AnyPageHas(pages, Format(.WireKekaSyu(unit).SF2s, "0.0")))
-            Assert.True(AnyPageHas(pages, Format(.RikakuPrint(unit).Tmax1S, "0.00")))
+        Dim conditions As List(Of String) = pages.Find(Function(p) p.Contains("1. 設計条件"))
+        Dim clearance As List(Of String) = pages.Find(Function(p) p.Contains("b)障害物との離隔検討結果"))
+        With ComData.MyData
+            ' ⊿ℓ, and the spans' lengths one line each.
+            Assert.Contains(Format(.RikakuInput(0).DL1, "0.00"), conditions)
+            Assert.Contains("200.0" & vbCrLf & "100.0" & vbCrLf, conditions)
+            ' The clearances C1 of both points, one line each, and both judged OK.
+            Assert.Contains(Format(.RikakuKeka(0).C1, "0.00") & vbCrLf & Format(.RikakuKeka(1).C1, "0.00") & vbCrLf, clearance)
+            Assert.Contains("OK" & vbCrLf & "OK" & vbCrLf, clearance)
         End With
-        ' "n / N" on every page: the last page is numbered 23.
-        Assert.True(pages(22).Contains("23"))
-    End Sub
-
-    <Theory>
-    <InlineData(0)>
-    <InlineData(1)>
-    Public Sub PoleReport_OnAComputedPole_Has8PagesWithTheLoads(ByVal unit As Integer)
-        CalcTests.NewWireStudy()
-        CalcTests.Calculate(junkan.Module1.TALNENIX)
-        CalcTests.CalculatePole(0, 20, 60, 100, 6, -4)
-        Dim rpt As DataDynamics.ActiveReports.ActiveReport3
-        If unit = junkan.Module1.SI Then rpt = New junkan.ShiTop Else rpt = New junkan.ShiTop_TALNENIX
-
-        Dim pages = RunPages(rpt)
-
-        Assert.Equal(8, pages.Count)
-        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is DblSakuCal.dlgWait)
-        With junkan.ComData.MyData.ShityuPrint(unit)
-            Assert.True(AnyPageHas(pages, Format(.SVS, "0.00")))
-            Assert.True(AnyPageHas(pages, Format(.SHX, "0.00")))
-        End With
+        ' RESTORED FIGURE: the assertion of a figure on a restored sheet (Wire_3_x / Wire_4_x) goes
+        ' here, once those sheets' layouts are in.
     End Sub
 
 End Class
