@@ -92,6 +92,7 @@ Public Class CalcTests
     '  Clearance at K = 100/200 = 0.5 (M = 1): sag = ε0·(1 + 2N)/√(1 + 3(N + N²))·200·0.05
     '   = 1.12792·1.14836·10 = 12.953, C1 = 30 + 0 − 5 − 12.953 = 12.047.
     '  Ps = (Tt − 2.0431)·120/(60·0.80) = 10.325 kW.
+    '  Elasticity term δ = (Tmax1 − Tmax0)/(As·10000 kgf/mm² in kN/mm²) = 25.317/(150·98.0665) = 0.0017211.
     '  Mid-pass (loads ×1.12 on P1U, ×1.02 on the rest, rope weight ×1.02): PChu = 7.6068,
     '   PChuM = 4.0547 → HChuTmaxS = 35.549, HChuTmaxMS = 44.665.
     <Fact>
@@ -116,6 +117,7 @@ Public Class CalcTests
             Near(20.378, .WireKekaEi(0).SF3e)
             Near(12.047, .RikakuKeka(0).C1)
             Near(10.325, .RikakuPrint(0).Ps)
+            Near(0.0017211, .RikakuPrint(0).Dele)
             Near(35.549, .RikakuPrint(0).HChuTmaxS)
             Near(44.665, .RikakuPrint(0).HChuTmaxMS)
         End With
@@ -136,6 +138,7 @@ Public Class CalcTests
     '   SF3e = 8150/400.32 = 20.359.
     '  Clearance: C1 = 25 − 1.12792·1.14836·10 = 12.047.
     '  Ps = (629.46 − 208.333)·120/(75·60·0.80) = 14.038 PS.
+    '  δ = (3351.7 − 769.95)/(150·10000) = 0.0017212, as in SI.
     '  Mid-pass: HChuTmaxS = 3625.0, HChuTmaxMS = 4554.6.
     <Fact>
     Public Sub WireCalcTALNENIX_PassingDesign_GivesTheHandCheckedTensionsFactorsClearanceAndPower()
@@ -159,6 +162,7 @@ Public Class CalcTests
             Near(20.359, .WireKekaEi(1).SF3e)
             Near(12.047, .RikakuKeka(0).C1)
             Near(14.038, .RikakuPrint(1).Ps)
+            Near(0.0017212, .RikakuPrint(1).Dele)
             Near(3625.0, .RikakuPrint(1).HChuTmaxS)
             Near(4554.6, .RikakuPrint(1).HChuTmaxMS)
         End With
