@@ -73,6 +73,21 @@ Public Class DataGridView_Cust
         End Try
     End Sub
 
+    'セルと見出しの文字：行と見出しの高さはＭＳ ゴシック 9pt に合わせてあり、Mono はその高さに一行分が
+    '収まらない文字をまったく描かない。Mono ではここで描く（収まらない分は切れる）
+    Protected Overrides Sub OnCellPainting(ByVal e As DataGridViewCellPaintingEventArgs)
+        MyBase.OnCellPainting(e)
+        If e.Handled OrElse Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        e.Paint(e.ClipBounds, e.PaintParts And Not DataGridViewPaintParts.ContentForeground)
+        Dim a As Integer = e.CellStyle.Alignment
+        Dim flags As TextFormatFlags = TextFormatFlags.NoPrefix Or TextFormatFlags.EndEllipsis Or _
+            If((a And &H222) <> 0, TextFormatFlags.HorizontalCenter, If((a And &H444) <> 0, TextFormatFlags.Right, TextFormatFlags.Left)) Or _
+            If((a And &H7) <> 0, TextFormatFlags.Top, If((a And &H700) <> 0, TextFormatFlags.Bottom, TextFormatFlags.VerticalCenter))
+        Dim color As Color = If((e.State And DataGridViewElementStates.Selected) <> 0, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor)
+        TextRenderer.DrawText(e.Graphics, Convert.ToString(e.FormattedValue), e.CellStyle.Font, e.CellBounds, color, flags)
+        e.Handled = True
+    End Sub
+
     '編集中のキー
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         If IsMoveKey(keyData And Keys.KeyCode) Then
