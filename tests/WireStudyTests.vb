@@ -304,7 +304,7 @@ Public Class WireStudyTests
     ''' <summary>The unit switch asks first; on Yes the inputs stay and the ropes must be chosen again.</summary>
     <Fact>
     Public Sub UnitSwitchAsksAndThenClearsTheRopes()
-        Dim afterNo As Object() = Nothing, afterYes As Object() = Nothing
+        Dim afterNo As Object() = Nothing, afterYes As Object() = Nothing, firstRope As Object() = Nothing
         junkan.My.Settings.App_Unit = 0
         Using m As New Messages(DialogResult.No)
             NewStudy(Sub(main)
@@ -315,6 +315,8 @@ Public Class WireStudyTests
                          main.msUnitChange.PerformClick()
                          afterYes = {main.UNIT, main.rdoTALNENIX.Checked, main.msUnitChange.Text, main.cmbSyu.Text,
                                      ComData.MyData.WireSyu(0).IsDsNull, ComData.MyData.RikakuInput(1).S2, main.txtS.Text}
+                         main.cmbSyu.SelectedIndex = 0
+                         firstRope = {main.cmbSyu.Text, ComData.MyData.WireSyu(1).IsDsNull}
                      End Sub)
             Assert.Equal({"単位系の切替|単位系をCGS単位系[kgf]に切り替えますか？",
                           "単位系の切替|単位系をCGS単位系[kgf]に切り替えますか？"}, m.Shown)
@@ -322,6 +324,7 @@ Public Class WireStudyTests
 
         Assert.Equal(New Object() {0, True, "6×Fi(29) B種 22[mm]", 22.0}, afterNo)
         Assert.Equal(New Object() {1, True, "SI単位系[kN]に切替", "", True, 0.05, "0.050"}, afterYes)
+        Assert.Equal(New Object() {"6×Fi(29) B種 12[mm]", False}, firstRope)
     End Sub
 
     ''' <summary>
@@ -350,7 +353,7 @@ Public Class WireStudyTests
     ''' <summary>全ての入力値をクリア asks first; on Yes every input, the grids' rows and the ropes are emptied.</summary>
     <Fact>
     Public Sub AllClearAsksAndThenEmptiesTheInputs()
-        Dim afterNo As String = Nothing, afterYes As Object() = Nothing
+        Dim afterNo As String = Nothing, afterYes As Object() = Nothing, firstRope As Object() = Nothing
         junkan.My.Settings.App_Unit = 0
         Using m As New Messages(DialogResult.No)
             NewStudy(Sub(main)
@@ -361,14 +364,17 @@ Public Class WireStudyTests
                          main.msAllClear.PerformClick()
                          With ComData.MyData
                              afterYes = {main.txtS.Text, main.txtName.Text, main.cmbJyudan.Text, main.cmbSyu.Text,
-                                         .RikakuInput(0).IsS2Null, .Jyudan.Count, .Rikaku.Count, .WireSyu(0).IsEsNull}
+                                         .RikakuInput(0).IsS2Null, .Jyudan.Count, .Rikaku.Count, .WireSyu(0).IsEsNull, .WireSyu(0).IsDsNull}
+                             main.cmbSyu.SelectedIndex = 0
+                             firstRope = {main.cmbSyu.Text, .WireSyu(0).IsDsNull}
                          End With
                      End Sub)
             Assert.Equal(2, m.Shown.Count)
         End Using
 
         Assert.Equal("0.050", afterNo)
-        Assert.Equal(New Object() {"", "", "", "", True, 0, 0, True}, afterYes)
+        Assert.Equal(New Object() {"", "", "", "", True, 0, 0, True, True}, afterYes)
+        Assert.Equal(New Object() {"6×Fi(29) B種 12[mm]", False}, firstRope)
     End Sub
 
     ''' <summary>切り取り, コピー and 貼り付け act on the focused box through the clipboard.</summary>

@@ -18,4 +18,24 @@ Public Class cmb_Cust
         End Set
     End Property
 
+    Private m_noSelection As Boolean = False
+    ''' <summary>
+    ''' 選択番号（-1 で選択なし）
+    ''' </summary>
+    ''' <remarks>Mono は一覧が連結されていると、-1 で一覧の位置を先頭に合わせ、その位置で先頭の項目を選び直す。-1 の設定中はその選び直しを受けない。</remarks>
+    Public Overrides Property SelectedIndex() As Integer
+        Get
+            Return MyBase.SelectedIndex
+        End Get
+        Set(ByVal value As Integer)
+            If m_noSelection Then Exit Property
+            m_noSelection = (value = -1)
+            Try
+                MyBase.SelectedIndex = value
+            Finally
+                m_noSelection = False
+            End Try
+        End Set
+    End Property
+
 End Class
