@@ -345,9 +345,37 @@ Public Class WireStudyTests
             NewStudy(Sub(main) opened.Add(main.UNIT))
         End Using
         junkan.My.Settings.App_Unit = 0
+        junkan.My.Settings.App_Save = True
         junkan.My.Settings.Save()
 
         Assert.Equal({1, 1}, opened)
+    End Sub
+
+    ''' <summary>
+    ''' 設定の保存 keeps the unit in use and 設定の自動保存 turned off stays off: the next start, with
+    ''' the settings read again, opens in that unit with auto-save off.
+    ''' </summary>
+    <Fact>
+    Public Sub SavedSettingsAreTheNextStartsSettings()
+        Dim opened As Object() = Nothing
+        junkan.My.Settings.App_Unit = 0
+        Try
+            Using m As New Messages
+                NewStudy(Sub(main)
+                             main.msAutoSave.PerformClick()
+                             main.rdoTALNENIX.PerformClick()
+                             main.msSaveAppSetting.PerformClick()
+                         End Sub)
+                junkan.My.Settings.Reload()
+                NewStudy(Sub(main) opened = {main.UNIT, main.rdoTALNENIX.Checked, main.msAutoSave.Checked})
+            End Using
+        Finally
+            junkan.My.Settings.App_Unit = 0
+            junkan.My.Settings.App_Save = True
+            junkan.My.Settings.Save()
+        End Try
+
+        Assert.Equal(New Object() {1, True, False}, opened)
     End Sub
 
     ''' <summary>全ての入力値をクリア asks first; on Yes every input, the grids' rows and the ropes are emptied.</summary>

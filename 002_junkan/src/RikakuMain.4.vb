@@ -225,11 +225,13 @@ Partial Public Class RikakuMain
         ' Msg = False applies the saved unit at load without a confirmation prompt and without
         ' clearing the rope data.
         chgUnit(My.Settings.App_Unit, False)
+        msAutoSave.Checked = My.Settings.App_Save
 
     End Sub
 
     Private Sub saveAppSetting()
 
+        My.Settings.App_Unit = UNIT
         My.Settings.Save()
 
     End Sub
