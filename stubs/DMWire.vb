@@ -65,13 +65,15 @@ Namespace DMWire
     End Class
 
     ''' <summary>
-    ''' Maintenance of the wire-rope master: rows are edited, added and deleted in the grid. 保存 writes
-    ''' them and closes with Yes; 閉じる closes with Cancel and nothing is written.
+    ''' Maintenance of the wire-rope master: rows are edited and deleted in the grid, and 追加 adds one
+    ''' (the grid's own new row is off: on Mono it breaks when a DataTable is bound). 保存 writes them
+    ''' and closes with Yes; 閉じる closes with Cancel and nothing is written.
     ''' </summary>
     Public Class FrmWireMainte
         Inherits Form
 
         Friend WithEvents dgvWire As New DataGridView
+        Friend WithEvents btnAdd As New Button
         Friend WithEvents btnSave As New Button
         Friend WithEvents btnClose As New Button
         Private ReadOnly m_table As DataTable = ClsDB.GetDtWire()
@@ -83,6 +85,10 @@ Namespace DMWire
             dgvWire.SetBounds(8, 8, 804, 348)
             dgvWire.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right
             dgvWire.DataSource = m_table
+            dgvWire.AllowUserToAddRows = False
+            btnAdd.SetBounds(8, 364, 85, 28)
+            btnAdd.Text = "追加"
+            btnAdd.Anchor = AnchorStyles.Bottom Or AnchorStyles.Left
             btnSave.SetBounds(636, 364, 85, 28)
             btnSave.Text = "保存"
             btnClose.SetBounds(727, 364, 85, 28)
@@ -91,14 +97,27 @@ Namespace DMWire
             btnSave.Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
             btnClose.Anchor = AnchorStyles.Bottom Or AnchorStyles.Right
             Me.CancelButton = btnClose
-            Me.Controls.AddRange(New Control() {dgvWire, btnSave, btnClose})
+            Me.Controls.AddRange(New Control() {dgvWire, btnAdd, btnSave, btnClose})
         End Sub
 
         Private Sub FrmWireMainte_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
             For Each name As String In New String() {"Key", "No", "合成種別名"}
                 dgvWire.Columns(name).ReadOnly = True
             Next
+            ' The grid shows the rows in the order they are numbered and saved (on Mono a row added into a
+            ' grid sorted by a heading also breaks it).
+            For Each col As DataGridViewColumn In dgvWire.Columns
+                col.SortMode = DataGridViewColumnSortMode.NotSortable
+            Next
             dgvWire.Columns("線種").HeaderText = "線種(0:なし 1:A 2:B 3:C 4:G 5:特)"
+        End Sub
+
+        ''' <summary>Appends an empty rope (numbers 0) and puts the cursor in its first cell that takes input, 種別.</summary>
+        Private Sub btnAdd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAdd.Click
+            m_table.Rows.Add(Nothing, Nothing, "", 0, 0, 0, 0, 0, 0, 0)
+            dgvWire.CurrentCell = dgvWire.Rows(dgvWire.Rows.Count - 1).Cells("種別")
+            dgvWire.Focus()
+            dgvWire.BeginEdit(True)
         End Sub
 
         Private Sub btnSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSave.Click
