@@ -392,8 +392,8 @@ Public Class WireStudyTests
     End Sub
 
     ''' <summary>
-    ''' ワイヤ・ロープデータメンテナンス: a rope added and saved in the master is offered in the lists
-    ''' at once, and the ropes chosen before must be chosen again.
+    ''' ワイヤ・ロープデータメンテナンス: a rope added on the master's screen (追加, typed cell by cell)
+    ''' and saved is offered in the lists at once, and the ropes chosen before must be chosen again.
     ''' </summary>
     <Fact>
     Public Sub RopeAddedInTheMasterIsOfferedAtOnce()
@@ -407,7 +407,14 @@ Public Class WireStudyTests
                          before = main.cmbSyu.Items.Count
                          FormDriver.WhenShown(Of DMWire.FrmWireMainte)(
                              Sub(f)
-                                 DirectCast(f.dgvWire.DataSource, DataTable).Rows.Add(Nothing, Nothing, "6×Fi(29)", 2, 24, 1.54, 216.0, 339.8, 34650, 2.16)
+                                 ' 追加, then each cell typed and left with Tab, as a user adds a rope.
+                                 Dim tabKey As Reflection.MethodInfo = GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                 f.btnAdd.PerformClick()
+                                 For Each typed As String In {"6×Fi(29)", "2", "24", "1.54", "216", "339.8", "34650", "2.16"}
+                                     f.dgvWire.BeginEdit(True)
+                                     f.dgvWire.EditingControl.Text = typed
+                                     tabKey.Invoke(f.dgvWire, New Object() {Keys.Tab})
+                                 Next
                                  f.btnSave.PerformClick()
                              End Sub)
                          main.msWireMente.PerformClick()
