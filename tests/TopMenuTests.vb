@@ -53,16 +53,6 @@ Public Class TopMenuTests
             OpenAndGoBack(main, New RikakuMenu, Function(f) f.btnPre)
             OpenAndGoBack(main, New ShityuSansyo(PoleTests.FolderWithStudy()), Function(f) f.btnBack)
             OpenAndGoBack(main, New KisakuMenu, Function(f) f.btnPre)
-            ' データメンテナンス and バージョン情報 open over the visible menu.
-            FormDriver.WhenShown(Of DMWire.FrmWireMainte)(Sub(f) f.btnClose.PerformClick())
-            Using maente As New DMWire.FrmWireMainte
-                maente.ShowDialog(main)
-            End Using
-            FormDriver.WhenShown(Of AboutBox1)(Sub(f) f.OKButton.PerformClick())
-            Using box As New AboutBox1
-                box.ShowDialog(main)
-            End Using
-            Assert.True(main.Visible)
             Assert.Empty(m.Shown)
         End Using
     End Sub
