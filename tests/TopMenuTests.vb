@@ -90,6 +90,7 @@ Public Class TopMenuTests
             End Using
             Assert.True(stayed)
             Assert.True(main.Visible)
+            Assert.True(main.Enabled)
             Assert.Equal(2, screens.Count)
             Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) screens.Contains(f))
             Assert.Equal(2, m.Shown.Count)

@@ -60,7 +60,10 @@ Module Module1
         Dim mainform As Form = CType(My.Application.ApplicationContext.MainForm, Form)
 
         ' 他の開いているフォームを閉じる
-        For Each f In New ArrayList(My.Application.OpenForms)
+        ' The last opened first: each screen's ShowDialog then ends in turn and enables its owner again.
+        Dim forms As New ArrayList(My.Application.OpenForms)
+        forms.Reverse()
+        For Each f In forms
             ' The main form and FrmHsck forms stay open, and every other open form is closed.
             If (f Is mainform) OrElse TypeOf f Is gshsck.FrmHsck Then
                 ' メインフォームや連携フォームは閉じない
