@@ -98,10 +98,35 @@ Public Class TopMenuTests
     End Sub
 
     ''' <summary>
-    ''' The close box goes to AppEnd, which asks first; answered No, everything stays open. (Answered
-    ''' Yes, AppEnd closes the main form, which ends the program; Mono does not close a main form that
-    ''' a modal screen has disabled, so that end is not observed here.)
+    ''' 終了 answered Yes inside a screen two levels deep closes every screen, each raising its
+    ''' FormClosed, and the main form, which ends the program.
     ''' </summary>
+    <Fact>
+    Public Sub ExitAnsweredYesInsideAScreen_ClosesEveryScreenAndTheMainForm()
+        Using main As Form = MainMenu(), m As New Messages(DialogResult.Yes)
+            Dim closed As Integer
+            FormDriver.WhenShown(Of KisakuMenu)(
+                Sub(k)
+                    FormDriver.WhenShown(Of FrmConc)(
+                        Sub(c)
+                            AddHandler k.FormClosed, Sub() closed += 1
+                            AddHandler c.FormClosed, Sub() closed += 1
+                            AnchorTests.MenuItem(c, "tsmExit").PerformClick()
+                            If c.Visible Then c.btnPre.PerformClick()
+                        End Sub)
+                    k.btnConc.PerformClick()
+                    If k.Visible Then k.btnPre.PerformClick()
+                End Sub)
+            Using kisaku As New KisakuMenu
+                main.Visible = False
+                kisaku.ShowDialog(main)
+            End Using
+            Assert.Equal(2, closed)
+            Assert.True(main.IsDisposed)
+        End Using
+    End Sub
+
+    ''' <summary>The close box goes to AppEnd, which asks first; answered No, everything stays open.</summary>
     <Fact>
     Public Sub CloseBox_AsksFirst_AnsweredNoLeavesTheScreenOpen()
         Using main As Form = MainMenu(), m As New Messages(DialogResult.No)

@@ -38,9 +38,14 @@ Module Module1
 
         Dim re As DialogResult
         re = Share.MSG_ProgramExit()
-        ' The main form is closed only on Yes; any other answer leaves everything open.
+        ' Only Yes closes the open forms, the last opened first and the main form last: a modal
+        ' screen disables the forms below it, and a disabled form does not close.
         If re = DialogResult.Yes Then
-            My.Application.ApplicationContext.MainForm.Close()
+            Dim forms As New ArrayList(My.Application.OpenForms)
+            forms.Reverse()
+            For Each f As Form In forms
+                f.Close()
+            Next
         End If
     End Sub
 
