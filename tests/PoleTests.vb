@@ -239,6 +239,44 @@ Public Class PoleTests
         Assert.False(previewed)
     End Sub
 
+    ''' <summary>
+    ''' After a pole calculation, another study chosen (選択) and left without 計算: print all, opened
+    ''' as TopMenu opens it, does not offer 支柱, whose result belonged to the study before.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintAllAfterChoosingAnUncalculatedStudyDoesNotOfferThePole()
+        Dim poleOffered As Boolean = True
+        Using owner As New Form, sansyo As New ShityuSansyo(FolderWithStudy())
+            owner.Show()
+            FormDriver.WhenShown(Of ShityuSansyo)(
+                Sub(s)
+                    FormDriver.WhenShown(Of ShityuMain)(
+                        Sub(m)
+                            TypeInputs(m, 1)
+                            m.btnNext.PerformClick()
+                            m.btnPre.PerformClick()
+                        End Sub)
+                    s.btnSelect.PerformClick()
+                    FormDriver.WhenShown(Of ShityuMain)(Sub(m) m.btnPre.PerformClick())
+                    s.btnSelect.PerformClick()
+                    s.btnBack.PerformClick()
+                End Sub)
+            sansyo.ShowDialog(owner)
+
+            ' as RikakuMain leaves it after a wire calculation, so that print all opens
+            modPrint.PINF_setCalcFin(modPrint.calcType.WIRE, True)
+            FormDriver.WhenShown(Of FrmAllPrint)(
+                Sub(a)
+                    poleOffered = a.chkShityu.Enabled
+                    a.btnPre.PerformClick()
+                End Sub)
+            Using f As New FrmAllPrint
+                f.ShowDialog(owner)
+            End Using
+        End Using
+        Assert.False(poleOffered)
+    End Sub
+
     <Fact>
     Public Sub DamagedFileIsListedAsSuchAndRefused()
         Dim folder As String = FolderWithStudy()

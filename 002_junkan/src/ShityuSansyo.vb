@@ -66,6 +66,8 @@ Public Class ShityuSansyo
     ComData.MyData.Clear()
 
     ComData.MyData.Merge(myDate)
+    ' The pole result shown before belongs to the study replaced here: 計算 sets the flag again.
+    PINF_setCalcFin(calcType.SHITU, False)
 
 
     Using frmShityuMain As ShityuMain = New ShityuMain
