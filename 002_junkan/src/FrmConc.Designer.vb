@@ -58,6 +58,8 @@ Partial Class FrmConc
         '
         'FrmConc
         '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.Controls.Add(Me.GroupBox1)
         Me.KeyPreview = True
         Me.Name = "FrmConc"
