@@ -49,7 +49,7 @@ Public Class FrmConInput
         If rdoTaniTalnenix.Checked = True Then
             lblTani.Text = "[tf]"
             If tsmTaniTrans.Checked AndAlso Decimal.TryParse(txtKaju.Text, kaju) Then
-                txtKaju.Text = ModKansuu.TaniTrans(kaju, TaniTrans_Type.kN_To_tf, 2).ToString
+                txtKaju.Text = ModKansuu.TaniTrans(kaju, TaniTrans_Type.kN_To_tf, 2).ToString("0.00")
             End If
         Else
             lblTani.Text = "[kN]"
