@@ -28,14 +28,6 @@ Public Class FrmConc
         AddHandler toolstripsansyo.Click, AddressOf tsm_Click
         ヘルプHToolStripMenuItem.DropDownItems.Insert(1, toolstripsansyo)
 
-        Dim toolsversion As New ToolStripMenuItem
-        With toolsversion
-            .Name = "tsmVersionConc"
-            .Text = "バージョン情報(&A)..."
-        End With
-        AddHandler toolsversion.Click, AddressOf tsm_Click
-        ヘルプHToolStripMenuItem.DropDownItems.Add(toolsversion)
-
     End Sub
 
     ''' <summary>アプリ終了処理</summary>
@@ -47,10 +39,6 @@ Public Class FrmConc
         Select Case CType(sender, ToolStripMenuItem).Name
             Case "tsmSansyo"
                 startKajuSan()
-            Case "tsmVersionConc"
-                Using Ver As New AboutBox1
-                    Ver.ShowDialog(Me)
-                End Using
         End Select
     End Sub
 
