@@ -418,6 +418,7 @@ Partial Public Class Shityu_2_TALNENIX
         Me.Detail.Height = 10.23622!
         Me.Detail.Name = "Detail"
         Me.Detail.NewPage = DataDynamics.ActiveReports.NewPage.After
+        Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()
         Me.InitializeComponentPart5()
@@ -425,4 +426,671 @@ Partial Public Class Shityu_2_TALNENIX
         Me.InitializeComponentPart7()
     End Sub
 #End Region
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart2()
+        '
+        'Label135
+        '
+        CType(Me.Label135, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label135, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label135, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label135, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label135, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label135, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label135, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label135, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label135, DataDynamics.ActiveReports.ARControl).DataField = "PChuS"
+        CType(Me.Label135, DataDynamics.ActiveReports.ARControl).Height = 0.1968503!
+        Me.Label135.HyperLink = Nothing
+        CType(Me.Label135, DataDynamics.ActiveReports.ARControl).Left = 2.624672!
+        CType(Me.Label135, DataDynamics.ActiveReports.ARControl).Name = "Label135"
+        Me.Label135.Style = "text-align: center; "
+        Me.Label135.Text = "0000.00"
+        CType(Me.Label135, DataDynamics.ActiveReports.ARControl).Top = 1.44357!
+        CType(Me.Label135, DataDynamics.ActiveReports.ARControl).Width = 0.5249344!
+        '
+        'Label160
+        '
+        CType(Me.Label160, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label160, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label160, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label160, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label160, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label160, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label160, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label160, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label160, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label160.HyperLink = Nothing
+        CType(Me.Label160, DataDynamics.ActiveReports.ARControl).Left = 2.427821!
+        CType(Me.Label160, DataDynamics.ActiveReports.ARControl).Name = "Label160"
+        Me.Label160.Style = "text-align: center; "
+        Me.Label160.Text = "+"
+        CType(Me.Label160, DataDynamics.ActiveReports.ARControl).Top = 1.44357!
+        CType(Me.Label160, DataDynamics.ActiveReports.ARControl).Width = 0.1968505!
+        '
+        'Label12
+        '
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Height = 0.1968503!
+        Me.Label12.HyperLink = Nothing
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Left = 1.902887!
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Name = "Label12"
+        Me.Label12.Style = "text-align: right; "
+        Me.Label12.Text = "8 ×"
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Top = 1.64042!
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Width = 0.656168!
+        '
+        'Line2
+        '
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Height = 0.0!
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Left = 1.902887!
+        Me.Line2.LineWeight = 1.0!
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Name = "Line2"
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Top = 1.64042!
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Width = 1.246719!
+        Me.Line2.X1 = 1.902887!
+        Me.Line2.X2 = 3.149606!
+        Me.Line2.Y1 = 1.64042!
+        Me.Line2.Y2 = 1.64042!
+        '
+        'Label13
+        '
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Height = 0.3937008!
+        Me.Label13.HyperLink = Nothing
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Left = 3.149606!
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Name = "Label13"
+        Me.Label13.Style = "text-align: left; "
+        Me.Label13.Text = "  ="
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Top = 1.44357!
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Width = 0.328084!
+        '
+        'Label14
+        '
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).DataField = "HTTmax"
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Height = 0.3937008!
+        Me.Label14.HyperLink = Nothing
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Left = 3.47769!
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Name = "Label14"
+        Me.Label14.Style = "text-align: left; "
+        Me.Label14.Text = "0000.00"
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Top = 1.44357!
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Width = 0.5249345!
+        '
+        'Label15
+        '
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Height = 0.3937008!
+        Me.Label15.HyperLink = Nothing
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Left = 4.068242!
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Name = "Label15"
+        Me.Label15.Style = "text-align: left; "
+        Me.Label15.Text = "(kgf)"
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Top = 1.44357!
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Width = 0.5249343!
+        '
+        'Label17
+        '
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Height = 0.1968503!
+        Me.Label17.HyperLink = Nothing
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Left = 0.9186351!
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Name = "Label17"
+        Me.Label17.Style = "text-align: left; "
+        Me.Label17.Text = "P   =  "
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Top = 2.362205!
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Width = 0.4593176!
+        '
+        'Label18
+        '
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Height = 0.1968503!
+        Me.Label18.HyperLink = Nothing
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Left = 0.9186351!
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Name = "Label18"
+        Me.Label18.Style = "text-align: left; "
+        Me.Label18.Text = "S ' =  "
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Top = 2.755905!
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Width = 0.4593176!
+        '
+        'Label19
+        '
+        CType(Me.Label19, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label19, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label19, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label19, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label19, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label19, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label19, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label19, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label19, DataDynamics.ActiveReports.ARControl).Height = 0.1979167!
+        Me.Label19.HyperLink = Nothing
+        CType(Me.Label19, DataDynamics.ActiveReports.ARControl).Left = 0.984252!
+        CType(Me.Label19, DataDynamics.ActiveReports.ARControl).Name = "Label19"
+        Me.Label19.Style = "ddo-char-set: 128; text-align: center; font-size: 6.75pt; vertical-align: botto" & _
+            "m; "
+        Me.Label19.Text = "1"
+        CType(Me.Label19, DataDynamics.ActiveReports.ARControl).Top = 2.755905!
+        CType(Me.Label19, DataDynamics.ActiveReports.ARControl).Width = 0.07291666!
+        '
+        'Label20
+        '
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label20.HyperLink = Nothing
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Left = 1.049869!
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Name = "Label20"
+        Me.Label20.Style = "text-align: left; "
+        Me.Label20.Text = "（主索の総重量）"
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Top = 2.165354!
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Width = 1.968504!
+        '
+        'Label21
+        '
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label21.HyperLink = Nothing
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Left = 1.049869!
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Name = "Label21"
+        Me.Label21.Style = "text-align: left; "
+        Me.Label21.Text = "搬器1個の荷重(搬器重量及び搬器に加わる荷重)"
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Top = 2.559055!
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Width = 3.871083!
+        '
+        'Label22
+        '
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label22.HyperLink = Nothing
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Left = 1.049869!
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Name = "Label22"
+        Me.Label22.Style = "text-align: left; "
+        Me.Label22.Text = "（単荷重補正後の当値垂下比）"
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Top = 2.952756!
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Width = 1.968504!
+        '
+        'Label23
+        '
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).DataField = "PChuS"
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Height = 0.1968503!
+        Me.Label23.HyperLink = Nothing
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Left = 1.377953!
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Name = "Label23"
+        Me.Label23.Style = "text-align: left; "
+        Me.Label23.Text = "0000.00"
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Top = 2.362205!
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Width = 0.5249344!
+        '
+        'Label24
+        '
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).DataField = "HSChuS"
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Height = 0.1968503!
+        Me.Label24.HyperLink = Nothing
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Left = 1.377953!
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Name = "Label24"
+        Me.Label24.Style = "text-align: left; "
+        Me.Label24.Text = "00.0000"
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Top = 2.755905!
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Width = 0.5249344!
+        '
+        'Label26
+        '
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label26.HyperLink = Nothing
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Left = 1.968504!
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Name = "Label26"
+        Me.Label26.Style = "text-align: left; "
+        Me.Label26.Text = "(kgf)"
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Top = 2.362205!
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Width = 0.5249344!
+        '
+        'Label30
+        '
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).DataField = "Ws1S"
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Height = 0.1968503!
+        Me.Label30.HyperLink = Nothing
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Left = 4.855643!
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Name = "Label30"
+        Me.Label30.Style = "text-align: left; "
+        Me.Label30.Text = "0000.00"
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Top = 1.968504!
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Width = 0.5249345!
+        '
+        'Label31
+        '
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label31.HyperLink = Nothing
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Left = 5.446194!
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Name = "Label31"
+        Me.Label31.Style = "text-align: left; "
+        Me.Label31.Text = "(kgf)"
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Top = 1.968504!
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Width = 0.5249344!
+        '
+        'Line3
+        '
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Height = 1.1875!
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Left = 0.84375!
+        Me.Line3.LineWeight = 1.0!
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Name = "Line3"
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Top = 1.958333!
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Width = 0.0!
+        Me.Line3.X1 = 0.84375!
+        Me.Line3.X2 = 0.84375!
+        Me.Line3.Y1 = 1.958333!
+        Me.Line3.Y2 = 3.145833!
+        '
+        'Line4
+        '
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Height = 0.06561708!
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Left = 0.8530183!
+        Me.Line4.LineWeight = 1.0!
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Name = "Line4"
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Top = 3.149606!
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Width = 0.06561679!
+        Me.Line4.X1 = 0.8530183!
+        Me.Line4.X2 = 0.9186351!
+        Me.Line4.Y1 = 3.149606!
+        Me.Line4.Y2 = 3.215223!
+        '
+        'Line5
+        '
+        CType(Me.Line5, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Line5, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line5, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Line5, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line5, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Line5, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line5, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Line5, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line5, DataDynamics.ActiveReports.ARControl).Height = 0.06561697!
+        CType(Me.Line5, DataDynamics.ActiveReports.ARControl).Left = 0.8530183!
+        Me.Line5.LineWeight = 1.0!
+        CType(Me.Line5, DataDynamics.ActiveReports.ARControl).Name = "Line5"
+        CType(Me.Line5, DataDynamics.ActiveReports.ARControl).Top = 1.902887!
+        CType(Me.Line5, DataDynamics.ActiveReports.ARControl).Width = 0.06561679!
+        Me.Line5.X1 = 0.8530183!
+        Me.Line5.X2 = 0.9186351!
+        Me.Line5.Y1 = 1.968504!
+        Me.Line5.Y2 = 1.902887!
+        '
+        'Label32
+        '
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label32.HyperLink = Nothing
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Left = 0.2624672!
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Name = "Label32"
+        Me.Label32.Style = "text-align: left; "
+        Me.Label32.Text = "c)暴風時の張力"
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Top = 3.346457!
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Width = 1.312336!
+        '
+        'Label33
+        '
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label33.HyperLink = Nothing
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Left = 0.3937007!
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Name = "Label33"
+        Me.Label33.Style = "text-align: left; "
+        Me.Label33.Text = "Wbs  ="
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Top = 3.608924!
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Width = 0.5249344!
+        '
+        'Label34
+        '
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Height = 0.1968503!
+        Me.Label34.HyperLink = Nothing
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Left = 1.049869!
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Name = "Label34"
+        Me.Label34.Style = "text-align: left; "
+        Me.Label34.Text = "Ws  + ( Pw ・ Ds ・ 10   )   ="
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Top = 3.608924!
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Width = 2.034121!
+        '
+        'Label37
+        '
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label37.HyperLink = Nothing
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Left = 2.427821!
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Name = "Label37"
+        Me.Label37.Style = "ddo-char-set: 128; text-align: center; font-size: 6.75pt; vertical-align: top; "
+        Me.Label37.Text = "-3"
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Top = 3.608924!
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Width = 0.1312337!
+        '
+        'Label35
+        '
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Height = 0.1968503!
+        Me.Label35.HyperLink = Nothing
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Left = 2.690289!
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Name = "Label35"
+        Me.Label35.Style = "ddo-char-set: 128; text-align: left; font-size: 6.75pt; vertical-align: top; "
+        Me.Label35.Text = "2."
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Top = 3.608924!
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Width = 0.06561678!
+        '
+        'Label45
+        '
+        Me.Label45.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label45.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label45.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label45.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label45.Border.RightColor = System.Drawing.Color.Black
+        Me.Label45.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label45.Border.TopColor = System.Drawing.Color.Black
+        Me.Label45.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label45.Height = 0.1968504!
+        Me.Label45.HyperLink = Nothing
+        Me.Label45.Left = 0.3937007!
+        Me.Label45.Name = "Label45"
+        Me.Label45.Style = "text-align: left; "
+        Me.Label45.Text = "　   ="
+        Me.Label45.Top = 3.805774!
+        Me.Label45.Width = 0.5249344!
+        '
+        'Label49
+        '
+        Me.Label49.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label49.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label49.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label49.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label49.Border.RightColor = System.Drawing.Color.Black
+        Me.Label49.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label49.Border.TopColor = System.Drawing.Color.Black
+        Me.Label49.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label49.DataField = "WBM"
+        Me.Label49.Height = 0.1968505!
+        Me.Label49.HyperLink = Nothing
+        Me.Label49.Left = 0.9186351!
+        Me.Label49.Name = "Label49"
+        Me.Label49.Style = "text-align: left; "
+        Me.Label49.Text = "0.000"
+        Me.Label49.Top = 3.805774!
+        Me.Label49.Width = 0.3937007!
+        '
+        'Label50
+        '
+        Me.Label50.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label50.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label50.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label50.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label50.Border.RightColor = System.Drawing.Color.Black
+        Me.Label50.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label50.Border.TopColor = System.Drawing.Color.Black
+        Me.Label50.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label50.Height = 0.1968504!
+        Me.Label50.HyperLink = Nothing
+        Me.Label50.Left = 1.377953!
+        Me.Label50.Name = "Label50"
+        Me.Label50.Style = "text-align: left; "
+        Me.Label50.Text = "(kgf/m)"
+        Me.Label50.Top = 3.805774!
+        Me.Label50.Width = 0.5249344!
+        '
+        'Label89
+        '
+        Me.Label89.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label89.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label89.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label89.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label89.Border.RightColor = System.Drawing.Color.Black
+        Me.Label89.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label89.Border.TopColor = System.Drawing.Color.Black
+        Me.Label89.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label89.Height = 0.1968505!
+        Me.Label89.HyperLink = Nothing
+        Me.Label89.Left = 0.9186351!
+        Me.Label89.Name = "Label89"
+        Me.Label89.Style = "text-align: left; "
+        Me.Label89.Text = "Ws ：主索1m当りの重量"
+        Me.Label89.Top = 4.133858!
+        Me.Label89.Width = 1.706037!
+        '
+        'Label42
+        '
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).DataField = "Ws"
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Height = 0.1968503!
+        Me.Label42.HyperLink = Nothing
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Left = 2.887139!
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Name = "Label42"
+        Me.Label42.Style = "text-align: center; "
+        Me.Label42.Text = "00.0000"
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Top = 1.968504!
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Width = 0.5249344!
+        '
+        'Label46
+        '
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).DataField = "L5"
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Height = 0.1968505!
+        Me.Label46.HyperLink = Nothing
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Left = 4.068242!
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Name = "Label46"
+        Me.Label46.Style = "text-align: center; "
+        Me.Label46.Text = "0000.0"
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Top = 1.968504!
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Width = 0.4593176!
+        '
+        'Label28
+        '
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label28.HyperLink = Nothing
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Left = 3.871391!
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Name = "Label28"
+        Me.Label28.Style = "text-align: center; "
+        Me.Label28.Text = "×"
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Top = 1.968504!
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Width = 0.1968505!
+        '
+        'Label29
+        '
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Height = 0.1968503!
+        Me.Label29.HyperLink = Nothing
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Left = 4.527559!
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Name = "Label29"
+        Me.Label29.Style = "text-align: left; "
+        Me.Label29.Text = "  ="
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Top = 1.968504!
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Width = 0.3280839!
+    End Sub
 End Class
