@@ -763,6 +763,7 @@ Partial Public Class Shityu_4_TALNENIX
         Me.Line23.LineWeight = 1!
         Me.Line23.Name = "Line23"
         Me.Line23.Top = 0.4593176!
+        InitializeComponentPart2()
         InitializeComponentPart3()
         InitializeComponentPart4()
         InitializeComponentPart5()
