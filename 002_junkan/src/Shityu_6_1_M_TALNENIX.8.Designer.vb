@@ -478,6 +478,7 @@ Partial Public Class Shityu_6_1_M_TALNENIX
         Me.Detail.Height = 10.23622!
         Me.Detail.Name = "Detail"
         Me.Detail.NewPage = DataDynamics.ActiveReports.NewPage.After
+        Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()
         Me.InitializeComponentPart5()
