@@ -736,8 +736,12 @@ Partial Public Class Shityu_6_2_M
         Me.Label150.HyperLink = Nothing
         Me.Label150.Left = 1.44357!
         Me.Label150.Name = "Label150"
+        Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()
+        Me.InitializeComponentPart5()
+        Me.InitializeComponentPart6()
+        Me.InitializeComponentPart7()
         Me.InitializeComponentPart8()
         Me.InitializeComponentPart9()
         Me.InitializeComponentPart10()
