@@ -537,6 +537,25 @@ Partial Public Class Shityu_6_2_S
         '
         Me.Detail.ColumnSpacing = 0.0!
         Me.Detail.Name = "Detail"
+        '
+        'Label70
+        '
+        CType(Me.Label70,DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label70,DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label70,DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label70,DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label70.Border.RightColor = System.Drawing.Color.Black
+        Me.Label70.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label70.Border.TopColor = System.Drawing.Color.Black
+        Me.Label70.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label70.Height = 0.1968504!
+        Me.Label70.HyperLink = Nothing
+        Me.Label70.Left = 1.049869!
+        Me.Label70.Name = "Label70"
+        Me.Label70.Style = "text-align: center; "
+        Me.Label70.Text = "( S  + S  ) ・ ( Wf' + We' )"
+        Me.Label70.Top = 3.674541!
+        Me.Label70.Width = 1.83727!
         Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()

@@ -508,6 +508,7 @@ Partial Public Class Shityu_6_2_S_TALNENIX
         '
         Me.Detail.ColumnSpacing = 0.0!
         Me.Detail.Name = "Detail"
+        Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()
         Me.InitializeComponentPart5()
@@ -516,4 +517,858 @@ Partial Public Class Shityu_6_2_S_TALNENIX
         Me.InitializeComponentPart8()
     End Sub
 #End Region
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart2()
+        '
+        'Label143
+        '
+        CType(Me.Label143, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label143, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label143, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label143, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label143, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label143, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label143, DataDynamics.ActiveReports.ARControl).Height = 0.1968505!
+        Me.Label143.HyperLink = Nothing
+        CType(Me.Label143, DataDynamics.ActiveReports.ARControl).Left = 5.577427!
+        CType(Me.Label143, DataDynamics.ActiveReports.ARControl).Name = "Label143"
+        Me.Label143.Style = "text-align: left; "
+        Me.Label143.Text = "))  ="
+        CType(Me.Label143, DataDynamics.ActiveReports.ARControl).Top = 0.5249342!
+        CType(Me.Label143, DataDynamics.ActiveReports.ARControl).Width = 0.4593177!
+        '
+        'Label144
+        '
+        CType(Me.Label144, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label144, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label144, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label144, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label144, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label144, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label144, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label144, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label144, DataDynamics.ActiveReports.ARControl).DataField = "SVF2"
+        CType(Me.Label144, DataDynamics.ActiveReports.ARControl).Height = 0.1968505!
+        Me.Label144.HyperLink = Nothing
+        CType(Me.Label144, DataDynamics.ActiveReports.ARControl).Left = 6.036745!
+        CType(Me.Label144, DataDynamics.ActiveReports.ARControl).Name = "Label144"
+        Me.Label144.Style = "text-align: left; "
+        Me.Label144.Text = "0000.00"
+        CType(Me.Label144, DataDynamics.ActiveReports.ARControl).Top = 0.5249342!
+        CType(Me.Label144, DataDynamics.ActiveReports.ARControl).Width = 0.5249346!
+        '
+        'Label3
+        '
+        CType(Me.Label3, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label3, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label3, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label3, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label3, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label3, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label3, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label3, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label3, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label3.HyperLink = Nothing
+        CType(Me.Label3, DataDynamics.ActiveReports.ARControl).Left = 0.3937007!
+        CType(Me.Label3, DataDynamics.ActiveReports.ARControl).Name = "Label3"
+        Me.Label3.Style = "text-align: left; "
+        Me.Label3.Text = "復索側垂直荷重"
+        CType(Me.Label3, DataDynamics.ActiveReports.ARControl).Top = 0.8530182!
+        CType(Me.Label3, DataDynamics.ActiveReports.ARControl).Width = 1.44357!
+        '
+        'Label4
+        '
+        CType(Me.Label4, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label4, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label4, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label4, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label4, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label4, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label4, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label4, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label4, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label4.HyperLink = Nothing
+        CType(Me.Label4, DataDynamics.ActiveReports.ARControl).Left = 0.5905512!
+        CType(Me.Label4, DataDynamics.ActiveReports.ARControl).Name = "Label4"
+        Me.Label4.Style = "ddo-char-set: 128; text-align: center; font-size: 6.75pt; vertical-align: botto" & _
+            "m; "
+        Me.Label4.Text = "f"
+        CType(Me.Label4, DataDynamics.ActiveReports.ARControl).Top = 1.115485!
+        CType(Me.Label4, DataDynamics.ActiveReports.ARControl).Width = 0.06561679!
+        '
+        'Label5
+        '
+        CType(Me.Label5, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label5, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label5, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label5, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label5, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label5, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label5, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label5, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label5, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label5.HyperLink = Nothing
+        CType(Me.Label5, DataDynamics.ActiveReports.ARControl).Left = 0.5249344!
+        CType(Me.Label5, DataDynamics.ActiveReports.ARControl).Name = "Label5"
+        Me.Label5.Style = "text-align: left; "
+        Me.Label5.Text = "V   ="
+        CType(Me.Label5, DataDynamics.ActiveReports.ARControl).Top = 1.115485!
+        CType(Me.Label5, DataDynamics.ActiveReports.ARControl).Width = 0.4593176!
+        '
+        'Label6
+        '
+        CType(Me.Label6, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label6, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label6, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label6, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label6, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label6, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label6, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label6, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label6, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label6.HyperLink = Nothing
+        CType(Me.Label6, DataDynamics.ActiveReports.ARControl).Left = 0.984252!
+        CType(Me.Label6, DataDynamics.ActiveReports.ARControl).Name = "Label6"
+        Me.Label6.Style = "text-align: left; "
+        Me.Label6.Text = "V   + V    ="
+        CType(Me.Label6, DataDynamics.ActiveReports.ARControl).Top = 1.115485!
+        CType(Me.Label6, DataDynamics.ActiveReports.ARControl).Width = 0.9186351!
+        '
+        'Label7
+        '
+        CType(Me.Label7, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label7, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label7, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label7, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label7, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label7, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label7, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label7, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label7, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label7.HyperLink = Nothing
+        CType(Me.Label7, DataDynamics.ActiveReports.ARControl).Left = 0.5905512!
+        CType(Me.Label7, DataDynamics.ActiveReports.ARControl).Name = "Label7"
+        Me.Label7.Style = "ddo-char-set: 128; text-align: center; font-size: 6.75pt; vertical-align: botto" & _
+            "m; "
+        Me.Label7.Text = "f2"
+        CType(Me.Label7, DataDynamics.ActiveReports.ARControl).Top = 0.5249342!
+        CType(Me.Label7, DataDynamics.ActiveReports.ARControl).Width = 0.1312336!
+        '
+        'Label8
+        '
+        CType(Me.Label8, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label8, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label8, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label8, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label8, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label8, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label8, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label8, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label8, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label8.HyperLink = Nothing
+        CType(Me.Label8, DataDynamics.ActiveReports.ARControl).Left = 1.049869!
+        CType(Me.Label8, DataDynamics.ActiveReports.ARControl).Name = "Label8"
+        Me.Label8.Style = "ddo-char-set: 128; text-align: center; font-size: 6.75pt; vertical-align: botto" & _
+            "m; "
+        Me.Label8.Text = "f1"
+        CType(Me.Label8, DataDynamics.ActiveReports.ARControl).Top = 1.115485!
+        CType(Me.Label8, DataDynamics.ActiveReports.ARControl).Width = 0.1312336!
+        '
+        'Label9
+        '
+        CType(Me.Label9, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label9, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label9, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label9, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label9, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label9, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label9, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label9, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label9, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label9.HyperLink = Nothing
+        CType(Me.Label9, DataDynamics.ActiveReports.ARControl).Left = 1.44357!
+        CType(Me.Label9, DataDynamics.ActiveReports.ARControl).Name = "Label9"
+        Me.Label9.Style = "ddo-char-set: 128; text-align: center; font-size: 6.75pt; vertical-align: botto" & _
+            "m; "
+        Me.Label9.Text = "f2"
+        CType(Me.Label9, DataDynamics.ActiveReports.ARControl).Top = 1.115485!
+        CType(Me.Label9, DataDynamics.ActiveReports.ARControl).Width = 0.1312336!
+        '
+        'Label10
+        '
+        CType(Me.Label10, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label10, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label10, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label10, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label10, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label10, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label10, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label10, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label10, DataDynamics.ActiveReports.ARControl).DataField = "SVF2"
+        CType(Me.Label10, DataDynamics.ActiveReports.ARControl).Height = 0.1968505!
+        Me.Label10.HyperLink = Nothing
+        CType(Me.Label10, DataDynamics.ActiveReports.ARControl).Left = 2.624672!
+        CType(Me.Label10, DataDynamics.ActiveReports.ARControl).Name = "Label10"
+        Me.Label10.Style = "text-align: left; "
+        Me.Label10.Text = "0000.00"
+        CType(Me.Label10, DataDynamics.ActiveReports.ARControl).Top = 1.115485!
+        CType(Me.Label10, DataDynamics.ActiveReports.ARControl).Width = 0.5249346!
+        '
+        'Label207
+        '
+        CType(Me.Label207, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label207, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label207, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label207, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label207, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label207, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label207, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label207, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label207, DataDynamics.ActiveReports.ARControl).DataField = "SVF1"
+        CType(Me.Label207, DataDynamics.ActiveReports.ARControl).Height = 0.1968502!
+        Me.Label207.HyperLink = Nothing
+        CType(Me.Label207, DataDynamics.ActiveReports.ARControl).Left = 1.902887!
+        CType(Me.Label207, DataDynamics.ActiveReports.ARControl).Name = "Label207"
+        Me.Label207.Style = "text-align: left; "
+        Me.Label207.Text = "0000.00"
+        CType(Me.Label207, DataDynamics.ActiveReports.ARControl).Top = 1.115485!
+        CType(Me.Label207, DataDynamics.ActiveReports.ARControl).Width = 0.5249344!
+        '
+        'Label165
+        '
+        CType(Me.Label165, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label165, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label165, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label165, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label165, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label165, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label165, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label165, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label165, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label165.HyperLink = Nothing
+        CType(Me.Label165, DataDynamics.ActiveReports.ARControl).Left = 2.427821!
+        CType(Me.Label165, DataDynamics.ActiveReports.ARControl).Name = "Label165"
+        Me.Label165.Style = "text-align: center; "
+        Me.Label165.Text = "+"
+        CType(Me.Label165, DataDynamics.ActiveReports.ARControl).Top = 1.115485!
+        CType(Me.Label165, DataDynamics.ActiveReports.ARControl).Width = 0.1968504!
+        '
+        'Label127
+        '
+        CType(Me.Label127, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label127, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label127, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label127, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label127, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label127, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label127, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label127, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label127, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label127.HyperLink = Nothing
+        CType(Me.Label127, DataDynamics.ActiveReports.ARControl).Left = 3.149606!
+        CType(Me.Label127, DataDynamics.ActiveReports.ARControl).Name = "Label127"
+        Me.Label127.Style = "text-align: left; "
+        Me.Label127.Text = "  ="
+        CType(Me.Label127, DataDynamics.ActiveReports.ARControl).Top = 1.115485!
+        CType(Me.Label127, DataDynamics.ActiveReports.ARControl).Width = 0.3280841!
+        '
+        'Label11
+        '
+        CType(Me.Label11, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label11, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label11, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label11, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label11, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label11, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label11, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label11, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label11, DataDynamics.ActiveReports.ARControl).DataField = "SVF"
+        CType(Me.Label11, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label11.HyperLink = Nothing
+        CType(Me.Label11, DataDynamics.ActiveReports.ARControl).Left = 3.47769!
+        CType(Me.Label11, DataDynamics.ActiveReports.ARControl).Name = "Label11"
+        Me.Label11.Style = "text-align: left; "
+        Me.Label11.Text = "00000.00"
+        CType(Me.Label11, DataDynamics.ActiveReports.ARControl).Top = 1.115485!
+        CType(Me.Label11, DataDynamics.ActiveReports.ARControl).Width = 0.5905513!
+        '
+        'Label208
+        '
+        CType(Me.Label208, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label208, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label208, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label208, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label208, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label208, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label208, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label208, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label208, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label208.HyperLink = Nothing
+        CType(Me.Label208, DataDynamics.ActiveReports.ARControl).Left = 6.627296!
+        CType(Me.Label208, DataDynamics.ActiveReports.ARControl).Name = "Label208"
+        Me.Label208.Style = "text-align: left; "
+        Me.Label208.Text = "(kgf)"
+        CType(Me.Label208, DataDynamics.ActiveReports.ARControl).Top = 0.5249342!
+        CType(Me.Label208, DataDynamics.ActiveReports.ARControl).Width = 0.3280842!
+        '
+        'Label12
+        '
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label12.HyperLink = Nothing
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Left = 4.068242!
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Name = "Label12"
+        Me.Label12.Style = "text-align: left; "
+        Me.Label12.Text = "(kgf)"
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Top = 1.115485!
+        CType(Me.Label12, DataDynamics.ActiveReports.ARControl).Width = 0.3280842!
+        '
+        'Label13
+        '
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label13.HyperLink = Nothing
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Left = 0.2624672!
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Name = "Label13"
+        Me.Label13.Style = "text-align: left; "
+        Me.Label13.Text = "b)暴風時の荷重"
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Top = 1.443569!
+        CType(Me.Label13, DataDynamics.ActiveReports.ARControl).Width = 1.44357!
+        '
+        'Label14
+        '
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label14.HyperLink = Nothing
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Left = 0.3937007!
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Name = "Label14"
+        Me.Label14.Style = "text-align: left; "
+        Me.Label14.Text = "主索分"
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Top = 1.706037!
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Width = 1.44357!
+        '
+        'Label15
+        '
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Height = 0.3937008!
+        Me.Label15.HyperLink = Nothing
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Left = 0.5249344!
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Name = "Label15"
+        Me.Label15.Style = "text-align: left; "
+        Me.Label15.Text = "Vsb  ="
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Top = 1.968504!
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Width = 0.5249344!
+        '
+        'Label22
+        '
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label22.HyperLink = Nothing
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Left = 1.049869!
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Name = "Label22"
+        Me.Label22.Style = "text-align: center; "
+        Me.Label22.Text = "2"
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Top = 2.165354!
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Width = 1.983103!
+        '
+        'Label23
+        '
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Height = 0.1968505!
+        Me.Label23.HyperLink = Nothing
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Left = 1.343586!
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Name = "Label23"
+        Me.Label23.Style = "ddo-char-set: 128; text-align: left; font-size: 6.75pt; vertical-align: bottom; "
+        Me.Label23.Text = "1"
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Top = 1.968504!
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Width = 0.06561688!
+        '
+        'Label24
+        '
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Height = 0.1968505!
+        Me.Label24.HyperLink = Nothing
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Left = 1.661253!
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Name = "Label24"
+        Me.Label24.Style = "ddo-char-set: 128; text-align: left; font-size: 6.75pt; vertical-align: bottom; "
+        Me.Label24.Text = "2"
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Top = 1.968504!
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Width = 0.06561688!
+        '
+        'Label25
+        '
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label25.HyperLink = Nothing
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Left = 3.032972!
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Name = "Label25"
+        Me.Label25.Style = "text-align: center; "
+        Me.Label25.Text = "+"
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Top = 1.968504!
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Width = 0.1968503!
+        '
+        'Label101
+        '
+        CType(Me.Label101, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label101, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label101, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label101, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label101, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label101, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label101, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label101, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label101, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label101.HyperLink = Nothing
+        CType(Me.Label101, DataDynamics.ActiveReports.ARControl).Left = 4.082841!
+        CType(Me.Label101, DataDynamics.ActiveReports.ARControl).Name = "Label101"
+        Me.Label101.Style = "ddo-char-set: 128; text-align: center; font-size: 20.25pt; "
+        Me.Label101.Text = "）"
+        CType(Me.Label101, DataDynamics.ActiveReports.ARControl).Top = 1.968504!
+        CType(Me.Label101, DataDynamics.ActiveReports.ARControl).Width = 0.1312337!
+        '
+        'Label95
+        '
+        CType(Me.Label95, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label95, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label95, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label95, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label95, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label95, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label95, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label95, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label95, DataDynamics.ActiveReports.ARControl).Height = 0.3937006!
+        Me.Label95.HyperLink = Nothing
+        CType(Me.Label95, DataDynamics.ActiveReports.ARControl).Left = 3.229822!
+        CType(Me.Label95, DataDynamics.ActiveReports.ARControl).Name = "Label95"
+        Me.Label95.Style = "ddo-char-set: 128; text-align: right; font-size: 20.25pt; "
+        Me.Label95.Text = "("
+        CType(Me.Label95, DataDynamics.ActiveReports.ARControl).Top = 1.968504!
+        CType(Me.Label95, DataDynamics.ActiveReports.ARControl).Width = 0.1312335!
+        '
+        'Label26
+        '
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label26.HyperLink = Nothing
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Left = 3.361056!
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Name = "Label26"
+        Me.Label26.Style = "text-align: left; "
+        Me.Label26.Text = " S"
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Top = 2.165354!
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Width = 0.2624671!
+        '
+        'Label27
+        '
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label27.HyperLink = Nothing
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Left = 3.361056!
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Name = "Label27"
+        Me.Label27.Style = "text-align: left; "
+        Me.Label27.Text = " h"
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Top = 1.968504!
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Width = 0.2624671!
+        '
+        'Label28
+        '
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label28.HyperLink = Nothing
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Left = 3.820374!
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Name = "Label28"
+        Me.Label28.Style = "text-align: left; "
+        Me.Label28.Text = " h"
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Top = 1.968504!
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Width = 0.2624671!
+        '
+        'Label29
+        '
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label29.HyperLink = Nothing
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Left = 3.820374!
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Name = "Label29"
+        Me.Label29.Style = "text-align: left; "
+        Me.Label29.Text = " S"
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Top = 2.165354!
+        CType(Me.Label29, DataDynamics.ActiveReports.ARControl).Width = 0.2624671!
+        '
+        'Label30
+        '
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label30.HyperLink = Nothing
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Left = 3.623523!
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Name = "Label30"
+        Me.Label30.Style = "text-align: center; "
+        Me.Label30.Text = "+"
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Top = 1.968504!
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Width = 0.1968503!
+        '
+        'Label31
+        '
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Height = 0.1968505!
+        Me.Label31.HyperLink = Nothing
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Left = 3.49229!
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Name = "Label31"
+        Me.Label31.Style = "ddo-char-set: 128; text-align: left; font-size: 6.75pt; vertical-align: bottom; "
+        Me.Label31.Text = "1"
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Top = 2.165354!
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Width = 0.06561688!
+        '
+        'Label32
+        '
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Height = 0.1968505!
+        Me.Label32.HyperLink = Nothing
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Left = 3.951608!
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Name = "Label32"
+        Me.Label32.Style = "ddo-char-set: 128; text-align: left; font-size: 6.75pt; vertical-align: bottom; "
+        Me.Label32.Text = "2"
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Top = 2.165354!
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Width = 0.06561688!
+        '
+        'Label33
+        '
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Height = 0.1968505!
+        Me.Label33.HyperLink = Nothing
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Left = 3.49229!
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Name = "Label33"
+        Me.Label33.Style = "ddo-char-set: 128; text-align: left; font-size: 6.75pt; vertical-align: bottom; "
+        Me.Label33.Text = "1"
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Top = 1.968504!
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Width = 0.06561688!
+        '
+        'Label34
+        '
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Height = 0.1968505!
+        Me.Label34.HyperLink = Nothing
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Left = 3.951608!
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Name = "Label34"
+        Me.Label34.Style = "ddo-char-set: 128; text-align: left; font-size: 6.75pt; vertical-align: bottom; "
+        Me.Label34.Text = "2"
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Top = 1.968504!
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Width = 0.06561688!
+        '
+        'Line2
+        '
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Height = 0.0!
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Left = 1.049869!
+        Me.Line2.LineWeight = 1.0!
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Name = "Line2"
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Top = 2.165354!
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Width = 1.981627!
+        Me.Line2.X1 = 1.049869!
+        Me.Line2.X2 = 3.031496!
+        Me.Line2.Y1 = 2.165354!
+        Me.Line2.Y2 = 2.165354!
+        '
+        'Line3
+        '
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Height = 0.0!
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Left = 3.361056!
+        Me.Line3.LineWeight = 1.0!
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Name = "Line3"
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Top = 2.165354!
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Width = 0.2624669!
+        Me.Line3.X1 = 3.361056!
+        Me.Line3.X2 = 3.623523!
+        Me.Line3.Y1 = 2.165354!
+        Me.Line3.Y2 = 2.165354!
+        '
+        'Line4
+        '
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Height = 0.0!
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Left = 3.820374!
+        Me.Line4.LineWeight = 1.0!
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Name = "Line4"
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Top = 2.165354!
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Width = 0.2624669!
+        Me.Line4.X1 = 3.820374!
+        Me.Line4.X2 = 4.082841!
+        Me.Line4.Y1 = 2.165354!
+        Me.Line4.Y2 = 2.165354!
+        '
+        'Label36
+        '
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label36.HyperLink = Nothing
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Left = 4.214077!
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Name = "Label36"
+        Me.Label36.Style = "text-align: justify; "
+        Me.Label36.Text = "・ ( Hsb + Heb )"
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Top = 1.968504!
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Width = 1.115485!
+        '
+        'Label183
+        '
+        CType(Me.Label183, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label183, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label183, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label183, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label183, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label183, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label183, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label183, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label183, DataDynamics.ActiveReports.ARControl).Height = 0.3937008!
+        Me.Label183.HyperLink = Nothing
+        CType(Me.Label183, DataDynamics.ActiveReports.ARControl).Left = 0.5249344!
+        CType(Me.Label183, DataDynamics.ActiveReports.ARControl).Name = "Label183"
+        Me.Label183.Style = "text-align: left; "
+        Me.Label183.Text = "     ="
+        CType(Me.Label183, DataDynamics.ActiveReports.ARControl).Top = 2.427821!
+        CType(Me.Label183, DataDynamics.ActiveReports.ARControl).Width = 0.5249344!
+        '
+        'Label188
+        '
+        CType(Me.Label188, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label188, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label188, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label188, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label188, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label188, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label188, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label188, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label188, DataDynamics.ActiveReports.ARControl).DataField = "SSW"
+        CType(Me.Label188, DataDynamics.ActiveReports.ARControl).Height = 0.1968502!
+        Me.Label188.HyperLink = Nothing
+        CType(Me.Label188, DataDynamics.ActiveReports.ARControl).Left = 1.115486!
+        CType(Me.Label188, DataDynamics.ActiveReports.ARControl).Name = "Label188"
+        Me.Label188.Style = "text-align: right; "
+        Me.Label188.Text = "000.0"
+        CType(Me.Label188, DataDynamics.ActiveReports.ARControl).Top = 2.427821!
+        CType(Me.Label188, DataDynamics.ActiveReports.ARControl).Width = 0.3937007!
+        '
+        'Label189
+        '
+        CType(Me.Label189,DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label189,DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label189,DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label189,DataDynamics.ActiveReports.ARControl).DataField = "SSO"
+        CType(Me.Label189,DataDynamics.ActiveReports.ARControl).Height = 0.1968503!
+        Me.Label189.HyperLink = Nothing
+        CType(Me.Label189,DataDynamics.ActiveReports.ARControl).Left = 1.706037!
+        CType(Me.Label189,DataDynamics.ActiveReports.ARControl).Name = "Label189"
+        Me.Label189.Style = "text-align: left; "
+        Me.Label189.Text = "000.0"
+        CType(Me.Label189,DataDynamics.ActiveReports.ARControl).Top = 2.427821!
+        CType(Me.Label189,DataDynamics.ActiveReports.ARControl).Width = 0.3937007!
+        CType(Me.Label189, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label189, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label189, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label189, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label189, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        '
+        'Label191
+        '
+        CType(Me.Label191,DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label191,DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label191,DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label191,DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label191,DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label191,DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label191,DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label191,DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label191,DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label191.HyperLink = Nothing
+        CType(Me.Label191,DataDynamics.ActiveReports.ARControl).Left = 2.099737!
+        CType(Me.Label191,DataDynamics.ActiveReports.ARControl).Name = "Label191"
+        Me.Label191.Style = "text-align: left; "
+        Me.Label191.Text = ") × ("
+        CType(Me.Label191,DataDynamics.ActiveReports.ARControl).Top = 2.427821!
+        CType(Me.Label191,DataDynamics.ActiveReports.ARControl).Width = 0.4593175!
+        '
+        'Label192
+        '
+        CType(Me.Label192,DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label192,DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label192,DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label192,DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label192,DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label192,DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label192,DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label192,DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label192,DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label192.HyperLink = Nothing
+        CType(Me.Label192,DataDynamics.ActiveReports.ARControl).Left = 1.509186!
+        CType(Me.Label192,DataDynamics.ActiveReports.ARControl).Name = "Label192"
+        Me.Label192.Style = "text-align: center; "
+        Me.Label192.Text = "+"
+        CType(Me.Label192,DataDynamics.ActiveReports.ARControl).Top = 2.427821!
+        CType(Me.Label192,DataDynamics.ActiveReports.ARControl).Width = 0.1968505!
+        '
+        'Label16
+        '
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Height = 0.1968503!
+        Me.Label16.HyperLink = Nothing
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Left = 1.049869!
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Name = "Label16"
+        Me.Label16.Style = "text-align: center; "
+        Me.Label16.Text = "2"
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Top = 2.624672!
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Width = 3.608924!
+    End Sub
 End Class
