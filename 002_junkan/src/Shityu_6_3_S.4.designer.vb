@@ -349,9 +349,808 @@ Partial Public Class Shityu_6_3_S
         Me.Detail.Height = 10.23622!
         Me.Detail.Name = "Detail"
         Me.Detail.NewPage = DataDynamics.ActiveReports.NewPage.After
+        Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()
         Me.InitializeComponentPart5()
     End Sub
 #End Region
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart2()
+        '
+        'Label3
+        '
+        Me.Label3.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label3.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label3.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label3.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label3.Border.RightColor = System.Drawing.Color.Black
+        Me.Label3.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label3.Border.TopColor = System.Drawing.Color.Black
+        Me.Label3.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label3.Height = 0.1968504!
+        Me.Label3.HyperLink = Nothing
+        Me.Label3.Left = 0.3937007!
+        Me.Label3.Name = "Label3"
+        Me.Label3.Style = "text-align: left; "
+        Me.Label3.Text = "      =  0.199 × ("
+        Me.Label3.Top = 1.115486!
+        Me.Label3.Width = 1.246719!
+        '
+        'Label14
+        '
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Height = 0.1968503!
+        Me.Label14.HyperLink = Nothing
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Left = 3.937008!
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Name = "Label14"
+        Me.Label14.Style = "text-align: left; "
+        Me.Label14.Text = "  ="
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Top = 1.115486!
+        CType(Me.Label14, DataDynamics.ActiveReports.ARControl).Width = 0.3280839!
+        '
+        'Label15
+        '
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).DataField = "SSIGW"
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label15.HyperLink = Nothing
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Left = 4.265092!
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Name = "Label15"
+        Me.Label15.Style = "text-align: left; "
+        Me.Label15.Text = "000.000"
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Top = 1.115486!
+        CType(Me.Label15, DataDynamics.ActiveReports.ARControl).Width = 0.5249343!
+        '
+        'Label16
+        '
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label16.HyperLink = Nothing
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Left = 4.855643!
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Name = "Label16"
+        Me.Label16.Style = "text-align: left; "
+        Me.Label16.Text = "(kN/m)"
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Top = 1.115486!
+        CType(Me.Label16, DataDynamics.ActiveReports.ARControl).Width = 0.5905511!
+        '
+        'Label17
+        '
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label17.HyperLink = Nothing
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Left = 0.984252!
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Name = "Label17"
+        Me.Label17.Style = "text-align: left; "
+        Me.Label17.Text = "( Pw  =  0.199 )"
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Top = 1.377953!
+        CType(Me.Label17, DataDynamics.ActiveReports.ARControl).Width = 1.968504!
+        '
+        'Label163
+        '
+        CType(Me.Label163, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label163, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label163, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label163, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label163, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label163, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label163, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label163, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label163, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label163.HyperLink = Nothing
+        CType(Me.Label163, DataDynamics.ActiveReports.ARControl).Left = 1.668553!
+        CType(Me.Label163, DataDynamics.ActiveReports.ARControl).Name = "Label163"
+        Me.Label163.Style = "ddo-char-set: 128; text-align: right; font-size: 20.25pt; "
+        Me.Label163.Text = "("
+        CType(Me.Label163, DataDynamics.ActiveReports.ARControl).Top = 1.64042!
+        CType(Me.Label163, DataDynamics.ActiveReports.ARControl).Width = 0.1312336!
+        '
+        'Label164
+        '
+        CType(Me.Label164, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label164, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label164, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label164, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label164, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label164, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label164, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label164, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label164, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label164.HyperLink = Nothing
+        CType(Me.Label164, DataDynamics.ActiveReports.ARControl).Left = 2.062254!
+        CType(Me.Label164, DataDynamics.ActiveReports.ARControl).Name = "Label164"
+        Me.Label164.Style = "ddo-char-set: 128; text-align: center; font-size: 20.25pt; "
+        Me.Label164.Text = "）"
+        CType(Me.Label164, DataDynamics.ActiveReports.ARControl).Top = 1.64042!
+        CType(Me.Label164, DataDynamics.ActiveReports.ARControl).Width = 0.1312337!
+        '
+        'Label18
+        '
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label18.HyperLink = Nothing
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Left = 1.799787!
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Name = "Label18"
+        Me.Label18.Style = "text-align: center; "
+        Me.Label18.Text = "2"
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Top = 1.83727!
+        CType(Me.Label18, DataDynamics.ActiveReports.ARControl).Width = 0.2624672!
+        '
+        'Label20
+        '
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label20.HyperLink = Nothing
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Left = 1.799787!
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Name = "Label20"
+        Me.Label20.Style = "text-align: center; "
+        Me.Label20.Text = "θ"
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Top = 1.64042!
+        CType(Me.Label20, DataDynamics.ActiveReports.ARControl).Width = 0.2624672!
+        '
+        'Line1
+        '
+        CType(Me.Line1, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Line1, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line1, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Line1, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line1, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Line1, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line1, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Line1, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line1, DataDynamics.ActiveReports.ARControl).Height = 0!
+        CType(Me.Line1, DataDynamics.ActiveReports.ARControl).Left = 1.799787!
+        Me.Line1.LineWeight = 1.0!
+        CType(Me.Line1, DataDynamics.ActiveReports.ARControl).Name = "Line1"
+        CType(Me.Line1, DataDynamics.ActiveReports.ARControl).Top = 1.83727!
+        CType(Me.Line1, DataDynamics.ActiveReports.ARControl).Width = 0.2624669!
+        Me.Line1.X1 = 1.799787!
+        Me.Line1.X2 = 2.062254!
+        Me.Line1.Y1 = 1.83727!
+        Me.Line1.Y2 = 1.83727!
+        '
+        'Label21
+        '
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label21.HyperLink = Nothing
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Left = 2.193487!
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Name = "Label21"
+        Me.Label21.Style = "text-align: center; "
+        Me.Label21.Text = "+"
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Top = 1.64042!
+        CType(Me.Label21, DataDynamics.ActiveReports.ARControl).Width = 0.1968504!
+        '
+        'Label22
+        '
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label22.HyperLink = Nothing
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Left = 2.390338!
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Name = "Label22"
+        Me.Label22.Style = "text-align: center; "
+        Me.Label22.Text = "2"
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Top = 1.83727!
+        CType(Me.Label22, DataDynamics.ActiveReports.ARControl).Width = 0.7874015!
+        '
+        'Label23
+        '
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Height = 0.1968503!
+        Me.Label23.HyperLink = Nothing
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Left = 2.390338!
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Name = "Label23"
+        Me.Label23.Style = "text-align: center; "
+        Me.Label23.Text = "S  + S"
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Top = 1.64042!
+        CType(Me.Label23, DataDynamics.ActiveReports.ARControl).Width = 0.7874015!
+        '
+        'Label24
+        '
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label24.HyperLink = Nothing
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Left = 2.980889!
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Name = "Label24"
+        Me.Label24.Style = "ddo-char-set: 128; text-align: center; font-size: 6.75pt; vertical-align: bottom; "
+        Me.Label24.Text = "2"
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Top = 1.64042!
+        CType(Me.Label24, DataDynamics.ActiveReports.ARControl).Width = 0.06561681!
+        '
+        'Label25
+        '
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label25.HyperLink = Nothing
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Left = 2.652805!
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Name = "Label25"
+        Me.Label25.Style = "ddo-char-set: 128; text-align: center; font-size: 6.75pt; vertical-align: bottom; "
+        Me.Label25.Text = "1"
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Top = 1.64042!
+        CType(Me.Label25, DataDynamics.ActiveReports.ARControl).Width = 0.06561681!
+        '
+        'Line2
+        '
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Height = 0!
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Left = 2.390338!
+        Me.Line2.LineWeight = 1.0!
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Name = "Line2"
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Top = 1.83727!
+        CType(Me.Line2, DataDynamics.ActiveReports.ARControl).Width = 0.787401!
+        Me.Line2.X1 = 2.390338!
+        Me.Line2.X2 = 3.177739!
+        Me.Line2.Y1 = 1.83727!
+        Me.Line2.Y2 = 1.83727!
+        '
+        'Label26
+        '
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label26.HyperLink = Nothing
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Left = 3.177739!
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Name = "Label26"
+        Me.Label26.Style = "text-align: left; "
+        Me.Label26.Text = "・ ∑Ww"
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Top = 1.64042!
+        CType(Me.Label26, DataDynamics.ActiveReports.ARControl).Width = 0.5249345!
+        '
+        'Label27
+        '
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label27.HyperLink = Nothing
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Left = 0.3937007!
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Name = "Label27"
+        Me.Label27.Style = "text-align: left; "
+        Me.Label27.Text = "      = "
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Top = 2.099737!
+        CType(Me.Label27, DataDynamics.ActiveReports.ARControl).Width = 0.5530677!
+        '
+        'Label28
+        '
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).DataField = "SSIGH"
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label28.HyperLink = Nothing
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Left = 1.274852!
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Name = "Label28"
+        Me.Label28.Style = "text-align: center; "
+        Me.Label28.Text = "000000.00"
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Top = 2.099737!
+        CType(Me.Label28, DataDynamics.ActiveReports.ARControl).Width = 0.6561679!
+        '
+        'Label30
+        '
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label30.HyperLink = Nothing
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Left = 0.9467683!
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Name = "Label30"
+        Me.Label30.Style = "text-align: left; "
+        Me.Label30.Text = "2 ×"
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Top = 2.099737!
+        CType(Me.Label30, DataDynamics.ActiveReports.ARControl).Width = 0.328084!
+        '
+        'Label31
+        '
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label31.HyperLink = Nothing
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Left = 1.93102!
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Name = "Label31"
+        Me.Label31.Style = "text-align: left; "
+        Me.Label31.Text = "× sin"
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Top = 2.099737!
+        CType(Me.Label31, DataDynamics.ActiveReports.ARControl).Width = 0.4593176!
+        '
+        'Label32
+        '
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label32.HyperLink = Nothing
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Left = 2.324721!
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Name = "Label32"
+        Me.Label32.Style = "ddo-char-set: 128; text-align: right; font-size: 20.25pt; "
+        Me.Label32.Text = "("
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Top = 2.099737!
+        CType(Me.Label32, DataDynamics.ActiveReports.ARControl).Width = 0.1312336!
+        '
+        'Label33
+        '
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label33.HyperLink = Nothing
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Left = 2.455955!
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Name = "Label33"
+        Me.Label33.Style = "text-align: center; "
+        Me.Label33.Text = "2"
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Top = 2.296588!
+        CType(Me.Label33, DataDynamics.ActiveReports.ARControl).Width = 0.2624672!
+        '
+        'Label34
+        '
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).DataField = "SSITA"
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label34.HyperLink = Nothing
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Left = 2.455955!
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Name = "Label34"
+        Me.Label34.Style = "text-align: center; "
+        Me.Label34.Text = "00"
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Top = 2.099737!
+        CType(Me.Label34, DataDynamics.ActiveReports.ARControl).Width = 0.2624672!
+        '
+        'Label35
+        '
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label35.HyperLink = Nothing
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Left = 2.849655!
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Name = "Label35"
+        Me.Label35.Style = "text-align: center; "
+        Me.Label35.Text = "+"
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Top = 2.099737!
+        CType(Me.Label35, DataDynamics.ActiveReports.ARControl).Width = 0.1968504!
+        '
+        'Line3
+        '
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Height = 0!
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Left = 2.455955!
+        Me.Line3.LineWeight = 1.0!
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Name = "Line3"
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Top = 2.296588!
+        CType(Me.Line3, DataDynamics.ActiveReports.ARControl).Width = 0.2624667!
+        Me.Line3.X1 = 2.455955!
+        Me.Line3.X2 = 2.718422!
+        Me.Line3.Y1 = 2.296588!
+        Me.Line3.Y2 = 2.296588!
+        '
+        'Label36
+        '
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label36.HyperLink = Nothing
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Left = 2.718422!
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Name = "Label36"
+        Me.Label36.Style = "ddo-char-set: 128; text-align: center; font-size: 20.25pt; "
+        Me.Label36.Text = "）"
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Top = 2.099737!
+        CType(Me.Label36, DataDynamics.ActiveReports.ARControl).Width = 0.1312337!
+        '
+        'Label37
+        '
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Height = 0.1968503!
+        Me.Label37.HyperLink = Nothing
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Left = 3.046506!
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Name = "Label37"
+        Me.Label37.Style = "text-align: center; "
+        Me.Label37.Text = "2"
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Top = 2.296588!
+        CType(Me.Label37, DataDynamics.ActiveReports.ARControl).Width = 0.9842518!
+        '
+        'Label38
+        '
+        CType(Me.Label38, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label38, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label38, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label38, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label38, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label38, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label38, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label38, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label38, DataDynamics.ActiveReports.ARControl).DataField = "SSO"
+        CType(Me.Label38, DataDynamics.ActiveReports.ARControl).Height = 0.1968503!
+        Me.Label38.HyperLink = Nothing
+        CType(Me.Label38, DataDynamics.ActiveReports.ARControl).Left = 3.637057!
+        CType(Me.Label38, DataDynamics.ActiveReports.ARControl).Name = "Label38"
+        Me.Label38.Style = "text-align: left; "
+        Me.Label38.Text = "000.0"
+        CType(Me.Label38, DataDynamics.ActiveReports.ARControl).Top = 2.099737!
+        CType(Me.Label38, DataDynamics.ActiveReports.ARControl).Width = 0.3937007!
+        '
+        'Label39
+        '
+        CType(Me.Label39, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label39, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label39, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label39, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label39, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label39, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label39, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label39, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label39, DataDynamics.ActiveReports.ARControl).DataField = "SSW"
+        CType(Me.Label39, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label39.HyperLink = Nothing
+        CType(Me.Label39, DataDynamics.ActiveReports.ARControl).Left = 3.046506!
+        CType(Me.Label39, DataDynamics.ActiveReports.ARControl).Name = "Label39"
+        Me.Label39.Style = "text-align: right; "
+        Me.Label39.Text = "000.0"
+        CType(Me.Label39, DataDynamics.ActiveReports.ARControl).Top = 2.099737!
+        CType(Me.Label39, DataDynamics.ActiveReports.ARControl).Width = 0.3937007!
+        '
+        'Label40
+        '
+        CType(Me.Label40, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label40, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label40, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label40, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label40, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label40, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label40, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label40, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label40, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label40.HyperLink = Nothing
+        CType(Me.Label40, DataDynamics.ActiveReports.ARControl).Left = 3.440207!
+        CType(Me.Label40, DataDynamics.ActiveReports.ARControl).Name = "Label40"
+        Me.Label40.Style = "text-align: center; "
+        Me.Label40.Text = "+"
+        CType(Me.Label40, DataDynamics.ActiveReports.ARControl).Top = 2.099737!
+        CType(Me.Label40, DataDynamics.ActiveReports.ARControl).Width = 0.1968505!
+        '
+        'Label41
+        '
+        CType(Me.Label41, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label41, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label41, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label41, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label41, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label41, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label41, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label41, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label41, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label41.HyperLink = Nothing
+        CType(Me.Label41, DataDynamics.ActiveReports.ARControl).Left = 4.030757!
+        CType(Me.Label41, DataDynamics.ActiveReports.ARControl).Name = "Label41"
+        Me.Label41.Style = "text-align: center; "
+        Me.Label41.Text = "×"
+        CType(Me.Label41, DataDynamics.ActiveReports.ARControl).Top = 2.099737!
+        CType(Me.Label41, DataDynamics.ActiveReports.ARControl).Width = 0.1968504!
+        '
+        'Line4
+        '
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Height = 0!
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Left = 3.046506!
+        Me.Line4.LineWeight = 1.0!
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Name = "Line4"
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Top = 2.296588!
+        CType(Me.Line4, DataDynamics.ActiveReports.ARControl).Width = 0.984252!
+        Me.Line4.X1 = 3.046506!
+        Me.Line4.X2 = 4.030758!
+        Me.Line4.Y1 = 2.296588!
+        Me.Line4.Y2 = 2.296588!
+        '
+        'Label42
+        '
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).DataField = "SSIGW"
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label42.HyperLink = Nothing
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Left = 4.227608!
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Name = "Label42"
+        Me.Label42.Style = "text-align: center; "
+        Me.Label42.Text = "000.000"
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Top = 2.099737!
+        CType(Me.Label42, DataDynamics.ActiveReports.ARControl).Width = 0.5249345!
+        '
+        'Label43
+        '
+        CType(Me.Label43, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label43, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label43, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label43, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label43, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label43, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label43, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label43, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label43, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label43.HyperLink = Nothing
+        CType(Me.Label43, DataDynamics.ActiveReports.ARControl).Left = 4.752542!
+        CType(Me.Label43, DataDynamics.ActiveReports.ARControl).Name = "Label43"
+        Me.Label43.Style = "text-align: left; "
+        Me.Label43.Text = "  ="
+        CType(Me.Label43, DataDynamics.ActiveReports.ARControl).Top = 2.099737!
+        CType(Me.Label43, DataDynamics.ActiveReports.ARControl).Width = 0.3280839!
+        '
+        'Label44
+        '
+        CType(Me.Label44, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label44, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label44, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label44, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label44, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label44, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label44, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label44, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label44, DataDynamics.ActiveReports.ARControl).DataField = "SHX"
+        CType(Me.Label44, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label44.HyperLink = Nothing
+        CType(Me.Label44, DataDynamics.ActiveReports.ARControl).Left = 5.080625!
+        CType(Me.Label44, DataDynamics.ActiveReports.ARControl).Name = "Label44"
+        Me.Label44.Style = "text-align: center; "
+        Me.Label44.Text = "00000.00"
+        CType(Me.Label44, DataDynamics.ActiveReports.ARControl).Top = 2.099737!
+        CType(Me.Label44, DataDynamics.ActiveReports.ARControl).Width = 0.5905511!
+        '
+        'Label45
+        '
+        CType(Me.Label45, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label45, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label45, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label45, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label45, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label45, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label45, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label45, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label45, DataDynamics.ActiveReports.ARControl).Height = 0.3937007!
+        Me.Label45.HyperLink = Nothing
+        CType(Me.Label45, DataDynamics.ActiveReports.ARControl).Left = 5.736795!
+        CType(Me.Label45, DataDynamics.ActiveReports.ARControl).Name = "Label45"
+        Me.Label45.Style = "text-align: left; "
+        Me.Label45.Text = "(kN)"
+        CType(Me.Label45, DataDynamics.ActiveReports.ARControl).Top = 2.099737!
+        CType(Me.Label45, DataDynamics.ActiveReports.ARControl).Width = 0.4593174!
+        '
+        'Label46
+        '
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label46.HyperLink = Nothing
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Left = 0.2624672!
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Name = "Label46"
+        Me.Label46.Style = "text-align: left; "
+        Me.Label46.Text = "b)暴風時"
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Top = 2.624672!
+        CType(Me.Label46, DataDynamics.ActiveReports.ARControl).Width = 1.44357!
+        '
+        'Label47
+        '
+        CType(Me.Label47, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label47, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label47, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label47, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label47, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label47, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label47, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label47, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label47, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label47.HyperLink = Nothing
+        CType(Me.Label47, DataDynamics.ActiveReports.ARControl).Left = 0.3937007!
+        CType(Me.Label47, DataDynamics.ActiveReports.ARControl).Name = "Label47"
+        Me.Label47.Style = "text-align: left; "
+        Me.Label47.Text = "∑H   =  Hsb + Hfb + 2Heb ="
+        CType(Me.Label47, DataDynamics.ActiveReports.ARControl).Top = 2.887139!
+        CType(Me.Label47, DataDynamics.ActiveReports.ARControl).Width = 1.83727!
+        '
+        'Label123
+        '
+        CType(Me.Label123, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label123, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label123, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label123, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label123, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label123, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label123, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label123, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label123, DataDynamics.ActiveReports.ARControl).DataField = "HBB"
+        CType(Me.Label123, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label123.HyperLink = Nothing
+        CType(Me.Label123, DataDynamics.ActiveReports.ARControl).Left = 2.230971!
+        CType(Me.Label123, DataDynamics.ActiveReports.ARControl).Name = "Label123"
+        Me.Label123.Style = ""
+        Me.Label123.Text = "00000.00"
+        CType(Me.Label123, DataDynamics.ActiveReports.ARControl).Top = 2.887139!
+        CType(Me.Label123, DataDynamics.ActiveReports.ARControl).Width = 0.46!
+        '
+        'Label48
+        '
+        CType(Me.Label48, DataDynamics.ActiveReports.ARControl).Border.BottomColor = System.Drawing.Color.Black
+        CType(Me.Label48, DataDynamics.ActiveReports.ARControl).Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label48, DataDynamics.ActiveReports.ARControl).Border.LeftColor = System.Drawing.Color.Black
+        CType(Me.Label48, DataDynamics.ActiveReports.ARControl).Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label48, DataDynamics.ActiveReports.ARControl).Border.RightColor = System.Drawing.Color.Black
+        CType(Me.Label48, DataDynamics.ActiveReports.ARControl).Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label48, DataDynamics.ActiveReports.ARControl).Border.TopColor = System.Drawing.Color.Black
+        CType(Me.Label48, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        CType(Me.Label48, DataDynamics.ActiveReports.ARControl).DataField = "HBBF"
+        CType(Me.Label48, DataDynamics.ActiveReports.ARControl).Height = 0.1968504!
+        Me.Label48.HyperLink = Nothing
+        CType(Me.Label48, DataDynamics.ActiveReports.ARControl).Left = 2.888373!
+        CType(Me.Label48, DataDynamics.ActiveReports.ARControl).Name = "Label48"
+        Me.Label48.Style = ""
+        Me.Label48.Text = "00000.00"
+        CType(Me.Label48, DataDynamics.ActiveReports.ARControl).Top = 2.887139!
+        CType(Me.Label48, DataDynamics.ActiveReports.ARControl).Width = 0.46!
+        '
+        'Label49
+        '
+        CType(Me.Label49, DataDynamics.ActiveReports.ARControl).DataField = "HBBE"
+    End Sub
 End Class
