@@ -1214,7 +1214,7 @@ Partial Public Class Shityu_6_2_M
         CType(Me.Label76, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
         CType(Me.Label76, DataDynamics.ActiveReports.ARControl).Height = 0.1968505!
         Me.Label76.HyperLink = Nothing
-        CType(Me.Label76, DataDynamics.ActiveReports.ARControl).Left = 1.312336!
+        CType(Me.Label76, DataDynamics.ActiveReports.ARControl).Left = 1.357336!
         CType(Me.Label76, DataDynamics.ActiveReports.ARControl).Name = "Label76"
         Me.Label76.Style = "ddo-char-set: 128; text-align: left; font-size: 6.75pt; vertical-align: bottom; " & _
             ""
@@ -1234,7 +1234,7 @@ Partial Public Class Shityu_6_2_M
         CType(Me.Label77, DataDynamics.ActiveReports.ARControl).Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
         CType(Me.Label77, DataDynamics.ActiveReports.ARControl).Height = 0.1968505!
         Me.Label77.HyperLink = Nothing
-        CType(Me.Label77, DataDynamics.ActiveReports.ARControl).Left = 1.64042!
+        CType(Me.Label77, DataDynamics.ActiveReports.ARControl).Left = 1.68542!
         CType(Me.Label77, DataDynamics.ActiveReports.ARControl).Name = "Label77"
         Me.Label77.Style = "ddo-char-set: 128; text-align: left; font-size: 6.75pt; vertical-align: bottom; " & _
             ""

@@ -555,7 +555,7 @@ Partial Public Class Shityu_6_2_S
         Me.Label70.Style = "text-align: center; "
         Me.Label70.Text = "( S  + S  ) ・ ( Wf' + We' )"
         Me.Label70.Top = 3.674541!
-        Me.Label70.Width = 1.83727!
+        Me.Label70.Width = 1.89727!
         Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()
