@@ -26,8 +26,8 @@ Public Class TopMenuTests
             Dim err As String = p.StandardError.ReadToEnd()
             Assert.True(p.WaitForExit(60000))
             Assert.Equal(1, p.ExitCode)
-            ' Nothing thrown: the process ended at the key check.
-            Assert.Equal("", err.Trim())
+            ' Nothing thrown: the process ended at the key check. (Xlib may warn about the locale.)
+            Assert.DoesNotContain("Exception", err)
         End Using
     End Sub
 
