@@ -1145,6 +1145,7 @@ Partial Public Class Wire_3_2_SI
         Me.Detail.Height = 10.23622!
         Me.Detail.Name = "Detail"
         Me.Detail.NewPage = DataDynamics.ActiveReports.NewPage.After
+        InitializeComponentPart2()
         InitializeComponentPart3()
         InitializeComponentPart4()
         InitializeComponentPart5()
@@ -1397,4 +1398,389 @@ Partial Public Class Wire_3_2_SI
     Friend WithEvents Line36 As DataDynamics.ActiveReports.Line
     Friend WithEvents Line37 As DataDynamics.ActiveReports.Line
     Friend WithEvents Line38 As DataDynamics.ActiveReports.Line
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart2()
+        '
+        'Label30
+        '
+        Me.Label30.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label30.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label30.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label30.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label30.Border.RightColor = System.Drawing.Color.Black
+        Me.Label30.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label30.Border.TopColor = System.Drawing.Color.Black
+        Me.Label30.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label30.Height = 0.1968504!
+        Me.Label30.HyperLink = Nothing
+        Me.Label30.Left = 0.7874015!
+        Me.Label30.Name = "Label30"
+        Me.Label30.Style = "text-align: left; "
+        Me.Label30.Text = "   ="
+        Me.Label30.Top = 1.44357!
+        Me.Label30.Width = 0.3937008!
+        '
+        'Label31
+        '
+        Me.Label31.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label31.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label31.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label31.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label31.Border.RightColor = System.Drawing.Color.Black
+        Me.Label31.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label31.Border.TopColor = System.Drawing.Color.Black
+        Me.Label31.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label31.DataField = "PSakuS"
+        Me.Label31.Height = 0.1968504!
+        Me.Label31.HyperLink = Nothing
+        Me.Label31.Left = 1.181102!
+        Me.Label31.Name = "Label31"
+        Me.Label31.Style = "text-align: left; "
+        Me.Label31.Text = " 000.00"
+        Me.Label31.Top = 1.44357!
+        Me.Label31.Width = 0.5249344!
+        '
+        'Label32
+        '
+        Me.Label32.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label32.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label32.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label32.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label32.Border.RightColor = System.Drawing.Color.Black
+        Me.Label32.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label32.Border.TopColor = System.Drawing.Color.Black
+        Me.Label32.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label32.Height = 0.1968504!
+        Me.Label32.HyperLink = Nothing
+        Me.Label32.Left = 1.771654!
+        Me.Label32.Name = "Label32"
+        Me.Label32.Style = "text-align: left; "
+        Me.Label32.Text = "(kN)"
+        Me.Label32.Top = 1.44357!
+        Me.Label32.Width = 0.5249344!
+        '
+        'Label33
+        '
+        Me.Label33.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label33.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label33.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label33.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label33.Border.RightColor = System.Drawing.Color.Black
+        Me.Label33.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label33.Border.TopColor = System.Drawing.Color.Black
+        Me.Label33.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label33.Height = 0.1968504!
+        Me.Label33.HyperLink = Nothing
+        Me.Label33.Left = 1.181102!
+        Me.Label33.Name = "Label33"
+        Me.Label33.Style = "text-align: left; "
+        Me.Label33.Text = "Wc  ="
+        Me.Label33.Top = 2.624672!
+        Me.Label33.Width = 0.4593176!
+        '
+        'Label34
+        '
+        Me.Label34.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label34.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label34.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label34.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label34.Border.RightColor = System.Drawing.Color.Black
+        Me.Label34.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label34.Border.TopColor = System.Drawing.Color.Black
+        Me.Label34.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label34.Height = 0.1968503!
+        Me.Label34.HyperLink = Nothing
+        Me.Label34.Left = 1.181102!
+        Me.Label34.Name = "Label34"
+        Me.Label34.Style = "text-align: left; "
+        Me.Label34.Text = "P   ="
+        Me.Label34.Top = 1.83727!
+        Me.Label34.Width = 0.4593176!
+        '
+        'Label37
+        '
+        Me.Label37.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label37.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label37.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label37.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label37.Border.RightColor = System.Drawing.Color.Black
+        Me.Label37.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label37.Border.TopColor = System.Drawing.Color.Black
+        Me.Label37.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label37.Height = 0.1968504!
+        Me.Label37.HyperLink = Nothing
+        Me.Label37.Left = 1.64042!
+        Me.Label37.Name = "Label37"
+        Me.Label37.Style = "text-align: left; "
+        Me.Label37.Text = "(搬器荷重)"
+        Me.Label37.Top = 2.427821!
+        Me.Label37.Width = 1.115486!
+        '
+        'Label38
+        '
+        Me.Label38.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label38.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label38.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label38.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label38.Border.RightColor = System.Drawing.Color.Black
+        Me.Label38.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label38.Border.TopColor = System.Drawing.Color.Black
+        Me.Label38.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label38.Height = 0.1968504!
+        Me.Label38.HyperLink = Nothing
+        Me.Label38.Left = 1.181102!
+        Me.Label38.Name = "Label38"
+        Me.Label38.Style = "text-align: left; "
+        Me.Label38.Text = "Pc  ="
+        Me.Label38.Top = 2.230971!
+        Me.Label38.Width = 0.4593176!
+        '
+        'Label39
+        '
+        Me.Label39.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label39.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label39.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label39.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label39.Border.RightColor = System.Drawing.Color.Black
+        Me.Label39.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label39.Border.TopColor = System.Drawing.Color.Black
+        Me.Label39.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label39.Height = 0.1968504!
+        Me.Label39.HyperLink = Nothing
+        Me.Label39.Left = 1.64042!
+        Me.Label39.Name = "Label39"
+        Me.Label39.Style = "text-align: left; "
+        Me.Label39.Text = "(吊荷荷重)"
+        Me.Label39.Top = 2.034121!
+        Me.Label39.Width = 1.181102!
+        '
+        'Label41
+        '
+        Me.Label41.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label41.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label41.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label41.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label41.Border.RightColor = System.Drawing.Color.Black
+        Me.Label41.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label41.Border.TopColor = System.Drawing.Color.Black
+        Me.Label41.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label41.Height = 0.1968503!
+        Me.Label41.HyperLink = Nothing
+        Me.Label41.Left = 1.64042!
+        Me.Label41.Name = "Label41"
+        Me.Label41.Style = "text-align: left; "
+        Me.Label41.Text = "(曳索1m当りの重量)"
+        Me.Label41.Top = 2.821522!
+        Me.Label41.Width = 1.312336!
+        '
+        'Label43
+        '
+        Me.Label43.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label43.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label43.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label43.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label43.Border.RightColor = System.Drawing.Color.Black
+        Me.Label43.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label43.Border.TopColor = System.Drawing.Color.Black
+        Me.Label43.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label43.Height = 0.1979167!
+        Me.Label43.HyperLink = Nothing
+        Me.Label43.Left = 1.246719!
+        Me.Label43.Name = "Label43"
+        Me.Label43.Style = "ddo-char-set: 128; font-size: 6.75pt; vertical-align: bottom; "
+        Me.Label43.Text = "0"
+        Me.Label43.Top = 1.83727!
+        Me.Label43.Width = 0.0625!
+        '
+        'Label46
+        '
+        Me.Label46.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label46.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label46.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label46.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label46.Border.RightColor = System.Drawing.Color.Black
+        Me.Label46.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label46.Border.TopColor = System.Drawing.Color.Black
+        Me.Label46.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label46.Height = 0.3937009!
+        Me.Label46.HyperLink = Nothing
+        Me.Label46.Left = 1.181102!
+        Me.Label46.Name = "Label46"
+        Me.Label46.Style = "text-align: left; "
+        Me.Label46.Text = "ℓk  ="
+        Me.Label46.Top = 3.018373!
+        Me.Label46.Width = 0.4593176!
+        '
+        'Label47
+        '
+        Me.Label47.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label47.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label47.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label47.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label47.Border.RightColor = System.Drawing.Color.Black
+        Me.Label47.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label47.Border.TopColor = System.Drawing.Color.Black
+        Me.Label47.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label47.Height = 0.1968505!
+        Me.Label47.HyperLink = Nothing
+        Me.Label47.Left = 1.64042!
+        Me.Label47.Name = "Label47"
+        Me.Label47.Style = "text-align: center; "
+        Me.Label47.Text = "2"
+        Me.Label47.Top = 3.215223!
+        Me.Label47.Width = 0.1312335!
+        '
+        'Label48
+        '
+        Me.Label48.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label48.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label48.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label48.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label48.Border.RightColor = System.Drawing.Color.Black
+        Me.Label48.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label48.Border.TopColor = System.Drawing.Color.Black
+        Me.Label48.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label48.Height = 0.1968505!
+        Me.Label48.HyperLink = Nothing
+        Me.Label48.Left = 1.64042!
+        Me.Label48.Name = "Label48"
+        Me.Label48.Style = "text-align: center; "
+        Me.Label48.Text = "L"
+        Me.Label48.Top = 3.018373!
+        Me.Label48.Width = 0.1312335!
+        '
+        'Label49
+        '
+        Me.Label49.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label49.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label49.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label49.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label49.Border.RightColor = System.Drawing.Color.Black
+        Me.Label49.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label49.Border.TopColor = System.Drawing.Color.Black
+        Me.Label49.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label49.Height = 0.3937009!
+        Me.Label49.HyperLink = Nothing
+        Me.Label49.Left = 1.771654!
+        Me.Label49.Name = "Label49"
+        Me.Label49.Style = "text-align: left; "
+        Me.Label49.Text = "  ="
+        Me.Label49.Top = 3.018373!
+        Me.Label49.Width = 0.328084!
+        '
+        'Label50
+        '
+        Me.Label50.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label50.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label50.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label50.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label50.Border.RightColor = System.Drawing.Color.Black
+        Me.Label50.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label50.Border.TopColor = System.Drawing.Color.Black
+        Me.Label50.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label50.Height = 0.1968504!
+        Me.Label50.HyperLink = Nothing
+        Me.Label50.Left = 1.181102!
+        Me.Label50.Name = "Label50"
+        Me.Label50.Style = "text-align: left; "
+        Me.Label50.Text = "Wp  ="
+        Me.Label50.Top = 3.608924!
+        Me.Label50.Width = 0.4593176!
+        '
+        'Label51
+        '
+        Me.Label51.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label51.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label51.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label51.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label51.Border.RightColor = System.Drawing.Color.Black
+        Me.Label51.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label51.Border.TopColor = System.Drawing.Color.Black
+        Me.Label51.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label51.Height = 0.1968504!
+        Me.Label51.HyperLink = Nothing
+        Me.Label51.Left = 1.64042!
+        Me.Label51.Name = "Label51"
+        Me.Label51.Style = "text-align: left; "
+        Me.Label51.Text = "0.166 (kN/m  )"
+        Me.Label51.Top = 3.608924!
+        Me.Label51.Width = 1.948901!
+        '
+        'Label52
+        '
+        Me.Label52.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label52.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label52.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label52.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label52.Border.RightColor = System.Drawing.Color.Black
+        Me.Label52.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label52.Border.TopColor = System.Drawing.Color.Black
+        Me.Label52.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label52.Height = 0.1968504!
+        Me.Label52.HyperLink = Nothing
+        Me.Label52.Left = 1.64042!
+        Me.Label52.Name = "Label52"
+        Me.Label52.Style = "text-align: left; "
+        Me.Label52.Text = "(搬器にかかる曳索の長さ)"
+        Me.Label52.Top = 3.412073!
+        Me.Label52.Width = 1.968504!
+        '
+        'Label53
+        '
+        Me.Label53.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label53.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label53.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label53.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label53.Border.RightColor = System.Drawing.Color.Black
+        Me.Label53.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label53.Border.TopColor = System.Drawing.Color.Black
+        Me.Label53.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label53.Height = 0.1968504!
+        Me.Label53.HyperLink = Nothing
+        Me.Label53.Left = 1.181102!
+        Me.Label53.Name = "Label53"
+        Me.Label53.Style = "text-align: left; "
+        Me.Label53.Text = "Ap  ="
+        Me.Label53.Top = 4.002625!
+        Me.Label53.Width = 0.4593176!
+        '
+        'Label54
+        '
+        Me.Label54.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label54.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label54.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label54.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label54.Border.RightColor = System.Drawing.Color.Black
+        Me.Label54.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label54.Border.TopColor = System.Drawing.Color.Black
+        Me.Label54.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label54.Height = 0.1968504!
+        Me.Label54.HyperLink = Nothing
+        Me.Label54.Left = 1.64042!
+        Me.Label54.Name = "Label54"
+        Me.Label54.Style = "text-align: left; "
+        Me.Label54.Text = "(吊荷風荷重)"
+        Me.Label54.Top = 3.805774!
+        Me.Label54.Width = 1.968504!
+        '
+        'Label55
+        '
+        Me.Label55.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label55.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label55.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label55.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label55.Border.RightColor = System.Drawing.Color.Black
+        Me.Label55.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label55.Border.TopColor = System.Drawing.Color.Black
+        Me.Label55.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label55.Height = 0.1968505!
+        Me.Label55.HyperLink = Nothing
+        Me.Label55.Left = 1.64042!
+        Me.Label55.Name = "Label55"
+        Me.Label55.Style = "text-align: left; "
+        Me.Label55.Text = "P  ・ 0.1  ="
+        Me.Label55.Top = 4.002625!
+        Me.Label55.Width = 0.9842519!
+    End Sub
 End Class

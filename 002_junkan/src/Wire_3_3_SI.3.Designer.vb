@@ -741,6 +741,7 @@ Partial Public Class Wire_3_3_SI
         Me.Label74.Border.RightColor = System.Drawing.Color.Black
         Me.Label74.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
         Me.Label74.Border.TopColor = System.Drawing.Color.Black
+        InitializeComponentPart2()
         InitializeComponentPart3()
         InitializeComponentPart4()
         InitializeComponentPart5()

@@ -751,6 +751,330 @@ Partial Public Class Wire_3_3_TALNENIX
         InitializeComponentPart6()
         InitializeComponentPart7()
         '
+        'Label218
+        '
+        Me.Label218.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label218.Border.RightColor = System.Drawing.Color.Black
+        Me.Label218.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label218.Border.TopColor = System.Drawing.Color.Black
+        Me.Label218.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label218.DataField = "Ed"
+        Me.Label218.Height = 0.3937008!
+        Me.Label218.HyperLink = Nothing
+        Me.Label218.Left = 4.855643!
+        Me.Label218.Name = "Label218"
+        Me.Label218.Style = "text-align: left; "
+        Me.Label218.Text = "00.000"
+        Me.Label218.Top = 9.84252!
+        Me.Label218.Width = 0.5082839!
+        '
+        'Label220
+        '
+        Me.Label220.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label220.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label220.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label220.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label220.Border.RightColor = System.Drawing.Color.Black
+        Me.Label220.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label220.Border.TopColor = System.Drawing.Color.Black
+        Me.Label220.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label220.Height = 0.1968504!
+        Me.Label220.HyperLink = Nothing
+        Me.Label220.Left = 4.527559!
+        Me.Label220.Name = "Label220"
+        Me.Label220.Style = "ddo-char-set: 128; text-align: left; font-size: 6.75pt; vertical-align: top; "
+        Me.Label220.Text = "2"
+        Me.Label220.Top = 4.068242!
+        Me.Label220.Width = 0.06561681!
+        '
+        'Label221
+        '
+        Me.Label221.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label221.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label221.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label221.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label221.Border.RightColor = System.Drawing.Color.Black
+        Me.Label221.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label221.Border.TopColor = System.Drawing.Color.Black
+        Me.Label221.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label221.Height = 0.1968504!
+        Me.Label221.HyperLink = Nothing
+        Me.Label221.Left = 1.902887!
+        Me.Label221.Name = "Label221"
+        Me.Label221.Style = "ddo-char-set: 128; text-align: left; font-size: 6.75pt; vertical-align: top; "
+        Me.Label221.Text = "2"
+        Me.Label221.Top = 4.068242!
+        Me.Label221.Width = 0.06561681!
+        '
+        'Line2
+        '
+        Me.Line2.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line2.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line2.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line2.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line2.Border.RightColor = System.Drawing.Color.Black
+        Me.Line2.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line2.Border.TopColor = System.Drawing.Color.Black
+        Me.Line2.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line2.Height = 0.0!
+        Me.Line2.Left = 1.181102!
+        Me.Line2.LineWeight = 1.0!
+        Me.Line2.Name = "Line2"
+        Me.Line2.Top = 4.068242!
+        Me.Line2.Width = 0.7874019!
+        Me.Line2.X1 = 1.181102!
+        Me.Line2.X2 = 1.968504!
+        Me.Line2.Y1 = 4.068242!
+        Me.Line2.Y2 = 4.068242!
+        '
+        'Label222
+        '
+        Me.Label222.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label222.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label222.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label222.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label222.Border.RightColor = System.Drawing.Color.Black
+        Me.Label222.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label222.Border.TopColor = System.Drawing.Color.Black
+        Me.Label222.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label222.Height = 0.1968506!
+        Me.Label222.HyperLink = Nothing
+        Me.Label222.Left = 1.902887!
+        Me.Label222.Name = "Label222"
+        Me.Label222.Style = "ddo-char-set: 128; text-align: left; font-size: 6.75pt; vertical-align: bottom; "
+        Me.Label222.Text = "1"
+        Me.Label222.Top = 5.446194!
+        Me.Label222.Width = 0.06561673!
+        '
+        'Line7
+        '
+        Me.Line7.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line7.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line7.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line7.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line7.Border.RightColor = System.Drawing.Color.Black
+        Me.Line7.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line7.Border.TopColor = System.Drawing.Color.Black
+        Me.Line7.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line7.Height = 0.0!
+        Me.Line7.Left = 1.049869!
+        Me.Line7.LineWeight = 1.0!
+        Me.Line7.Name = "Line7"
+        Me.Line7.Top = 5.446194!
+        Me.Line7.Width = 1.509186!
+        Me.Line7.X1 = 1.049869!
+        Me.Line7.X2 = 2.559055!
+        Me.Line7.Y1 = 5.446194!
+        Me.Line7.Y2 = 5.446194!
+        '
+        'Line45
+        '
+        Me.Line45.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line45.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line45.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line45.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line45.Border.RightColor = System.Drawing.Color.Black
+        Me.Line45.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line45.Border.TopColor = System.Drawing.Color.Black
+        Me.Line45.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line45.Height = 0.0!
+        Me.Line45.Left = 1.377953!
+        Me.Line45.LineWeight = 1.0!
+        Me.Line45.Name = "Line45"
+        Me.Line45.Top = 0.2624672!
+        Me.Line45.Width = 4.790026!
+        Me.Line45.X1 = 1.377953!
+        Me.Line45.X2 = 6.167979!
+        Me.Line45.Y1 = 0.2624672!
+        Me.Line45.Y2 = 0.2624672!
+        '
+        'Line46
+        '
+        Me.Line46.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line46.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line46.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line46.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line46.Border.RightColor = System.Drawing.Color.Black
+        Me.Line46.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line46.Border.TopColor = System.Drawing.Color.Black
+        Me.Line46.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line46.Height = 0.0!
+        Me.Line46.Left = 1.377953!
+        Me.Line46.LineWeight = 1.0!
+        Me.Line46.Name = "Line46"
+        Me.Line46.Top = 0.5249344!
+        Me.Line46.Width = 4.002624!
+        Me.Line46.X1 = 1.377953!
+        Me.Line46.X2 = 5.380577!
+        Me.Line46.Y1 = 0.5249344!
+        Me.Line46.Y2 = 0.5249344!
+        '
+        'Line47
+        '
+        Me.Line47.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line47.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line47.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line47.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line47.Border.RightColor = System.Drawing.Color.Black
+        Me.Line47.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line47.Border.TopColor = System.Drawing.Color.Black
+        Me.Line47.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line47.Height = 0.0!
+        Me.Line47.Left = 1.377953!
+        Me.Line47.LineWeight = 1.0!
+        Me.Line47.Name = "Line47"
+        Me.Line47.Top = 0.7874016!
+        Me.Line47.Width = 4.068241!
+        Me.Line47.X1 = 1.377953!
+        Me.Line47.X2 = 5.446194!
+        Me.Line47.Y1 = 0.7874016!
+        Me.Line47.Y2 = 0.7874016!
+        '
+        'Line53
+        '
+        Me.Line53.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line53.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line53.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line53.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line53.Border.RightColor = System.Drawing.Color.Black
+        Me.Line53.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line53.Border.TopColor = System.Drawing.Color.Black
+        Me.Line53.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line53.Height = 0.1666682!
+        Me.Line53.Left = 1.339659!
+        Me.Line53.LineWeight = 1.0!
+        Me.Line53.Name = "Line53"
+        Me.Line53.Top = 0.5328083!
+        Me.Line53.Width = 0.04166603!
+        Me.Line53.X1 = 1.381325!
+        Me.Line53.X2 = 1.339659!
+        Me.Line53.Y1 = 0.5328083!
+        Me.Line53.Y2 = 0.6994765!
+        '
+        'Line54
+        '
+        Me.Line54.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line54.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line54.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line54.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line54.Border.RightColor = System.Drawing.Color.Black
+        Me.Line54.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line54.Border.TopColor = System.Drawing.Color.Black
+        Me.Line54.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line54.Height = 0.04166895!
+        Me.Line54.Left = 1.324036!
+        Me.Line54.LineWeight = 1.0!
+        Me.Line54.Name = "Line54"
+        Me.Line54.Top = 0.6734384!
+        Me.Line54.Width = 0.015625!
+        Me.Line54.X1 = 1.324036!
+        Me.Line54.X2 = 1.339661!
+        Me.Line54.Y1 = 0.6734384!
+        Me.Line54.Y2 = 0.7151073!
+        '
+        'Line55
+        '
+        Me.Line55.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line55.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line55.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line55.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line55.Border.RightColor = System.Drawing.Color.Black
+        Me.Line55.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line55.Border.TopColor = System.Drawing.Color.Black
+        Me.Line55.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line55.Height = 0.02371049!
+        Me.Line55.Left = 1.312419!
+        Me.Line55.LineWeight = 1.0!
+        Me.Line55.Name = "Line55"
+        Me.Line55.Top = 0.6717587!
+        Me.Line55.Width = 0.01264095!
+        Me.Line55.X1 = 1.312419!
+        Me.Line55.X2 = 1.32506!
+        Me.Line55.Y1 = 0.6954692!
+        Me.Line55.Y2 = 0.6717587!
+        '
+        'Line56
+        '
+        Me.Line56.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line56.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line56.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line56.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line56.Border.RightColor = System.Drawing.Color.Black
+        Me.Line56.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line56.Border.TopColor = System.Drawing.Color.Black
+        Me.Line56.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line56.Height = 0.02371052!
+        Me.Line56.Left = 1.312419!
+        Me.Line56.LineWeight = 1.0!
+        Me.Line56.Name = "Line56"
+        Me.Line56.Top = 0.411342!
+        Me.Line56.Width = 0.01264095!
+        Me.Line56.X1 = 1.312419!
+        Me.Line56.X2 = 1.32506!
+        Me.Line56.Y1 = 0.4350525!
+        Me.Line56.Y2 = 0.411342!
+        '
+        'Line57
+        '
+        Me.Line57.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line57.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line57.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line57.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line57.Border.RightColor = System.Drawing.Color.Black
+        Me.Line57.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line57.Border.TopColor = System.Drawing.Color.Black
+        Me.Line57.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line57.Height = 0.04166889!
+        Me.Line57.Left = 1.324036!
+        Me.Line57.LineWeight = 1.0!
+        Me.Line57.Name = "Line57"
+        Me.Line57.Top = 0.4130217!
+        Me.Line57.Width = 0.015625!
+        Me.Line57.X1 = 1.324036!
+        Me.Line57.X2 = 1.339661!
+        Me.Line57.Y1 = 0.4130217!
+        Me.Line57.Y2 = 0.4546906!
+        '
+        'Line58
+        '
+        Me.Line58.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line58.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line58.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line58.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line58.Border.RightColor = System.Drawing.Color.Black
+        Me.Line58.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line58.Border.TopColor = System.Drawing.Color.Black
+        Me.Line58.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line58.Height = 0.1666683!
+        Me.Line58.Left = 1.339659!
+        Me.Line58.LineWeight = 1.0!
+        Me.Line58.Name = "Line58"
+        Me.Line58.Top = 0.2723916!
+        Me.Line58.Width = 0.04166603!
+        Me.Line58.X1 = 1.381325!
+        Me.Line58.X2 = 1.339659!
+        Me.Line58.Y1 = 0.2723916!
+        Me.Line58.Y2 = 0.4390599!
+        '
+        'Label149
+        '
+        Me.Label149.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label149.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label149.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label149.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label149.Border.RightColor = System.Drawing.Color.Black
+        Me.Label149.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label149.Border.TopColor = System.Drawing.Color.Black
+        Me.Label149.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label149.Height = 0.1968506!
+        Me.Label149.HyperLink = Nothing
+        Me.Label149.Left = 2.362205!
+        Me.Label149.Name = "Label149"
+        Me.Label149.Style = "text-align: center; "
+        Me.Label149.Text = "("
+        Me.Label149.Top = 6.036745!
+        Me.Label149.Width = 0.1312336!
+        '
         'Wire_3_3_TALNENIX
         '
         Me.MasterReport = False

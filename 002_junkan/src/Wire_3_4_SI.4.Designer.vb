@@ -341,6 +341,22 @@ Partial Public Class Wire_3_4_SI
         Me.Detail.Height = 10.23622!
         Me.Detail.Name = "Detail"
         Me.Detail.NewPage = DataDynamics.ActiveReports.NewPage.After
+        '
+        'Label134
+        '
+        Me.Label134.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.Label134.Border.RightColor = System.Drawing.Color.Black
+        Me.Label134.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.Label134.Border.TopColor = System.Drawing.Color.Black
+        Me.Label134.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.Label134.Height = 0.2624671!
+        Me.Label134.HyperLink = Nothing
+        Me.Label134.Left = 0.7874015!
+        Me.Label134.Name = "Label134"
+        Me.Label134.Style = "text-align: center; "
+        Me.Label134.Text = "0.22 ～ 0.29"
+        Me.Label134.Top = 8.530184!
+        Me.Label134.Width = 1.574803!
         InitializeComponentPart2()
         InitializeComponentPart3()
         InitializeComponentPart4()
