@@ -498,6 +498,7 @@ Partial Public Class Wire_3_5_SI
         Me.Detail.Height = 10.23622!
         Me.Detail.Name = "Detail"
         Me.Detail.NewPage = DataDynamics.ActiveReports.NewPage.After
+        InitializeComponentPart2()
         InitializeComponentPart3()
         InitializeComponentPart4()
         InitializeComponentPart5()

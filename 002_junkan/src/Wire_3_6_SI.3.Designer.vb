@@ -751,6 +751,7 @@ Partial Public Class Wire_3_6_SI
         Me.Label39.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
         Me.Label39.Border.RightColor = System.Drawing.Color.Black
         Me.Label39.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()
         Me.InitializeComponentPart5()

@@ -750,6 +750,7 @@ Partial Public Class Wire_3_7_TALNENIX
         Me.Label108.HyperLink = Nothing
         Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
+        Me.InitializeComponentPart4()
         Me.InitializeComponentPart6()
         Me.InitializeComponentPart7()
     End Sub

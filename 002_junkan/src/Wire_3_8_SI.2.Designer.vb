@@ -754,6 +754,7 @@ Partial Public Class Wire_3_8_SI
         InitializeComponentPart4()
         InitializeComponentPart5()
         InitializeComponentPart6()
+        InitializeComponentPart7()
         InitializeComponentPart8()
     End Sub
 
