@@ -510,6 +510,7 @@ Partial Public Class Wire_4_1_SI
         Me.Detail.Name = "Detail"
         Me.Detail.NewPage = DataDynamics.ActiveReports.NewPage.After
         Me.InitializeComponentPart2()
+        Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()
         Me.InitializeComponentPart5()
     End Sub
@@ -1190,4 +1191,465 @@ Partial Public Class Wire_4_1_SI
     End Sub
 
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart3()
+        '
+        'Label65
+        '
+        Me.Label65.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label65.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label65.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label65.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label65.Border.RightColor = System.Drawing.Color.Black
+        Me.Label65.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label65.Border.TopColor = System.Drawing.Color.Black
+        Me.Label65.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label65.Height = 0.3937008!
+        Me.Label65.HyperLink = Nothing
+        Me.Label65.Left = 5.11811!
+        Me.Label65.Name = "Label65"
+        Me.Label65.Style = "text-align: left; "
+        Me.Label65.Text = "  ="
+        Me.Label65.Top = 4.133858!
+        Me.Label65.Width = 0.3280839!
+        '
+        'Label66
+        '
+        Me.Label66.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label66.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label66.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label66.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label66.Border.RightColor = System.Drawing.Color.Black
+        Me.Label66.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label66.Border.TopColor = System.Drawing.Color.Black
+        Me.Label66.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label66.DataField = "Fai0"
+        Me.Label66.Height = 0.3937007!
+        Me.Label66.HyperLink = Nothing
+        Me.Label66.Left = 5.446194!
+        Me.Label66.Name = "Label66"
+        Me.Label66.Style = "text-align: left; "
+        Me.Label66.Text = "000.00"
+        Me.Label66.Top = 4.133858!
+        Me.Label66.Width = 0.5249344!
+        '
+        'Label67
+        '
+        Me.Label67.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label67.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label67.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label67.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label67.Border.RightColor = System.Drawing.Color.Black
+        Me.Label67.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label67.Border.TopColor = System.Drawing.Color.Black
+        Me.Label67.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label67.Height = 0.1968504!
+        Me.Label67.HyperLink = Nothing
+        Me.Label67.Left = 0.3937007!
+        Me.Label67.Name = "Label67"
+        Me.Label67.Style = "text-align: left; "
+        Me.Label67.Text = "a)無負荷時の高支持点張力の算出"
+        Me.Label67.Top = 0.9186351!
+        Me.Label67.Width = 3.346457!
+        '
+        'Label68
+        '
+        Me.Label68.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label68.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label68.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label68.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label68.Border.RightColor = System.Drawing.Color.Black
+        Me.Label68.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label68.Border.TopColor = System.Drawing.Color.Black
+        Me.Label68.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label68.Height = 0.1968504!
+        Me.Label68.HyperLink = Nothing
+        Me.Label68.Left = 0.3937007!
+        Me.Label68.Name = "Label68"
+        Me.Label68.Style = "text-align: left; "
+        Me.Label68.Text = "b)風荷重を考慮した復索の合成単位長荷重"
+        Me.Label68.Top = 5.11811!
+        Me.Label68.Width = 3.346457!
+        '
+        'Label69
+        '
+        Me.Label69.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label69.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label69.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label69.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label69.Border.RightColor = System.Drawing.Color.Black
+        Me.Label69.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label69.Border.TopColor = System.Drawing.Color.Black
+        Me.Label69.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label69.Height = 0.1968504!
+        Me.Label69.HyperLink = Nothing
+        Me.Label69.Left = 0.5249344!
+        Me.Label69.Name = "Label69"
+        Me.Label69.Style = "text-align: left; "
+        Me.Label69.Text = "ⅰ)復索強度検討用"
+        Me.Label69.Top = 5.31496!
+        Me.Label69.Width = 3.346457!
+        '
+        'Label71
+        '
+        Me.Label71.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label71.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label71.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label71.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label71.Border.RightColor = System.Drawing.Color.Black
+        Me.Label71.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label71.Border.TopColor = System.Drawing.Color.Black
+        Me.Label71.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label71.Height = 0.1968505!
+        Me.Label71.HyperLink = Nothing
+        Me.Label71.Left = 0.656168!
+        Me.Label71.Name = "Label71"
+        Me.Label71.Style = "text-align: left; "
+        Me.Label71.Text = "W  =  "
+        Me.Label71.Top = 5.577427!
+        Me.Label71.Width = 0.3937007!
+        '
+        'Label72
+        '
+        Me.Label72.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label72.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label72.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label72.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label72.Border.RightColor = System.Drawing.Color.Black
+        Me.Label72.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label72.Border.TopColor = System.Drawing.Color.Black
+        Me.Label72.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label72.Height = 0.1979167!
+        Me.Label72.HyperLink = Nothing
+        Me.Label72.Left = 0.7217848!
+        Me.Label72.Name = "Label72"
+        Me.Label72.Style = "ddo-char-set: 128; font-size: 6.75pt; vertical-align: bottom; "
+        Me.Label72.Text = "2"
+        Me.Label72.Top = 5.577427!
+        Me.Label72.Width = 0.07291666!
+        '
+        'Label73
+        '
+        Me.Label73.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label73.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label73.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label73.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label73.Border.RightColor = System.Drawing.Color.Black
+        Me.Label73.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label73.Border.TopColor = System.Drawing.Color.Black
+        Me.Label73.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label73.Height = 0.1968505!
+        Me.Label73.HyperLink = Nothing
+        Me.Label73.Left = 1.181102!
+        Me.Label73.Name = "Label73"
+        Me.Label73.Style = "text-align: left; "
+        Me.Label73.Text = "W   + ( Pw ・ Df ・ 10   )"
+        Me.Label73.Top = 5.577427!
+        Me.Label73.Width = 1.706037!
+        '
+        'Label74
+        '
+        Me.Label74.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label74.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label74.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label74.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label74.Border.RightColor = System.Drawing.Color.Black
+        Me.Label74.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label74.Border.TopColor = System.Drawing.Color.Black
+        Me.Label74.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label74.Height = 0.1979167!
+        Me.Label74.HyperLink = Nothing
+        Me.Label74.Left = 1.246719!
+        Me.Label74.Name = "Label74"
+        Me.Label74.Style = "ddo-char-set: 128; font-size: 6.75pt; vertical-align: bottom; "
+        Me.Label74.Text = "0"
+        Me.Label74.Top = 5.577427!
+        Me.Label74.Width = 0.07291666!
+        '
+        'Label75
+        '
+        Me.Label75.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label75.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label75.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label75.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label75.Border.RightColor = System.Drawing.Color.Black
+        Me.Label75.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label75.Border.TopColor = System.Drawing.Color.Black
+        Me.Label75.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label75.Height = 0.1979167!
+        Me.Label75.HyperLink = Nothing
+        Me.Label75.Left = 1.312336!
+        Me.Label75.Name = "Label75"
+        Me.Label75.Style = "ddo-char-set: 128; font-size: 6.75pt; vertical-align: top; "
+        Me.Label75.Text = "2"
+        Me.Label75.Top = 5.577427!
+        Me.Label75.Width = 0.07291666!
+        '
+        'Label76
+        '
+        Me.Label76.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label76.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label76.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label76.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label76.Border.RightColor = System.Drawing.Color.Black
+        Me.Label76.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label76.Border.TopColor = System.Drawing.Color.Black
+        Me.Label76.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label76.Height = 0.1968505!
+        Me.Label76.HyperLink = Nothing
+        Me.Label76.Left = 2.559055!
+        Me.Label76.Name = "Label76"
+        Me.Label76.Style = "ddo-char-set: 128; font-size: 6.75pt; vertical-align: top; "
+        Me.Label76.Text = "-3"
+        Me.Label76.Top = 5.577427!
+        Me.Label76.Width = 0.1312336!
+        '
+        'Label77
+        '
+        Me.Label77.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label77.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label77.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label77.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label77.Border.RightColor = System.Drawing.Color.Black
+        Me.Label77.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label77.Border.TopColor = System.Drawing.Color.Black
+        Me.Label77.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label77.Height = 0.1979167!
+        Me.Label77.HyperLink = Nothing
+        Me.Label77.Left = 2.821522!
+        Me.Label77.Name = "Label77"
+        Me.Label77.Style = "ddo-char-set: 128; font-size: 6.75pt; vertical-align: top; "
+        Me.Label77.Text = "2"
+        Me.Label77.Top = 5.577427!
+        Me.Label77.Width = 0.07291666!
+        '
+        'Label78
+        '
+        Me.Label78.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label78.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label78.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label78.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label78.Border.RightColor = System.Drawing.Color.Black
+        Me.Label78.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label78.Border.TopColor = System.Drawing.Color.Black
+        Me.Label78.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label78.Height = 0.1968505!
+        Me.Label78.HyperLink = Nothing
+        Me.Label78.Left = 2.887139!
+        Me.Label78.Name = "Label78"
+        Me.Label78.Style = "text-align: left; "
+        Me.Label78.Text = "  ="
+        Me.Label78.Top = 5.577427!
+        Me.Label78.Width = 0.328084!
+        '
+        'Label83
+        '
+        Me.Label83.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label83.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label83.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label83.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label83.Border.RightColor = System.Drawing.Color.Black
+        Me.Label83.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label83.Border.TopColor = System.Drawing.Color.Black
+        Me.Label83.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label83.Height = 0.1968505!
+        Me.Label83.HyperLink = Nothing
+        Me.Label83.Left = 3.937008!
+        Me.Label83.Name = "Label83"
+        Me.Label83.Style = "text-align: left; "
+        Me.Label83.Text = " + ( 0.199 ×"
+        Me.Label83.Top = 5.577427!
+        Me.Label83.Width = 0.9186351!
+        '
+        'Label84
+        '
+        Me.Label84.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label84.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label84.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label84.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label84.Border.RightColor = System.Drawing.Color.Black
+        Me.Label84.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label84.Border.TopColor = System.Drawing.Color.Black
+        Me.Label84.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label84.DataField = "Df"
+        Me.Label84.Height = 0.1968505!
+        Me.Label84.HyperLink = Nothing
+        Me.Label84.Left = 4.855643!
+        Me.Label84.Name = "Label84"
+        Me.Label84.Style = "text-align: center; "
+        Me.Label84.Text = "00.0"
+        Me.Label84.Top = 5.577427!
+        Me.Label84.Width = 0.328084!
+        '
+        'Label85
+        '
+        Me.Label85.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label85.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label85.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label85.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label85.Border.RightColor = System.Drawing.Color.Black
+        Me.Label85.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label85.Border.TopColor = System.Drawing.Color.Black
+        Me.Label85.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label85.Height = 0.1968504!
+        Me.Label85.HyperLink = Nothing
+        Me.Label85.Left = 5.183727!
+        Me.Label85.Name = "Label85"
+        Me.Label85.Style = "text-align: center; "
+        Me.Label85.Text = "× 10"
+        Me.Label85.Top = 5.577427!
+        Me.Label85.Width = 0.3937007!
+        '
+        'Label86
+        '
+        Me.Label86.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label86.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label86.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label86.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label86.Border.RightColor = System.Drawing.Color.Black
+        Me.Label86.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label86.Border.TopColor = System.Drawing.Color.Black
+        Me.Label86.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label86.Height = 0.1968504!
+        Me.Label86.HyperLink = Nothing
+        Me.Label86.Left = 5.511811!
+        Me.Label86.Name = "Label86"
+        Me.Label86.Style = "ddo-char-set: 128; text-align: center; font-size: 6.75pt; vertical-align: top; "
+        Me.Label86.Text = "-3"
+        Me.Label86.Top = 5.577427!
+        Me.Label86.Width = 0.1312337!
+        '
+        'Label87
+        '
+        Me.Label87.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label87.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label87.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label87.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label87.Border.RightColor = System.Drawing.Color.Black
+        Me.Label87.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label87.Border.TopColor = System.Drawing.Color.Black
+        Me.Label87.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label87.Height = 0.1968505!
+        Me.Label87.HyperLink = Nothing
+        Me.Label87.Left = 5.643045!
+        Me.Label87.Name = "Label87"
+        Me.Label87.Style = "text-align: left; "
+        Me.Label87.Text = ")"
+        Me.Label87.Top = 5.577427!
+        Me.Label87.Width = 0.1312333!
+        '
+        'Label88
+        '
+        Me.Label88.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label88.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label88.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label88.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label88.Border.RightColor = System.Drawing.Color.Black
+        Me.Label88.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label88.Border.TopColor = System.Drawing.Color.Black
+        Me.Label88.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label88.Height = 0.1968503!
+        Me.Label88.HyperLink = Nothing
+        Me.Label88.Left = 5.708662!
+        Me.Label88.Name = "Label88"
+        Me.Label88.Style = "ddo-char-set: 128; text-align: center; font-size: 6.75pt; vertical-align: top; "
+        Me.Label88.Text = "2"
+        Me.Label88.Top = 5.577427!
+        Me.Label88.Width = 0.0656167!
+        '
+        'Label89
+        '
+        Me.Label89.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label89.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label89.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label89.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label89.Border.RightColor = System.Drawing.Color.Black
+        Me.Label89.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label89.Border.TopColor = System.Drawing.Color.Black
+        Me.Label89.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label89.Height = 0.1968505!
+        Me.Label89.HyperLink = Nothing
+        Me.Label89.Left = 1.049869!
+        Me.Label89.Name = "Label89"
+        Me.Label89.Style = "text-align: left; "
+        Me.Label89.Text = "W  ：復索1m当りの重量 (kN/m)"
+        Me.Label89.Top = 6.102362!
+        Me.Label89.Width = 2.50812!
+        '
+        'Label90
+        '
+        Me.Label90.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label90.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label90.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label90.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label90.Border.RightColor = System.Drawing.Color.Black
+        Me.Label90.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label90.Border.TopColor = System.Drawing.Color.Black
+        Me.Label90.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label90.Height = 0.1968505!
+        Me.Label90.HyperLink = Nothing
+        Me.Label90.Left = 1.049869!
+        Me.Label90.Name = "Label90"
+        Me.Label90.Style = "text-align: left; "
+        Me.Label90.Text = "Pw ：風圧荷重 0.199 (kN/m ))"
+        Me.Label90.Top = 6.299212!
+        Me.Label90.Width = 2.50812!
+        '
+        'Label91
+        '
+        Me.Label91.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label91.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label91.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label91.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label91.Border.RightColor = System.Drawing.Color.Black
+        Me.Label91.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label91.Border.TopColor = System.Drawing.Color.Black
+        Me.Label91.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label91.Height = 0.1968505!
+        Me.Label91.HyperLink = Nothing
+        Me.Label91.Left = 1.049869!
+        Me.Label91.Name = "Label91"
+        Me.Label91.Style = "text-align: left; "
+        Me.Label91.Text = "Df ：復索直径 (mm)"
+        Me.Label91.Top = 6.496063!
+        Me.Label91.Width = 2.50812!
+        '
+        'Label92
+        '
+        Me.Label92.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label92.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label92.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label92.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label92.Border.RightColor = System.Drawing.Color.Black
+        Me.Label92.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label92.Border.TopColor = System.Drawing.Color.Black
+        Me.Label92.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label92.Height = 0.1979167!
+        Me.Label92.HyperLink = Nothing
+        Me.Label92.Left = 1.115486!
+        Me.Label92.Name = "Label92"
+        Me.Label92.Style = "ddo-char-set: 128; font-size: 6.75pt; vertical-align: bottom; "
+        Me.Label92.Text = "0"
+        Me.Label92.Top = 6.102362!
+        Me.Label92.Width = 0.07291666!
+        '
+        'Label93
+        '
+        Me.Label93.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label93.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label93.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label93.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label93.Border.RightColor = System.Drawing.Color.Black
+        Me.Label93.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label93.Border.TopColor = System.Drawing.Color.Black
+        Me.Label93.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label93.Height = 0.1968505!
+        Me.Label93.HyperLink = Nothing
+        Me.Label93.Left = 0.656168!
+        Me.Label93.Name = "Label93"
+        Me.Label93.Style = "text-align: left; "
+        Me.Label93.Text = "   =  "
+        Me.Label93.Top = 5.774278!
+        Me.Label93.Width = 0.3937007!
+    End Sub
 End Class

@@ -459,6 +459,7 @@ Partial Public Class Wire_4_1_TALNENIX
         Me.Detail.Height = 10.23622!
         Me.Detail.Name = "Detail"
         Me.Detail.NewPage = DataDynamics.ActiveReports.NewPage.After
+        Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()
         Me.InitializeComponentPart5()
@@ -1138,4 +1139,566 @@ Partial Public Class Wire_4_1_TALNENIX
 
     End Sub
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart2()
+        '
+        'Label15
+        '
+        Me.Label15.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label15.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label15.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label15.Border.RightColor = System.Drawing.Color.Black
+        Me.Label15.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label15.Border.TopColor = System.Drawing.Color.Black
+        Me.Label15.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label15.DataField = "Arufa"
+        Me.Label15.Height = 0.1968504!
+        Me.Label15.HyperLink = Nothing
+        Me.Label15.Left = 3.47769!
+        Me.Label15.Name = "Label15"
+        Me.Label15.Style = ""
+        Me.Label15.Text = "00.00"
+        Me.Label15.Top = 1.377953!
+        Me.Label15.Width = 0.3937009!
+        '
+        'Label16
+        '
+        Me.Label16.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label16.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label16.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label16.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label16.Border.RightColor = System.Drawing.Color.Black
+        Me.Label16.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label16.Border.TopColor = System.Drawing.Color.Black
+        Me.Label16.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label16.Height = 0.1968504!
+        Me.Label16.HyperLink = Nothing
+        Me.Label16.Left = 3.871391!
+        Me.Label16.Name = "Label16"
+        Me.Label16.Style = "text-align: left; "
+        Me.Label16.Text = ")  ="
+        Me.Label16.Top = 1.377953!
+        Me.Label16.Width = 0.3937007!
+        '
+        'Label17
+        '
+        Me.Label17.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label17.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label17.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label17.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label17.Border.RightColor = System.Drawing.Color.Black
+        Me.Label17.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label17.Border.TopColor = System.Drawing.Color.Black
+        Me.Label17.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label17.DataField = "L4"
+        Me.Label17.Height = 0.1968504!
+        Me.Label17.HyperLink = Nothing
+        Me.Label17.Left = 4.265092!
+        Me.Label17.Name = "Label17"
+        Me.Label17.Style = ""
+        Me.Label17.Text = "000.0"
+        Me.Label17.Top = 1.377953!
+        Me.Label17.Width = 0.3937009!
+        '
+        'Label18
+        '
+        Me.Label18.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label18.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label18.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label18.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label18.Border.RightColor = System.Drawing.Color.Black
+        Me.Label18.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label18.Border.TopColor = System.Drawing.Color.Black
+        Me.Label18.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label18.Height = 0.1968504!
+        Me.Label18.HyperLink = Nothing
+        Me.Label18.Left = 4.790026!
+        Me.Label18.Name = "Label18"
+        Me.Label18.Style = "text-align: left; "
+        Me.Label18.Text = "(m) (α：仰角)"
+        Me.Label18.Top = 1.377953!
+        Me.Label18.Width = 1.791585!
+        '
+        'Label19
+        '
+        Me.Label19.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label19.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label19.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label19.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label19.Border.RightColor = System.Drawing.Color.Black
+        Me.Label19.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label19.Border.TopColor = System.Drawing.Color.Black
+        Me.Label19.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label19.DataField = "Beta"
+        Me.Label19.Height = 0.3937007!
+        Me.Label19.HyperLink = Nothing
+        Me.Label19.Left = 5.643045!
+        Me.Label19.Name = "Label19"
+        Me.Label19.Style = "text-align: left; "
+        Me.Label19.Text = "000.000"
+        Me.Label19.Top = 1.574803!
+        Me.Label19.Width = 0.5249344!
+        '
+        'Label20
+        '
+        Me.Label20.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label20.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label20.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label20.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label20.Border.RightColor = System.Drawing.Color.Black
+        Me.Label20.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label20.Border.TopColor = System.Drawing.Color.Black
+        Me.Label20.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label20.Height = 0.1968504!
+        Me.Label20.HyperLink = Nothing
+        Me.Label20.Left = 1.44357!
+        Me.Label20.Name = "Label20"
+        Me.Label20.Style = "text-align: left; "
+        Me.Label20.Text = "(S：中央垂下比)"
+        Me.Label20.Top = 1.968504!
+        Me.Label20.Width = 1.968504!
+        '
+        'Label21
+        '
+        Me.Label21.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label21.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label21.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label21.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label21.Border.RightColor = System.Drawing.Color.Black
+        Me.Label21.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label21.Border.TopColor = System.Drawing.Color.Black
+        Me.Label21.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label21.Height = 0.1968505!
+        Me.Label21.HyperLink = Nothing
+        Me.Label21.Left = 0.656168!
+        Me.Label21.Name = "Label21"
+        Me.Label21.Style = "text-align: left; "
+        Me.Label21.Text = "索長    L  =  β ・ ℓ  ="
+        Me.Label21.Top = 2.165354!
+        Me.Label21.Width = 1.574803!
+        '
+        'Label22
+        '
+        Me.Label22.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label22.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label22.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label22.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label22.Border.RightColor = System.Drawing.Color.Black
+        Me.Label22.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label22.Border.TopColor = System.Drawing.Color.Black
+        Me.Label22.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label22.DataField = "Beta"
+        Me.Label22.Height = 0.1968505!
+        Me.Label22.HyperLink = Nothing
+        Me.Label22.Left = 2.230971!
+        Me.Label22.Name = "Label22"
+        Me.Label22.Style = ""
+        Me.Label22.Text = "000.000"
+        Me.Label22.Top = 2.165354!
+        Me.Label22.Width = 0.5249344!
+        '
+        'Label23
+        '
+        Me.Label23.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label23.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label23.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label23.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label23.Border.RightColor = System.Drawing.Color.Black
+        Me.Label23.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label23.Border.TopColor = System.Drawing.Color.Black
+        Me.Label23.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label23.Height = 0.1968505!
+        Me.Label23.HyperLink = Nothing
+        Me.Label23.Left = 2.755905!
+        Me.Label23.Name = "Label23"
+        Me.Label23.Style = ""
+        Me.Label23.Text = "×"
+        Me.Label23.Top = 2.165354!
+        Me.Label23.Width = 0.1968503!
+        '
+        'Label24
+        '
+        Me.Label24.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label24.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label24.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label24.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label24.Border.RightColor = System.Drawing.Color.Black
+        Me.Label24.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label24.Border.TopColor = System.Drawing.Color.Black
+        Me.Label24.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label24.DataField = "L4"
+        Me.Label24.Height = 0.1968504!
+        Me.Label24.HyperLink = Nothing
+        Me.Label24.Left = 2.952756!
+        Me.Label24.Name = "Label24"
+        Me.Label24.Style = ""
+        Me.Label24.Text = "000.0"
+        Me.Label24.Top = 2.165354!
+        Me.Label24.Width = 0.3937009!
+        '
+        'Label25
+        '
+        Me.Label25.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label25.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label25.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label25.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label25.Border.RightColor = System.Drawing.Color.Black
+        Me.Label25.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label25.Border.TopColor = System.Drawing.Color.Black
+        Me.Label25.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label25.Height = 0.1968505!
+        Me.Label25.HyperLink = Nothing
+        Me.Label25.Left = 3.346457!
+        Me.Label25.Name = "Label25"
+        Me.Label25.Style = "text-align: left; "
+        Me.Label25.Text = "  ="
+        Me.Label25.Top = 2.165354!
+        Me.Label25.Width = 0.328084!
+        '
+        'Label26
+        '
+        Me.Label26.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label26.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label26.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label26.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label26.Border.RightColor = System.Drawing.Color.Black
+        Me.Label26.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label26.Border.TopColor = System.Drawing.Color.Black
+        Me.Label26.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label26.DataField = "L5"
+        Me.Label26.Height = 0.1968505!
+        Me.Label26.HyperLink = Nothing
+        Me.Label26.Left = 3.674541!
+        Me.Label26.Name = "Label26"
+        Me.Label26.Style = "text-align: left; "
+        Me.Label26.Text = "0000.0"
+        Me.Label26.Top = 2.165354!
+        Me.Label26.Width = 0.4593176!
+        '
+        'Label27
+        '
+        Me.Label27.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label27.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label27.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label27.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label27.Border.RightColor = System.Drawing.Color.Black
+        Me.Label27.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label27.Border.TopColor = System.Drawing.Color.Black
+        Me.Label27.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label27.Height = 0.1968504!
+        Me.Label27.HyperLink = Nothing
+        Me.Label27.Left = 0.5249344!
+        Me.Label27.Name = "Label27"
+        Me.Label27.Style = "text-align: left; "
+        Me.Label27.Text = "ⅱ)復索1m当りの重量"
+        Me.Label27.Top = 2.493438!
+        Me.Label27.Width = 3.346457!
+        '
+        'Label29
+        '
+        Me.Label29.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label29.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label29.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label29.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label29.Border.RightColor = System.Drawing.Color.Black
+        Me.Label29.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label29.Border.TopColor = System.Drawing.Color.Black
+        Me.Label29.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label29.Height = 0.1968504!
+        Me.Label29.HyperLink = Nothing
+        Me.Label29.Left = 0.9186351!
+        Me.Label29.Name = "Label29"
+        Me.Label29.Style = "text-align: left; "
+        Me.Label29.Text = "(Wf：復索の単位重量)"
+        Me.Label29.Top = 2.952756!
+        Me.Label29.Width = 1.968504!
+        '
+        'Label30
+        '
+        Me.Label30.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label30.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label30.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label30.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label30.Border.RightColor = System.Drawing.Color.Black
+        Me.Label30.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label30.Border.TopColor = System.Drawing.Color.Black
+        Me.Label30.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label30.DataField = "No1"
+        Me.Label30.Height = 0.1968504!
+        Me.Label30.HyperLink = Nothing
+        Me.Label30.Left = 3.47769!
+        Me.Label30.Name = "Label30"
+        Me.Label30.Style = "text-align: center; "
+        Me.Label30.Text = "00"
+        Me.Label30.Top = 0.328084!
+        Me.Label30.Width = 0.1968505!
+        '
+        'Label31
+        '
+        Me.Label31.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label31.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label31.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label31.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label31.Border.RightColor = System.Drawing.Color.Black
+        Me.Label31.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label31.Border.TopColor = System.Drawing.Color.Black
+        Me.Label31.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label31.Height = 0.1968504!
+        Me.Label31.HyperLink = Nothing
+        Me.Label31.Left = 3.674541!
+        Me.Label31.Name = "Label31"
+        Me.Label31.Style = "text-align: left; "
+        Me.Label31.Text = "径間について検討を行う。"
+        Me.Label31.Top = 0.328084!
+        Me.Label31.Width = 2.362205!
+        '
+        'Label38
+        '
+        Me.Label38.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label38.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label38.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label38.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label38.Border.RightColor = System.Drawing.Color.Black
+        Me.Label38.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label38.Border.TopColor = System.Drawing.Color.Black
+        Me.Label38.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label38.Height = 0.1968504!
+        Me.Label38.HyperLink = Nothing
+        Me.Label38.Left = 0.5249344!
+        Me.Label38.Name = "Label38"
+        Me.Label38.Style = "text-align: left; "
+        Me.Label38.Text = "ⅲ)復索の重量"
+        Me.Label38.Top = 3.28084!
+        Me.Label38.Width = 3.346457!
+        '
+        'Label39
+        '
+        Me.Label39.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label39.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label39.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label39.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label39.Border.RightColor = System.Drawing.Color.Black
+        Me.Label39.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label39.Border.TopColor = System.Drawing.Color.Black
+        Me.Label39.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label39.Height = 0.1968503!
+        Me.Label39.HyperLink = Nothing
+        Me.Label39.Left = 0.656168!
+        Me.Label39.Name = "Label39"
+        Me.Label39.Style = "text-align: left; "
+        Me.Label39.Text = "W  =  W  ・ L  ="
+        Me.Label39.Top = 3.543307!
+        Me.Label39.Width = 1.115486!
+        '
+        'Label40
+        '
+        Me.Label40.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label40.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label40.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label40.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label40.Border.RightColor = System.Drawing.Color.Black
+        Me.Label40.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label40.Border.TopColor = System.Drawing.Color.Black
+        Me.Label40.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label40.Height = 0.1979167!
+        Me.Label40.HyperLink = Nothing
+        Me.Label40.Left = 0.7217848!
+        Me.Label40.Name = "Label40"
+        Me.Label40.Style = "ddo-char-set: 128; font-size: 6.75pt; vertical-align: bottom; "
+        Me.Label40.Text = "0"
+        Me.Label40.Top = 4.593176!
+        Me.Label40.Width = 0.07291666!
+        '
+        'Label41
+        '
+        Me.Label41.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label41.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label41.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label41.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label41.Border.RightColor = System.Drawing.Color.Black
+        Me.Label41.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label41.Border.TopColor = System.Drawing.Color.Black
+        Me.Label41.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label41.Height = 0.1979167!
+        Me.Label41.HyperLink = Nothing
+        Me.Label41.Left = 1.115486!
+        Me.Label41.Name = "Label41"
+        Me.Label41.Style = "ddo-char-set: 128; font-size: 6.75pt; vertical-align: bottom; "
+        Me.Label41.Text = "0"
+        Me.Label41.Top = 3.543307!
+        Me.Label41.Width = 0.07291666!
+        '
+        'Label45
+        '
+        Me.Label45.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label45.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label45.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label45.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label45.Border.RightColor = System.Drawing.Color.Black
+        Me.Label45.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label45.Border.TopColor = System.Drawing.Color.Black
+        Me.Label45.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label45.Height = 0.1968505!
+        Me.Label45.HyperLink = Nothing
+        Me.Label45.Left = 2.624672!
+        Me.Label45.Name = "Label45"
+        Me.Label45.Style = ""
+        Me.Label45.Text = "×"
+        Me.Label45.Top = 3.543307!
+        Me.Label45.Width = 0.1968503!
+        '
+        'Label46
+        '
+        Me.Label46.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label46.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label46.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label46.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label46.Border.RightColor = System.Drawing.Color.Black
+        Me.Label46.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label46.Border.TopColor = System.Drawing.Color.Black
+        Me.Label46.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label46.DataField = "L5"
+        Me.Label46.Height = 0.1968505!
+        Me.Label46.HyperLink = Nothing
+        Me.Label46.Left = 2.821522!
+        Me.Label46.Name = "Label46"
+        Me.Label46.Style = "text-align: center; "
+        Me.Label46.Text = "0000.0"
+        Me.Label46.Top = 3.543307!
+        Me.Label46.Width = 0.4593176!
+        '
+        'Label47
+        '
+        Me.Label47.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label47.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label47.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label47.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label47.Border.RightColor = System.Drawing.Color.Black
+        Me.Label47.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label47.Border.TopColor = System.Drawing.Color.Black
+        Me.Label47.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label47.Height = 0.1968505!
+        Me.Label47.HyperLink = Nothing
+        Me.Label47.Left = 3.28084!
+        Me.Label47.Name = "Label47"
+        Me.Label47.Style = "text-align: left; "
+        Me.Label47.Text = "  ="
+        Me.Label47.Top = 3.543307!
+        Me.Label47.Width = 0.328084!
+        '
+        'Label48
+        '
+        Me.Label48.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label48.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label48.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label48.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label48.Border.RightColor = System.Drawing.Color.Black
+        Me.Label48.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label48.Border.TopColor = System.Drawing.Color.Black
+        Me.Label48.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label48.DataField = "Ws1F"
+        Me.Label48.Height = 0.1968503!
+        Me.Label48.HyperLink = Nothing
+        Me.Label48.Left = 3.608924!
+        Me.Label48.Name = "Label48"
+        Me.Label48.Style = "text-align: left; "
+        Me.Label48.Text = "0000.00"
+        Me.Label48.Top = 3.543307!
+        Me.Label48.Width = 0.5249345!
+        '
+        'Label49
+        '
+        Me.Label49.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label49.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label49.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label49.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label49.Border.RightColor = System.Drawing.Color.Black
+        Me.Label49.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label49.Border.TopColor = System.Drawing.Color.Black
+        Me.Label49.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label49.Height = 0.1968503!
+        Me.Label49.HyperLink = Nothing
+        Me.Label49.Left = 4.133858!
+        Me.Label49.Name = "Label49"
+        Me.Label49.Style = "text-align: left; "
+        Me.Label49.Text = "(kgf)"
+        Me.Label49.Top = 3.543307!
+        Me.Label49.Width = 0.5249345!
+        '
+        'Label51
+        '
+        Me.Label51.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label51.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label51.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label51.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label51.Border.RightColor = System.Drawing.Color.Black
+        Me.Label51.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label51.Border.TopColor = System.Drawing.Color.Black
+        Me.Label51.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label51.Height = 0.1968504!
+        Me.Label51.HyperLink = Nothing
+        Me.Label51.Left = 0.5249344!
+        Me.Label51.Name = "Label51"
+        Me.Label51.Style = "text-align: left; "
+        Me.Label51.Text = "ⅳ)無負荷時の高支持点張力"
+        Me.Label51.Top = 3.871391!
+        Me.Label51.Width = 3.346457!
+        '
+        'Label53
+        '
+        Me.Label53.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label53.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label53.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label53.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label53.Border.RightColor = System.Drawing.Color.Black
+        Me.Label53.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label53.Border.TopColor = System.Drawing.Color.Black
+        Me.Label53.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label53.Height = 0.1968503!
+        Me.Label53.HyperLink = Nothing
+        Me.Label53.Left = 1.181102!
+        Me.Label53.Name = "Label53"
+        Me.Label53.Style = "text-align: center; "
+        Me.Label53.Text = "8S"
+        Me.Label53.Top = 4.330709!
+        Me.Label53.Width = 1.246719!
+        '
+        'Label55
+        '
+        Me.Label55.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label55.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label55.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label55.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label55.Border.RightColor = System.Drawing.Color.Black
+        Me.Label55.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label55.Border.TopColor = System.Drawing.Color.Black
+        Me.Label55.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label55.Height = 0.1979167!
+        Me.Label55.HyperLink = Nothing
+        Me.Label55.Left = 2.296588!
+        Me.Label55.Name = "Label55"
+        Me.Label55.Style = "ddo-char-set: 128; font-size: 6.75pt; vertical-align: top; "
+        Me.Label55.Text = "2"
+        Me.Label55.Top = 4.133858!
+        Me.Label55.Width = 0.07291666!
+        '
+        'Label54
+        '
+        Me.Label54.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label54.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label54.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label54.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label54.Border.RightColor = System.Drawing.Color.Black
+        Me.Label54.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label54.Border.TopColor = System.Drawing.Color.Black
+        Me.Label54.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label54.Height = 0.1968504!
+        Me.Label54.HyperLink = Nothing
+        Me.Label54.Left = 1.181102!
+        Me.Label54.Name = "Label54"
+        Me.Label54.Style = "text-align: left; "
+        Me.Label54.Text = "1 + ( 4S + tanα )"
+        Me.Label54.Top = 4.133858!
+        Me.Label54.Width = 1.246719!
+    End Sub
 End Class

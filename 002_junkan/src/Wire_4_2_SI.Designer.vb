@@ -575,6 +575,7 @@ Partial Public Class Wire_4_2_SI
         Me.Detail.Height = 10.23622!
         Me.Detail.Name = "Detail"
         Me.Detail.NewPage = DataDynamics.ActiveReports.NewPage.After
+        Me.InitializeComponentPart2()
         Me.InitializeComponentPart4()
         Me.InitializeComponentPart5()
         Me.InitializeComponentPart6()
@@ -589,4 +590,620 @@ Partial Public Class Wire_4_2_SI
     End Sub
 
     Private WithEvents Detail As DataDynamics.ActiveReports.Detail
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart2()
+        '
+        'Label30
+        '
+        Me.Label30.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label30.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label30.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label30.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label30.Border.RightColor = System.Drawing.Color.Black
+        Me.Label30.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label30.Border.TopColor = System.Drawing.Color.Black
+        Me.Label30.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label30.Height = 0.1968504!
+        Me.Label30.HyperLink = Nothing
+        Me.Label30.Left = 0.7874015!
+        Me.Label30.Name = "Label30"
+        Me.Label30.Style = "text-align: left; "
+        Me.Label30.Text = "   ="
+        Me.Label30.Top = 1.181102!
+        Me.Label30.Width = 0.3937008!
+        '
+        'Label31
+        '
+        Me.Label31.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label31.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label31.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label31.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label31.Border.RightColor = System.Drawing.Color.Black
+        Me.Label31.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label31.Border.TopColor = System.Drawing.Color.Black
+        Me.Label31.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label31.DataField = "PSakuSF"
+        Me.Label31.Height = 0.1968504!
+        Me.Label31.HyperLink = Nothing
+        Me.Label31.Left = 1.181102!
+        Me.Label31.Name = "Label31"
+        Me.Label31.Style = "text-align: left; "
+        Me.Label31.Text = " 000.00"
+        Me.Label31.Top = 1.181102!
+        Me.Label31.Width = 0.5249344!
+        '
+        'Label32
+        '
+        Me.Label32.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label32.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label32.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label32.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label32.Border.RightColor = System.Drawing.Color.Black
+        Me.Label32.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label32.Border.TopColor = System.Drawing.Color.Black
+        Me.Label32.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label32.Height = 0.1968504!
+        Me.Label32.HyperLink = Nothing
+        Me.Label32.Left = 1.771654!
+        Me.Label32.Name = "Label32"
+        Me.Label32.Style = "text-align: left; "
+        Me.Label32.Text = "(kN)"
+        Me.Label32.Top = 1.181102!
+        Me.Label32.Width = 0.5249344!
+        '
+        'Label33
+        '
+        Me.Label33.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label33.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label33.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label33.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label33.Border.RightColor = System.Drawing.Color.Black
+        Me.Label33.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label33.Border.TopColor = System.Drawing.Color.Black
+        Me.Label33.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label33.Height = 0.1968504!
+        Me.Label33.HyperLink = Nothing
+        Me.Label33.Left = 1.181102!
+        Me.Label33.Name = "Label33"
+        Me.Label33.Style = "text-align: left; "
+        Me.Label33.Text = "Wc  ="
+        Me.Label33.Top = 1.968504!
+        Me.Label33.Width = 0.4593176!
+        '
+        'Label37
+        '
+        Me.Label37.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label37.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label37.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label37.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label37.Border.RightColor = System.Drawing.Color.Black
+        Me.Label37.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label37.Border.TopColor = System.Drawing.Color.Black
+        Me.Label37.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label37.Height = 0.1968504!
+        Me.Label37.HyperLink = Nothing
+        Me.Label37.Left = 1.64042!
+        Me.Label37.Name = "Label37"
+        Me.Label37.Style = "text-align: left; "
+        Me.Label37.Text = "(搬器荷重)"
+        Me.Label37.Top = 1.771654!
+        Me.Label37.Width = 1.115486!
+        '
+        'Label38
+        '
+        Me.Label38.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label38.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label38.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label38.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label38.Border.RightColor = System.Drawing.Color.Black
+        Me.Label38.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label38.Border.TopColor = System.Drawing.Color.Black
+        Me.Label38.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label38.Height = 0.1968504!
+        Me.Label38.HyperLink = Nothing
+        Me.Label38.Left = 1.181102!
+        Me.Label38.Name = "Label38"
+        Me.Label38.Style = "text-align: left; "
+        Me.Label38.Text = "Pc  ="
+        Me.Label38.Top = 1.574803!
+        Me.Label38.Width = 0.4593176!
+        '
+        'Label41
+        '
+        Me.Label41.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label41.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label41.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label41.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label41.Border.RightColor = System.Drawing.Color.Black
+        Me.Label41.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label41.Border.TopColor = System.Drawing.Color.Black
+        Me.Label41.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label41.Height = 0.1968503!
+        Me.Label41.HyperLink = Nothing
+        Me.Label41.Left = 1.64042!
+        Me.Label41.Name = "Label41"
+        Me.Label41.Style = "text-align: left; "
+        Me.Label41.Text = "(曳索1m当りの重量)"
+        Me.Label41.Top = 2.165354!
+        Me.Label41.Width = 1.312336!
+        '
+        'Label46
+        '
+        Me.Label46.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label46.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label46.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label46.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label46.Border.RightColor = System.Drawing.Color.Black
+        Me.Label46.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label46.Border.TopColor = System.Drawing.Color.Black
+        Me.Label46.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label46.Height = 0.3937009!
+        Me.Label46.HyperLink = Nothing
+        Me.Label46.Left = 1.181102!
+        Me.Label46.Name = "Label46"
+        Me.Label46.Style = "text-align: left; "
+        Me.Label46.Text = "ℓk  ="
+        Me.Label46.Top = 2.362205!
+        Me.Label46.Width = 0.4593176!
+        '
+        'Label47
+        '
+        Me.Label47.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label47.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label47.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label47.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label47.Border.RightColor = System.Drawing.Color.Black
+        Me.Label47.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label47.Border.TopColor = System.Drawing.Color.Black
+        Me.Label47.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label47.Height = 0.1968505!
+        Me.Label47.HyperLink = Nothing
+        Me.Label47.Left = 1.64042!
+        Me.Label47.Name = "Label47"
+        Me.Label47.Style = "text-align: center; "
+        Me.Label47.Text = "2"
+        Me.Label47.Top = 2.559055!
+        Me.Label47.Width = 0.1312335!
+        '
+        'Label48
+        '
+        Me.Label48.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label48.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label48.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label48.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label48.Border.RightColor = System.Drawing.Color.Black
+        Me.Label48.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label48.Border.TopColor = System.Drawing.Color.Black
+        Me.Label48.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label48.Height = 0.1968505!
+        Me.Label48.HyperLink = Nothing
+        Me.Label48.Left = 1.64042!
+        Me.Label48.Name = "Label48"
+        Me.Label48.Style = "text-align: center; "
+        Me.Label48.Text = "L"
+        Me.Label48.Top = 2.362205!
+        Me.Label48.Width = 0.1312335!
+        '
+        'Label49
+        '
+        Me.Label49.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label49.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label49.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label49.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label49.Border.RightColor = System.Drawing.Color.Black
+        Me.Label49.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label49.Border.TopColor = System.Drawing.Color.Black
+        Me.Label49.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label49.Height = 0.3937009!
+        Me.Label49.HyperLink = Nothing
+        Me.Label49.Left = 1.771654!
+        Me.Label49.Name = "Label49"
+        Me.Label49.Style = "text-align: left; "
+        Me.Label49.Text = "  ="
+        Me.Label49.Top = 2.362205!
+        Me.Label49.Width = 0.328084!
+        '
+        'Label52
+        '
+        Me.Label52.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label52.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label52.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label52.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label52.Border.RightColor = System.Drawing.Color.Black
+        Me.Label52.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label52.Border.TopColor = System.Drawing.Color.Black
+        Me.Label52.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label52.Height = 0.1968504!
+        Me.Label52.HyperLink = Nothing
+        Me.Label52.Left = 1.64042!
+        Me.Label52.Name = "Label52"
+        Me.Label52.Style = "text-align: left; "
+        Me.Label52.Text = "(搬器にかかる曳索の長さ)"
+        Me.Label52.Top = 2.755905!
+        Me.Label52.Width = 1.968504!
+        '
+        'Label58
+        '
+        Me.Label58.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label58.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label58.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label58.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label58.Border.RightColor = System.Drawing.Color.Black
+        Me.Label58.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label58.Border.TopColor = System.Drawing.Color.Black
+        Me.Label58.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label58.Height = 0.1968504!
+        Me.Label58.HyperLink = Nothing
+        Me.Label58.Left = 1.181102!
+        Me.Label58.Name = "Label58"
+        Me.Label58.Style = "text-align: left; "
+        Me.Label58.Text = "Wh  ="
+        Me.Label58.Top = 2.952756!
+        Me.Label58.Width = 0.4593176!
+        '
+        'Label59
+        '
+        Me.Label59.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label59.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label59.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label59.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label59.Border.RightColor = System.Drawing.Color.Black
+        Me.Label59.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label59.Border.TopColor = System.Drawing.Color.Black
+        Me.Label59.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label59.Height = 0.1968504!
+        Me.Label59.HyperLink = Nothing
+        Me.Label59.Left = 1.64042!
+        Me.Label59.Name = "Label59"
+        Me.Label59.Style = "text-align: left; "
+        Me.Label59.Text = "0.216 (kN/m  )"
+        Me.Label59.Top = 2.952756!
+        Me.Label59.Width = 1.223087!
+        '
+        'Label61
+        '
+        Me.Label61.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label61.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label61.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label61.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label61.Border.RightColor = System.Drawing.Color.Black
+        Me.Label61.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label61.Border.TopColor = System.Drawing.Color.Black
+        Me.Label61.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label61.Height = 0.1968503!
+        Me.Label61.HyperLink = Nothing
+        Me.Label61.Left = 1.64042!
+        Me.Label61.Name = "Label61"
+        Me.Label61.Style = "text-align: left; "
+        Me.Label61.Text = "(搬器の風圧荷重)"
+        Me.Label61.Top = 3.149606!
+        Me.Label61.Width = 1.509186!
+        '
+        'Label62
+        '
+        Me.Label62.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label62.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label62.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label62.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label62.Border.RightColor = System.Drawing.Color.Black
+        Me.Label62.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label62.Border.TopColor = System.Drawing.Color.Black
+        Me.Label62.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label62.Height = 0.1968504!
+        Me.Label62.HyperLink = Nothing
+        Me.Label62.Left = 1.181102!
+        Me.Label62.Name = "Label62"
+        Me.Label62.Style = "text-align: left; "
+        Me.Label62.Text = "Ah  ="
+        Me.Label62.Top = 3.346457!
+        Me.Label62.Width = 0.4593176!
+        '
+        'Label63
+        '
+        Me.Label63.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label63.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label63.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label63.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label63.Border.RightColor = System.Drawing.Color.Black
+        Me.Label63.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label63.Border.TopColor = System.Drawing.Color.Black
+        Me.Label63.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label63.Height = 0.1968505!
+        Me.Label63.HyperLink = Nothing
+        Me.Label63.Left = 2.034121!
+        Me.Label63.Name = "Label63"
+        Me.Label63.Style = "text-align: left; "
+        Me.Label63.Text = "(m )"
+        Me.Label63.Top = 3.346457!
+        Me.Label63.Width = 0.3280839!
+        '
+        'Label64
+        '
+        Me.Label64.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label64.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label64.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label64.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label64.Border.RightColor = System.Drawing.Color.Black
+        Me.Label64.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label64.Border.TopColor = System.Drawing.Color.Black
+        Me.Label64.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label64.Height = 0.1968503!
+        Me.Label64.HyperLink = Nothing
+        Me.Label64.Left = 1.64042!
+        Me.Label64.Name = "Label64"
+        Me.Label64.Style = "text-align: left; "
+        Me.Label64.Text = "(搬器の受風面積)"
+        Me.Label64.Top = 3.543307!
+        Me.Label64.Width = 1.509186!
+        '
+        'Label65
+        '
+        Me.Label65.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label65.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label65.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label65.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label65.Border.RightColor = System.Drawing.Color.Black
+        Me.Label65.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label65.Border.TopColor = System.Drawing.Color.Black
+        Me.Label65.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label65.Height = 0.1968504!
+        Me.Label65.HyperLink = Nothing
+        Me.Label65.Left = 1.181102!
+        Me.Label65.Name = "Label65"
+        Me.Label65.Style = "text-align: left; "
+        Me.Label65.Text = "Ww  ="
+        Me.Label65.Top = 3.740157!
+        Me.Label65.Width = 0.4593176!
+        '
+        'Label66
+        '
+        Me.Label66.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label66.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label66.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label66.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label66.Border.RightColor = System.Drawing.Color.Black
+        Me.Label66.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label66.Border.TopColor = System.Drawing.Color.Black
+        Me.Label66.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label66.Height = 0.1968504!
+        Me.Label66.HyperLink = Nothing
+        Me.Label66.Left = 1.64042!
+        Me.Label66.Name = "Label66"
+        Me.Label66.Style = "text-align: left; "
+        Me.Label66.Text = "Pw ・ De ・ 10    ="
+        Me.Label66.Top = 3.740157!
+        Me.Label66.Width = 1.338583!
+        '
+        'Label67
+        '
+        Me.Label67.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label67.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label67.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label67.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label67.Border.RightColor = System.Drawing.Color.Black
+        Me.Label67.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label67.Border.TopColor = System.Drawing.Color.Black
+        Me.Label67.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label67.Height = 0.1968504!
+        Me.Label67.HyperLink = Nothing
+        Me.Label67.Left = 2.540272!
+        Me.Label67.Name = "Label67"
+        Me.Label67.Style = "ddo-char-set: 128; font-size: 6.75pt; vertical-align: top; "
+        Me.Label67.Text = "-3"
+        Me.Label67.Top = 3.740157!
+        Me.Label67.Width = 0.1312336!
+        '
+        'Label68
+        '
+        Me.Label68.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label68.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label68.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label68.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label68.Border.RightColor = System.Drawing.Color.Black
+        Me.Label68.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label68.Border.TopColor = System.Drawing.Color.Black
+        Me.Label68.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label68.Height = 0.1968503!
+        Me.Label68.HyperLink = Nothing
+        Me.Label68.Left = 1.64042!
+        Me.Label68.Name = "Label68"
+        Me.Label68.Style = "text-align: left; "
+        Me.Label68.Text = "(曳索1m当りの風荷重)"
+        Me.Label68.Top = 3.937008!
+        Me.Label68.Width = 1.509186!
+        '
+        'Label74
+        '
+        Me.Label74.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label74.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label74.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label74.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label74.Border.RightColor = System.Drawing.Color.Black
+        Me.Label74.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label74.Border.TopColor = System.Drawing.Color.Black
+        Me.Label74.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label74.DataField = "LK1"
+        Me.Label74.Height = 0.3937009!
+        Me.Label74.HyperLink = Nothing
+        Me.Label74.Left = 2.887139!
+        Me.Label74.Name = "Label74"
+        Me.Label74.Style = "text-align: left; "
+        Me.Label74.Text = "0000.0"
+        Me.Label74.Top = 2.362205!
+        Me.Label74.Width = 0.4593176!
+        '
+        'Label76
+        '
+        Me.Label76.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label76.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label76.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label76.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label76.Border.RightColor = System.Drawing.Color.Black
+        Me.Label76.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label76.Border.TopColor = System.Drawing.Color.Black
+        Me.Label76.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label76.Height = 0.1968504!
+        Me.Label76.HyperLink = Nothing
+        Me.Label76.Left = 3.017306!
+        Me.Label76.Name = "Label76"
+        Me.Label76.Style = "text-align: left; "
+        Me.Label76.Text = "0.199 ×"
+        Me.Label76.Top = 3.740157!
+        Me.Label76.Width = 0.511811!
+        '
+        'Label90
+        '
+        Me.Label90.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label90.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label90.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label90.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label90.Border.RightColor = System.Drawing.Color.Black
+        Me.Label90.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label90.Border.TopColor = System.Drawing.Color.Black
+        Me.Label90.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label90.Height = 0.1968504!
+        Me.Label90.HyperLink = Nothing
+        Me.Label90.Left = 2.099737!
+        Me.Label90.Name = "Label90"
+        Me.Label90.Style = "text-align: center; "
+        Me.Label90.Text = "2"
+        Me.Label90.Top = 2.559055!
+        Me.Label90.Width = 0.4593176!
+        '
+        'Label91
+        '
+        Me.Label91.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label91.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label91.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label91.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label91.Border.RightColor = System.Drawing.Color.Black
+        Me.Label91.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label91.Border.TopColor = System.Drawing.Color.Black
+        Me.Label91.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label91.DataField = "L5"
+        Me.Label91.Height = 0.1968505!
+        Me.Label91.HyperLink = Nothing
+        Me.Label91.Left = 2.099737!
+        Me.Label91.Name = "Label91"
+        Me.Label91.Style = "text-align: center; "
+        Me.Label91.Text = "0000.0"
+        Me.Label91.Top = 2.362205!
+        Me.Label91.Width = 0.4593176!
+        '
+        'Label92
+        '
+        Me.Label92.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label92.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label92.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label92.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label92.Border.RightColor = System.Drawing.Color.Black
+        Me.Label92.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label92.Border.TopColor = System.Drawing.Color.Black
+        Me.Label92.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label92.Height = 0.3937009!
+        Me.Label92.HyperLink = Nothing
+        Me.Label92.Left = 2.559055!
+        Me.Label92.Name = "Label92"
+        Me.Label92.Style = "text-align: left; "
+        Me.Label92.Text = "  ="
+        Me.Label92.Top = 2.362205!
+        Me.Label92.Width = 0.328084!
+        '
+        'Label95
+        '
+        Me.Label95.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label95.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label95.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label95.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label95.Border.RightColor = System.Drawing.Color.Black
+        Me.Label95.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label95.Border.TopColor = System.Drawing.Color.Black
+        Me.Label95.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label95.DataField = "De"
+        Me.Label95.Height = 0.1968504!
+        Me.Label95.HyperLink = Nothing
+        Me.Label95.Left = 3.545357!
+        Me.Label95.Name = "Label95"
+        Me.Label95.Style = ""
+        Me.Label95.Text = "00.000"
+        Me.Label95.Top = 3.740157!
+        Me.Label95.Width = 0.4593175!
+        '
+        'Label96
+        '
+        Me.Label96.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label96.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label96.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label96.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label96.Border.RightColor = System.Drawing.Color.Black
+        Me.Label96.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label96.Border.TopColor = System.Drawing.Color.Black
+        Me.Label96.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label96.Height = 0.1968504!
+        Me.Label96.HyperLink = Nothing
+        Me.Label96.Left = 4.004675!
+        Me.Label96.Name = "Label96"
+        Me.Label96.Style = "text-align: left; "
+        Me.Label96.Text = "× 10    ="
+        Me.Label96.Top = 3.740157!
+        Me.Label96.Width = 0.7874015!
+        '
+        'Label97
+        '
+        Me.Label97.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label97.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label97.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label97.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label97.Border.RightColor = System.Drawing.Color.Black
+        Me.Label97.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label97.Border.TopColor = System.Drawing.Color.Black
+        Me.Label97.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label97.Height = 0.1968504!
+        Me.Label97.HyperLink = Nothing
+        Me.Label97.Left = 4.332759!
+        Me.Label97.Name = "Label97"
+        Me.Label97.Style = "ddo-char-set: 128; text-align: left; font-size: 6.75pt; vertical-align: top; "
+        Me.Label97.Text = "-3"
+        Me.Label97.Top = 3.740157!
+        Me.Label97.Width = 0.1312336!
+        '
+        'Label101
+        '
+        Me.Label101.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label101.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label101.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label101.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label101.Border.RightColor = System.Drawing.Color.Black
+        Me.Label101.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label101.Border.TopColor = System.Drawing.Color.Black
+        Me.Label101.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label101.Height = 0.3937009!
+        Me.Label101.HyperLink = Nothing
+        Me.Label101.Left = 3.412073!
+        Me.Label101.Name = "Label101"
+        Me.Label101.Style = "text-align: left; "
+        Me.Label101.Text = "(m)"
+        Me.Label101.Top = 2.362205!
+        Me.Label101.Width = 0.328084!
+        '
+        'Label104
+        '
+        Me.Label104.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label104.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label104.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label104.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label104.Border.RightColor = System.Drawing.Color.Black
+        Me.Label104.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label104.Border.TopColor = System.Drawing.Color.Black
+        Me.Label104.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label104.Height = 0.1979167!
+        Me.Label104.HyperLink = Nothing
+        Me.Label104.Left = 2.165354!
+        Me.Label104.Name = "Label104"
+        Me.Label104.Style = "ddo-char-set: 128; font-size: 6.75pt; vertical-align: top; "
+        Me.Label104.Text = "2"
+        Me.Label104.Top = 3.346457!
+        Me.Label104.Width = 0.0625!
+    End Sub
 End Class

@@ -361,6 +361,7 @@ Partial Public Class Wire_4_2_TALNENIX
         Me.Detail.Name = "Detail"
         Me.Detail.NewPage = DataDynamics.ActiveReports.NewPage.After
         Me.InitializeComponentPart2()
+        Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()
         Me.InitializeComponentPart5()
         Me.InitializeComponentPart6()

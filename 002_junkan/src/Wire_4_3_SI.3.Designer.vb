@@ -747,8 +747,10 @@ Partial Public Class Wire_4_3_SI
         Me.Label97.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
         Me.Label97.Border.TopColor = System.Drawing.Color.Black
         InitializeComponentPart2()
+        InitializeComponentPart3()
         InitializeComponentPart4()
         InitializeComponentPart5()
+        InitializeComponentPart6()
         InitializeComponentPart7()
     End Sub
 End Class

@@ -747,9 +747,11 @@ Partial Public Class Wire_4_3_TALNENIX
         Me.Label97.HyperLink = Nothing
         Me.Label97.Left = 1.83727!
         Me.Label97.Name = "Label97"
+        Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()
         Me.InitializeComponentPart5()
+        Me.InitializeComponentPart6()
         Me.InitializeComponentPart7()
 
     End Sub

@@ -341,6 +341,7 @@ Partial Public Class Wire_4_4_TALNENIX
         Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()
+        Me.InitializeComponentPart5()
         '
         'Wire_4_4_TALNENIX
         '
@@ -1272,5 +1273,410 @@ Partial Public Class Wire_4_4_TALNENIX
         Me.Label53.Border.TopColor = System.Drawing.Color.Black
         Me.Label53.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
 
+    End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart5()
+        '
+        'Label199
+        '
+        Me.Label199.Border.TopColor = System.Drawing.Color.Black
+        Me.Label199.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label199.DataField = "Arufa"
+        Me.Label199.Height = 0.1968504!
+        Me.Label199.HyperLink = Nothing
+        Me.Label199.Left = 3.018373!
+        Me.Label199.Name = "Label199"
+        Me.Label199.Style = ""
+        Me.Label199.Text = "00.00"
+        Me.Label199.Top = 0.8530183!
+        Me.Label199.Width = 0.3937009!
+        '
+        'Label70
+        '
+        Me.Label70.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label70.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label70.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label70.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label70.Border.RightColor = System.Drawing.Color.Black
+        Me.Label70.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label70.Border.TopColor = System.Drawing.Color.Black
+        Me.Label70.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label70.Height = 0.1968504!
+        Me.Label70.HyperLink = Nothing
+        Me.Label70.Left = 2.887139!
+        Me.Label70.Name = "Label70"
+        Me.Label70.Style = "ddo-char-set: 128; text-align: left; font-size: 6.75pt; vertical-align: top; "
+        Me.Label70.Text = "4"
+        Me.Label70.Top = 0.8530183!
+        Me.Label70.Width = 0.06561672!
+        '
+        'Line2
+        '
+        Me.Line2.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line2.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line2.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line2.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line2.Border.RightColor = System.Drawing.Color.Black
+        Me.Line2.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line2.Border.TopColor = System.Drawing.Color.Black
+        Me.Line2.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line2.Height = 0.0!
+        Me.Line2.Left = 1.574803!
+        Me.Line2.LineWeight = 1.0!
+        Me.Line2.Name = "Line2"
+        Me.Line2.Top = 0.8530183!
+        Me.Line2.Width = 1.902887!
+        Me.Line2.X1 = 1.574803!
+        Me.Line2.X2 = 3.47769!
+        Me.Line2.Y1 = 0.8530183!
+        Me.Line2.Y2 = 0.8530183!
+        '
+        'Label50
+        '
+        Me.Label50.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label50.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label50.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label50.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label50.Border.RightColor = System.Drawing.Color.Black
+        Me.Label50.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label50.Border.TopColor = System.Drawing.Color.Black
+        Me.Label50.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label50.DataField = "Arufa"
+        Me.Label50.Height = 0.1968504!
+        Me.Label50.HyperLink = Nothing
+        Me.Label50.Left = 4.790026!
+        Me.Label50.Name = "Label50"
+        Me.Label50.Style = ""
+        Me.Label50.Text = "00.00"
+        Me.Label50.Top = 2.493438!
+        Me.Label50.Width = 0.3937009!
+        '
+        'Line4
+        '
+        Me.Line4.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line4.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line4.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line4.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line4.Border.RightColor = System.Drawing.Color.Black
+        Me.Line4.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line4.Border.TopColor = System.Drawing.Color.Black
+        Me.Line4.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line4.Height = 0.0!
+        Me.Line4.Left = 3.083989!
+        Me.Line4.LineWeight = 1.0!
+        Me.Line4.Name = "Line4"
+        Me.Line4.Top = 2.690289!
+        Me.Line4.Width = 2.362205!
+        Me.Line4.X1 = 3.083989!
+        Me.Line4.X2 = 5.446194!
+        Me.Line4.Y1 = 2.690289!
+        Me.Line4.Y2 = 2.690289!
+        '
+        'Line9
+        '
+        Me.Line9.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line9.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line9.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line9.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line9.Border.RightColor = System.Drawing.Color.Black
+        Me.Line9.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line9.Border.TopColor = System.Drawing.Color.Black
+        Me.Line9.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line9.Height = 0.0!
+        Me.Line9.Left = 3.215223!
+        Me.Line9.LineWeight = 1.0!
+        Me.Line9.Name = "Line9"
+        Me.Line9.Top = 2.493438!
+        Me.Line9.Width = 2.165354!
+        Me.Line9.X1 = 3.215223!
+        Me.Line9.X2 = 5.380577!
+        Me.Line9.Y1 = 2.493438!
+        Me.Line9.Y2 = 2.493438!
+        '
+        'Label38
+        '
+        Me.Label38.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label38.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label38.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label38.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label38.Border.RightColor = System.Drawing.Color.Black
+        Me.Label38.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label38.Border.TopColor = System.Drawing.Color.Black
+        Me.Label38.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label38.Height = 0.1968505!
+        Me.Label38.HyperLink = Nothing
+        Me.Label38.Left = 1.312336!
+        Me.Label38.Name = "Label38"
+        Me.Label38.Style = "text-align: center; vertical-align: middle; "
+        Me.Label38.Text = "8S '"
+        Me.Label38.Top = 2.690289!
+        Me.Label38.Width = 1.377953!
+        '
+        'Label60
+        '
+        Me.Label60.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label60.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label60.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label60.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label60.Border.RightColor = System.Drawing.Color.Black
+        Me.Label60.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label60.Border.TopColor = System.Drawing.Color.Black
+        Me.Label60.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label60.Height = 0.1968503!
+        Me.Label60.HyperLink = Nothing
+        Me.Label60.Left = 2.624672!
+        Me.Label60.Name = "Label60"
+        Me.Label60.Style = "text-align: left; vertical-align: middle; "
+        Me.Label60.Text = "("
+        Me.Label60.Top = 2.952756!
+        Me.Label60.Width = 0.1312335!
+        '
+        'Label140
+        '
+        Me.Label140.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label140.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label140.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label140.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label140.Border.RightColor = System.Drawing.Color.Black
+        Me.Label140.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label140.Border.TopColor = System.Drawing.Color.Black
+        Me.Label140.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label140.Height = 0.1968504!
+        Me.Label140.HyperLink = Nothing
+        Me.Label140.Left = 5.446194!
+        Me.Label140.Name = "Label140"
+        Me.Label140.Style = "text-align: left; "
+        Me.Label140.Text = "(kgf)"
+        Me.Label140.Top = 2.952756!
+        Me.Label140.Width = 0.3937006!
+        '
+        'Label37
+        '
+        Me.Label37.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label37.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label37.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label37.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label37.Border.RightColor = System.Drawing.Color.Black
+        Me.Label37.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label37.Border.TopColor = System.Drawing.Color.Black
+        Me.Label37.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label37.Height = 0.3937007!
+        Me.Label37.HyperLink = Nothing
+        Me.Label37.Left = 0.656168!
+        Me.Label37.Name = "Label37"
+        Me.Label37.Style = "text-align: left; vertical-align: middle; "
+        Me.Label37.Text = "φ ' ="
+        Me.Label37.Top = 2.493438!
+        Me.Label37.Width = 0.5249344!
+        '
+        'Line3
+        '
+        Me.Line3.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line3.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line3.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line3.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line3.Border.RightColor = System.Drawing.Color.Black
+        Me.Line3.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line3.Border.TopColor = System.Drawing.Color.Black
+        Me.Line3.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line3.Height = 0.0!
+        Me.Line3.Left = 1.181102!
+        Me.Line3.LineWeight = 1.0!
+        Me.Line3.Name = "Line3"
+        Me.Line3.Top = 2.690289!
+        Me.Line3.Width = 1.574803!
+        Me.Line3.X1 = 1.181102!
+        Me.Line3.X2 = 2.755905!
+        Me.Line3.Y1 = 2.690289!
+        Me.Line3.Y2 = 2.690289!
+        '
+        'Line10
+        '
+        Me.Line10.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line10.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line10.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line10.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line10.Border.RightColor = System.Drawing.Color.Black
+        Me.Line10.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line10.Border.TopColor = System.Drawing.Color.Black
+        Me.Line10.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line10.Height = 0.0!
+        Me.Line10.Left = 1.247867!
+        Me.Line10.LineWeight = 1.0!
+        Me.Line10.Name = "Line10"
+        Me.Line10.Top = 2.624591!
+        Me.Line10.Width = 0.0!
+        Me.Line10.X1 = 1.247867!
+        Me.Line10.X2 = 1.247867!
+        Me.Line10.Y1 = 2.624591!
+        Me.Line10.Y2 = 2.624591!
+        '
+        'Line11
+        '
+        Me.Line11.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line11.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line11.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line11.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line11.Border.RightColor = System.Drawing.Color.Black
+        Me.Line11.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line11.Border.TopColor = System.Drawing.Color.Black
+        Me.Line11.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line11.Height = 0.166666!
+        Me.Line11.Left = 1.275436!
+        Me.Line11.LineWeight = 1.0!
+        Me.Line11.Name = "Line11"
+        Me.Line11.Top = 2.495571!
+        Me.Line11.Width = 0.04166591!
+        Me.Line11.X1 = 1.317102!
+        Me.Line11.X2 = 1.275436!
+        Me.Line11.Y1 = 2.495571!
+        Me.Line11.Y2 = 2.662237!
+        '
+        'Line12
+        '
+        Me.Line12.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line12.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line12.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line12.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line12.Border.RightColor = System.Drawing.Color.Black
+        Me.Line12.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line12.Border.TopColor = System.Drawing.Color.Black
+        Me.Line12.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line12.Height = 0.0237112!
+        Me.Line12.Left = 1.248195!
+        Me.Line12.LineWeight = 1.0!
+        Me.Line12.Name = "Line12"
+        Me.Line12.Top = 2.634518!
+        Me.Line12.Width = 0.01264191!
+        Me.Line12.X1 = 1.248195!
+        Me.Line12.X2 = 1.260837!
+        Me.Line12.Y1 = 2.658229!
+        Me.Line12.Y2 = 2.634518!
+        '
+        'Line13
+        '
+        Me.Line13.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line13.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line13.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line13.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line13.Border.RightColor = System.Drawing.Color.Black
+        Me.Line13.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line13.Border.TopColor = System.Drawing.Color.Black
+        Me.Line13.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line13.Height = 0.04166985!
+        Me.Line13.Left = 1.259813!
+        Me.Line13.LineWeight = 1.0!
+        Me.Line13.Name = "Line13"
+        Me.Line13.Top = 2.636198!
+        Me.Line13.Width = 0.015625!
+        Me.Line13.X1 = 1.259813!
+        Me.Line13.X2 = 1.275438!
+        Me.Line13.Y1 = 2.636198!
+        Me.Line13.Y2 = 2.677868!
+        '
+        'Line15
+        '
+        Me.Line15.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line15.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line15.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line15.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line15.Border.RightColor = System.Drawing.Color.Black
+        Me.Line15.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line15.Border.TopColor = System.Drawing.Color.Black
+        Me.Line15.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line15.Height = 0.0!
+        Me.Line15.Left = 3.154117!
+        Me.Line15.LineWeight = 1.0!
+        Me.Line15.Name = "Line15"
+        Me.Line15.Top = 2.624591!
+        Me.Line15.Width = 0.0!
+        Me.Line15.X1 = 3.154117!
+        Me.Line15.X2 = 3.154117!
+        Me.Line15.Y1 = 2.624591!
+        Me.Line15.Y2 = 2.624591!
+        '
+        'Line16
+        '
+        Me.Line16.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line16.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line16.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line16.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line16.Border.RightColor = System.Drawing.Color.Black
+        Me.Line16.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line16.Border.TopColor = System.Drawing.Color.Black
+        Me.Line16.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line16.Height = 0.166666!
+        Me.Line16.Left = 3.181686!
+        Me.Line16.LineWeight = 1.0!
+        Me.Line16.Name = "Line16"
+        Me.Line16.Top = 2.495571!
+        Me.Line16.Width = 0.04166603!
+        Me.Line16.X1 = 3.223352!
+        Me.Line16.X2 = 3.181686!
+        Me.Line16.Y1 = 2.495571!
+        Me.Line16.Y2 = 2.662237!
+        '
+        'Line18
+        '
+        Me.Line18.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line18.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line18.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line18.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line18.Border.RightColor = System.Drawing.Color.Black
+        Me.Line18.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line18.Border.TopColor = System.Drawing.Color.Black
+        Me.Line18.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line18.Height = 0.0237112!
+        Me.Line18.Left = 3.154445!
+        Me.Line18.LineWeight = 1.0!
+        Me.Line18.Name = "Line18"
+        Me.Line18.Top = 2.634518!
+        Me.Line18.Width = 0.01264215!
+        Me.Line18.X1 = 3.154445!
+        Me.Line18.X2 = 3.167087!
+        Me.Line18.Y1 = 2.658229!
+        Me.Line18.Y2 = 2.634518!
+        '
+        'Line19
+        '
+        Me.Line19.Border.BottomColor = System.Drawing.Color.Black
+        Me.Line19.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line19.Border.LeftColor = System.Drawing.Color.Black
+        Me.Line19.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line19.Border.RightColor = System.Drawing.Color.Black
+        Me.Line19.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line19.Border.TopColor = System.Drawing.Color.Black
+        Me.Line19.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Line19.Height = 0.04166985!
+        Me.Line19.Left = 3.166063!
+        Me.Line19.LineWeight = 1.0!
+        Me.Line19.Name = "Line19"
+        Me.Line19.Top = 2.636198!
+        Me.Line19.Width = 0.015625!
+        Me.Line19.X1 = 3.166063!
+        Me.Line19.X2 = 3.181688!
+        Me.Line19.Y1 = 2.636198!
+        Me.Line19.Y2 = 2.677868!
+        '
+        'Label56
+        '
+        Me.Label56.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label56.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label56.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label56.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label56.Border.RightColor = System.Drawing.Color.Black
+        Me.Label56.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label56.Border.TopColor = System.Drawing.Color.Black
+        Me.Label56.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label56.DataField = "Tmax1_f"
+        Me.Label56.Height = 0.1968505!
+        Me.Label56.HyperLink = Nothing
+        Me.Label56.Left = 4.986876!
+        Me.Label56.Name = "Label56"
+        Me.Label56.Style = "text-align: left; "
+        Me.Label56.Text = "000.00"
+        Me.Label56.Top = 2.952756!
+        Me.Label56.Width = 0.4593176!
     End Sub
 End Class
