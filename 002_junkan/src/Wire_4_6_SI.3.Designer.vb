@@ -751,6 +751,7 @@ Partial Public Class Wire_4_6_SI
         Me.Label39.Border.LeftColor = System.Drawing.Color.Black
         Me.Label39.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
         Me.Label39.Border.RightColor = System.Drawing.Color.Black
+        Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()
         Me.InitializeComponentPart5()

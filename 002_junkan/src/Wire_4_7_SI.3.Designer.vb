@@ -753,6 +753,7 @@ Partial Public Class Wire_4_7_SI
         Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()
+        Me.InitializeComponentPart5()
         Me.InitializeComponentPart6()
         Me.InitializeComponentPart7()
     End Sub

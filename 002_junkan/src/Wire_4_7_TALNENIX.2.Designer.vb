@@ -755,8 +755,137 @@ Partial Public Class Wire_4_7_TALNENIX
         InitializeComponentPart2()
         InitializeComponentPart3()
         InitializeComponentPart4()
+        InitializeComponentPart5()
         InitializeComponentPart6()
         InitializeComponentPart7()
     End Sub
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart5()
+        '
+        'Label87
+        '
+        Me.Label87.Border.TopColor = System.Drawing.Color.Black
+        Me.Label87.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label87.Height = 0.1968504!
+        Me.Label87.HyperLink = Nothing
+        Me.Label87.Left = 3.020669!
+        Me.Label87.Name = "Label87"
+        Me.Label87.Style = "text-align: left; "
+        Me.Label87.Text = "× ("
+        Me.Label87.Top = 8.989501!
+        Me.Label87.Width = 0.3280839!
+        '
+        'Label88
+        '
+        Me.Label88.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label88.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label88.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label88.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label88.Border.RightColor = System.Drawing.Color.Black
+        Me.Label88.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label88.Border.TopColor = System.Drawing.Color.Black
+        Me.Label88.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label88.DataField = "I2"
+        Me.Label88.Height = 0.1968504!
+        Me.Label88.HyperLink = Nothing
+        Me.Label88.Left = 2.508858!
+        Me.Label88.Name = "Label88"
+        Me.Label88.Style = "text-align: center; "
+        Me.Label88.Text = "00"
+        Me.Label88.Top = 8.989501!
+        Me.Label88.Width = 0.1574803!
+        '
+        'Label89
+        '
+        Me.Label89.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label89.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label89.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label89.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label89.Border.RightColor = System.Drawing.Color.Black
+        Me.Label89.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label89.Border.TopColor = System.Drawing.Color.Black
+        Me.Label89.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label89.Height = 0.1968504!
+        Me.Label89.HyperLink = Nothing
+        Me.Label89.Left = 3.506233!
+        Me.Label89.Name = "Label89"
+        Me.Label89.Style = "text-align: left; "
+        Me.Label89.Text = "- 1 ) × ("
+        Me.Label89.Top = 8.989501!
+        Me.Label89.Width = 0.6561679!
+        '
+        'Label90
+        '
+        Me.Label90.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label90.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label90.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label90.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label90.Border.RightColor = System.Drawing.Color.Black
+        Me.Label90.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label90.Border.TopColor = System.Drawing.Color.Black
+        Me.Label90.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label90.DataField = "I2"
+        Me.Label90.Height = 0.1968504!
+        Me.Label90.HyperLink = Nothing
+        Me.Label90.Left = 4.1624!
+        Me.Label90.Name = "Label90"
+        Me.Label90.Style = "text-align: center; "
+        Me.Label90.Text = "00"
+        Me.Label90.Top = 8.989501!
+        Me.Label90.Width = 0.1574803!
+        '
+        'Label91
+        '
+        Me.Label91.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label91.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label91.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label91.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label91.Border.RightColor = System.Drawing.Color.Black
+        Me.Label91.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label91.Border.TopColor = System.Drawing.Color.Black
+        Me.Label91.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label91.Height = 0.1968504!
+        Me.Label91.HyperLink = Nothing
+        Me.Label91.Left = 4.31988!
+        Me.Label91.Name = "Label91"
+        Me.Label91.Style = "text-align: left; "
+        Me.Label91.Text = "+ 1 ) ×"
+        Me.Label91.Top = 8.989501!
+        Me.Label91.Width = 0.5905512!
+        '
+        'Label92
+        '
+        Me.Label92.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label92.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label92.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label92.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label92.Border.RightColor = System.Drawing.Color.Black
+        Me.Label92.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label92.Border.TopColor = System.Drawing.Color.Black
+        Me.Label92.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label92.Height = 0.1968504!
+        Me.Label92.HyperLink = Nothing
+        Me.Label92.Left = 2.427821!
+        Me.Label92.Name = "Label92"
+        Me.Label92.Style = "text-align: left; "
+        Me.Label92.Text = "1 + "
+        Me.Label92.Top = 8.727034!
+        Me.Label92.Width = 0.2624672!
+        '
+        'Label94
+        '
+        Me.Label94.Border.BottomColor = System.Drawing.Color.Black
+        Me.Label94.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label94.Border.LeftColor = System.Drawing.Color.Black
+        Me.Label94.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label94.Border.RightColor = System.Drawing.Color.Black
+        Me.Label94.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label94.Border.TopColor = System.Drawing.Color.Black
+        Me.Label94.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.Label94.DataField = "I2"
+        Me.Label94.Height = 0.1968504!
+        Me.Label94.HyperLink = Nothing
+        Me.Label94.Left = 2.690288!
+    End Sub
 End Class
