@@ -1,8 +1,3 @@
-Imports System.Runtime.Serialization.Formatters.Binary
-Imports System.Xml.Serialization
-Imports junkan
-Imports DblSakuCal
-
 ''' <summary>
 ''' Anchor foundations (軌索の引留め基礎): the log anchor screen and its total load lookup, and the
 ''' concrete block screen with its reference, report, save and load. Every job starts at KisakuMenu,

@@ -1,6 +1,3 @@
-Imports System.Xml.Serialization
-Imports junkan
-
 ''' <summary>
 ''' Pole loads and print all (支柱の荷重計算, 一括印刷): ShityuSansyo lists the .jsk files of a
 ''' folder, ShityuMain takes the pole inputs, calculates, previews the pole report and opens

@@ -1,5 +1,3 @@
-Imports junkan
-
 ''' <summary>
 ''' The program as one whole: its start, which ends at TopMenu's hardware-key check, and behind that
 ''' check the screens TopMenu's buttons open, created as TopMenu creates them, with the ways back

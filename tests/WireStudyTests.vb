@@ -1,5 +1,3 @@
-Imports junkan
-
 ''' <summary>
 ''' The wire and clearance study (ワイヤ及び離隔検討) as the program joins it: RikakuMenu, opened
 ''' with the hidden top menu as owner as TopMenu opens it, its new study or saved data, RikakuMain
