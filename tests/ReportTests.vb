@@ -1,9 +1,8 @@
-Imports junkan
-
 ''' <summary>
 ''' The wire report in SI units, printed through print all (一括印刷) as the top menu opens it, for
 ''' a computed study of two spans and two clearance points: its design-conditions page shows the
-''' study's inputs and its clearance page one line per clearance point.
+''' study's inputs, its clearance page one line per clearance point, and a sheet whose lost layout
+''' was taken from its other-unit twin prints its figure.
 ''' </summary>
 Public Class ReportTests
 
@@ -49,9 +48,10 @@ Public Class ReportTests
             ' The clearances C1 of both points, one line each, and both judged OK.
             Assert.Contains(Format(.RikakuKeka(0).C1, "0.00") & vbCrLf & Format(.RikakuKeka(1).C1, "0.00") & vbCrLf, clearance)
             Assert.Contains("OK" & vbCrLf & "OK" & vbCrLf, clearance)
+            ' The mid-pass maximum tension under many carriers, on the part of Wire_3_8_SI's layout
+            ' that was taken from its TALNENIX twin.
+            Assert.True(pages.Exists(Function(p) p.Contains(Format(.RikakuPrint(0).HChuTmaxMS, "0.00"))))
         End With
-        ' RESTORED FIGURE: the assertion of a figure on a restored sheet (Wire_3_x / Wire_4_x) goes
-        ' here, once those sheets' layouts are in.
     End Sub
 
 End Class
