@@ -527,7 +527,7 @@ Module RikakuCalcSI
             .T1 = ComData.MyData.WireKekaSyu(0).Tmax1_s - ComData.MyData.WireKekaSyu(0).Tmax0_s
             ' Dele is the main cable's tension rise over the empty state, divided by its _As and
             ' by 10000 kgf/mm² in kN/mm² (T1 is in kN here).
-            .Dele = .T1 / ComData.MyData.WireSyu(0)._As / (10000 * 0.00980665)
+            .Dele = .T1 / ComData.MyData.WireSyu(0)._As / (10000 * G_SI)
             .Ee = (1 + Math.Sqrt(1 + (1 + .Z2) * .Dele)) / 2
             'Et　（3.4.64）式
             .Et = 1 + .Z2 / 2 * inp.C1 * 11 * 0.000001
