@@ -5,11 +5,14 @@ Public Class Wire_3_9_SI
         InitializeComponent()
     End Sub
 
+    ''' <summary>The RikakuPrint row the sheet prints: row 0 (SI) here, row 1 in Wire_3_9_TALNENIX.</summary>
+    Protected printRow As Integer = Module1.SI
+
     ''' <summary>
-    ''' The rope's elasticity terms that RikakuKentoCalc leaves in RikakuPrint row 0 (SI).
+    ''' The rope's elasticity terms that RikakuKentoCalc leaves in RikakuPrint.
     ''' </summary>
     Private Sub Wire_3_9_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.DataInitialize
-        With MyData.RikakuPrint(0)
+        With MyData.RikakuPrint(printRow)
             txtZ2.Text = Format(.Z2, "0.00")
             txtL6.Text = Format(.L6, "0.00000")
             txtEd.Text = Format(.Ed, "0.000")
