@@ -73,11 +73,13 @@ Public Class DataGridView_Cust
         End Try
     End Sub
 
+    Private Shared ReadOnly onMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
+
     'セルと見出しの文字：行と見出しの高さはＭＳ ゴシック 9pt に合わせてあり、Mono はその高さに一行分が
     '収まらない文字をまったく描かない。Mono ではここで描く（収まらない分は切れる）
     Protected Overrides Sub OnCellPainting(ByVal e As DataGridViewCellPaintingEventArgs)
         MyBase.OnCellPainting(e)
-        If e.Handled OrElse Type.GetType("Mono.Runtime") Is Nothing Then Exit Sub
+        If e.Handled OrElse Not onMono Then Exit Sub
         e.Paint(e.ClipBounds, e.PaintParts And Not DataGridViewPaintParts.ContentForeground)
         Dim a As Integer = e.CellStyle.Alignment
         Dim flags As TextFormatFlags = TextFormatFlags.NoPrefix Or TextFormatFlags.EndEllipsis Or _
