@@ -85,33 +85,59 @@ Public Class TopMenuTests
         End Using
     End Sub
 
+    ''' <summary>The program's application class, run with a plain form in TopMenu's place.</summary>
+    Private Class Program
+        Inherits junkan.My.MyApplication
+        Public ReadOnly Main As New Form
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Main
+        End Sub
+    End Class
+
     ''' <summary>
     ''' 終了 answered Yes inside a screen two levels deep closes every screen, each raising its
-    ''' FormClosed, and the main form, which ends the program.
+    ''' FormClosed, and then the main form, which ends the program's message loop.
     ''' </summary>
     <Fact>
-    Public Sub ExitAnsweredYesInsideAScreen_ClosesEveryScreenAndTheMainForm()
-        Using main As Form = MainMenu(), m As New Messages(DialogResult.Yes)
-            Dim closed As Integer
-            FormDriver.WhenShown(Of KisakuMenu)(
-                Sub(k)
-                    FormDriver.WhenShown(Of FrmConc)(
-                        Sub(c)
-                            AddHandler k.FormClosed, Sub() closed += 1
-                            AddHandler c.FormClosed, Sub() closed += 1
-                            AnchorTests.MenuItem(c, "tsmExit").PerformClick()
-                            If c.Visible Then c.btnPre.PerformClick()
-                        End Sub)
-                    k.btnConc.PerformClick()
-                    If k.Visible Then k.btnPre.PerformClick()
-                End Sub)
-            Using kisaku As New KisakuMenu
-                main.Visible = False
-                kisaku.ShowDialog(main)
-            End Using
-            Assert.Equal(2, closed)
-            Assert.True(main.IsDisposed)
+    Public Sub ExitAnsweredYesInsideAScreen_ClosesEveryScreenAndEndsTheProgram()
+        Dim program As New Program
+        ' In the program, My.Application is the application that runs.
+        junkan.My.MyProject.Application.ApplicationContext.MainForm = program.Main
+        Dim closed As Integer
+        Dim timedOut As Boolean
+        Dim limit As New Timer With {.Interval = 10000}
+        AddHandler limit.Tick, Sub()
+                                   ' A loop still running after 10 s: end it so that the test fails.
+                                   limit.Stop()
+                                   timedOut = True
+                                   program.ApplicationContext.MainForm = Nothing
+                                   Application.ExitThread()
+                               End Sub
+        AddHandler program.Main.Shown,
+            Sub()
+                limit.Start()
+                FormDriver.WhenShown(Of KisakuMenu)(
+                    Sub(k)
+                        FormDriver.WhenShown(Of FrmConc)(
+                            Sub(c)
+                                AddHandler k.FormClosed, Sub() closed += 1
+                                AddHandler c.FormClosed, Sub() closed += 1
+                                AnchorTests.MenuItem(c, "tsmExit").PerformClick()
+                            End Sub)
+                        k.btnConc.PerformClick()
+                    End Sub)
+                Using kisaku As New KisakuMenu
+                    program.Main.Visible = False
+                    kisaku.ShowDialog(program.Main)
+                End Using
+            End Sub
+        Using m As New Messages(DialogResult.Yes)
+            program.Run(New String() {})
         End Using
+        limit.Dispose()
+        Assert.False(timedOut)
+        Assert.Equal(2, closed)
+        Assert.True(program.Main.IsDisposed)
     End Sub
 
     ''' <summary>The close box goes to AppEnd, which asks first; answered No, everything stays open.</summary>

@@ -39,13 +39,23 @@ Module Module1
         Dim re As DialogResult
         re = Share.MSG_ProgramExit()
         ' Only Yes closes the open forms, the last opened first and the main form last: a modal
-        ' screen disables the forms below it, and a disabled form does not close.
+        ' screen disables the forms below it, and a disabled form does not close. The main form
+        ' closes once the screens' modal loops have ended and enabled it again: closed from inside
+        ' a modal loop, it would not end the program's message loop.
         If re = DialogResult.Yes Then
+            Dim mainform As Form = CType(My.Application.ApplicationContext.MainForm, Form)
             Dim forms As New ArrayList(My.Application.OpenForms)
             forms.Reverse()
             For Each f As Form In forms
-                f.Close()
+                If f IsNot mainform Then f.Close()
             Next
+            Dim closeMain As EventHandler = Nothing
+            closeMain = Sub()
+                            If Not mainform.Enabled Then Exit Sub
+                            RemoveHandler Application.Idle, closeMain
+                            mainform.Close()
+                        End Sub
+            AddHandler Application.Idle, closeMain
         End If
     End Sub
 
