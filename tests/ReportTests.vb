@@ -2,7 +2,8 @@
 ''' The wire report in SI units, printed through print all (一括印刷) as the top menu opens it, for
 ''' a computed study of two spans and two clearance points: its design-conditions page shows the
 ''' study's inputs, its clearance page one line per clearance point, and a sheet whose lost layout
-''' was taken from its other-unit twin prints its figure.
+''' was taken from its other-unit twin prints its figure. In kgf, right after a wire study, it
+''' prints the rope modulus in full.
 ''' </summary>
 Public Class ReportTests
 
@@ -20,25 +21,7 @@ Public Class ReportTests
         modPrint.PINF_setCalcFin(modPrint.calcType.WIRE, True)
         modPrint.PINF_setCalcFin(modPrint.calcType.SHITU, False)
 
-        Dim pages As New List(Of List(Of String))
-        Using owner As New Form, f As New FrmAllPrint
-            FormDriver.WhenShown(Of FrmAllPrint)(
-                Sub(a)
-                    a.chkWire.Checked = True
-                    a.rdoKn.Checked = True
-                    FormDriver.WhenShown(Of dlgTyuusyaku)(Sub(d) d.AcceptButton.PerformClick())
-                    FormDriver.WhenShown(Of Viewer)(
-                        Sub(v)
-                            For Each page In v.Viewer1.Document.Pages.Items
-                                pages.Add(page.Texts.ConvertAll(Function(t) t.Text))
-                            Next
-                            v.Close()
-                        End Sub)
-                    a.btnPrint.PerformClick()
-                End Sub)
-            f.ShowDialog(owner)
-        End Using
-
+        Dim pages As List(Of List(Of String)) = PrintAll(True)
         Dim conditions As List(Of String) = pages.Find(Function(p) p.Contains("1. 設計条件"))
         Dim clearance As List(Of String) = pages.Find(Function(p) p.Contains("b)障害物との離隔検討結果"))
         With ComData.MyData
@@ -52,6 +35,45 @@ Public Class ReportTests
             ' that was taken from its TALNENIX twin.
             Assert.True(pages.Exists(Function(p) p.Contains(Format(.RikakuPrint(0).HChuTmaxMS, "0.00"))))
         End With
+    End Sub
+
+    ''' <summary>Print all (一括印刷) of the wire report in kN or kgf, as the top menu opens it: the text of each page.</summary>
+    Private Shared Function PrintAll(ByVal kn As Boolean) As List(Of List(Of String))
+        Dim pages As New List(Of List(Of String))
+        Using owner As New Form, f As New FrmAllPrint
+            FormDriver.WhenShown(Of FrmAllPrint)(
+                Sub(a)
+                    a.chkWire.Checked = True
+                    a.rdoKn.Checked = kn
+                    FormDriver.WhenShown(Of dlgTyuusyaku)(Sub(d) d.AcceptButton.PerformClick())
+                    FormDriver.WhenShown(Of Viewer)(
+                        Sub(v)
+                            For Each page In v.Viewer1.Document.Pages.Items
+                                pages.Add(page.Texts.ConvertAll(Function(t) t.Text))
+                            Next
+                            v.Close()
+                        End Sub)
+                    a.btnPrint.PerformClick()
+                End Sub)
+            f.ShowDialog(owner)
+        End Using
+        Return pages
+    End Function
+
+    ''' <summary>
+    ''' Print all in kgf right after a wire study left through the results screen's メインメニューへ
+    ''' prints the rope modulus in full, as the results screen's report does: 98 kN/mm² is 9993 kgf/mm².
+    ''' </summary>
+    <Fact>
+    Public Sub WireReportInKgf_RightAfterTheStudy_PrintsTheFullRopeModulus()
+        junkan.My.Settings.App_Unit = 0
+        Using main As Form = TopMenuTests.MainMenu(), m As New Messages
+            WireStudyTests.NewStudy(Sub(rm)
+                                        WireStudyTests.EnterStudy(rm)
+                                        WireStudyTests.Calculate(Of RikakuResult)(rm, Sub(r) r.btnMainMenu.PerformClick())
+                                    End Sub)
+            Assert.Contains("9993", PrintAll(False).Find(Function(p) p.Contains("1. 設計条件")))
+        End Using
     End Sub
 
 End Class

@@ -7,7 +7,7 @@
 Public Class TopMenuTests
 
     ''' <summary>The main form of the application, standing for TopMenu, shown.</summary>
-    Private Shared Function MainMenu() As Form
+    Friend Shared Function MainMenu() As Form
         Dim f As New Form
         junkan.My.MyProject.Application.ApplicationContext.MainForm = f
         f.Show()

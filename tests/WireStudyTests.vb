@@ -31,7 +31,7 @@ Public Class WireStudyTests
     End Sub
 
     ''' <summary>新規データ作成: the action works on the new study's RikakuMain, which then goes back (前へ).</summary>
-    Private Shared Sub NewStudy(ByVal action As Action(Of RikakuMain))
+    Friend Shared Sub NewStudy(ByVal action As Action(Of RikakuMain))
         FromRikakuMenu(Sub(m) OnMain(m.btnShinki, action))
     End Sub
 
@@ -58,7 +58,7 @@ Public Class WireStudyTests
     ''' S 0.05, P1 1000 kg, Ph1 100, P2 500, Ph2 100, ht 0, ℓ' 50, ⊿ℓ 0.1, t 10, Ah 0.5, v 60, η 80,
     ''' safety factors 2.7 / 2.7 / 4.0. The grids show their tables' rows: their cells are entered there.
     ''' </summary>
-    Private Shared Sub EnterStudy(ByVal main As RikakuMain, Optional ByVal h1 As Double = -30, Optional ByVal syu As Integer = 22)
+    Friend Shared Sub EnterStudy(ByVal main As RikakuMain, Optional ByVal h1 As Double = -30, Optional ByVal syu As Integer = 22)
         main.cmbJyudan.SelectedItem = "2"
         With ComData.MyData
             .Jyudan(0).L = 250 : .Jyudan(0).Koutei = 20
@@ -86,7 +86,7 @@ Public Class WireStudyTests
     ''' 計算 on an entered study. The screen it opens goes to the action when it is a T (the action
     ''' closes it), else it is closed with its 前へ. Gives the type name of that screen, or Nothing.
     ''' </summary>
-    Private Shared Function Calculate(Of T As Form)(ByVal main As RikakuMain, Optional ByVal action As Action(Of T) = Nothing) As String
+    Friend Shared Function Calculate(Of T As Form)(ByVal main As RikakuMain, Optional ByVal action As Action(Of T) = Nothing) As String
         Dim opened As Form = Nothing
         Dim handler As EventHandler = Sub(s, e)
                                           For Each f As Form In Application.OpenForms

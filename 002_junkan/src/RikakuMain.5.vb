@@ -156,8 +156,8 @@ ItemNg:
         If UNIT = 0 Then     'SI
             ComData.MyData.WireSyu(1).Es = CDbl(Sys.ConvertSn.TaniTrans(CDec(ComData.MyData.WireSyu(0).Es), Sys.ConvertSn.TaniTrans_Type.tanKG_mm2))
         Else                        'TALNENIX
-            ' Row-1 stiffness is scaled by 1000 here, and every caller divides it back by 1000
-            ' afterwards; running this twice without that division scales it twice.
+            ' Row-1 stiffness is scaled by 1000 here, and divided back by 1000 when the input screen
+            ' shows again; running this twice without that division scales it twice.
             ComData.MyData.WireSyu(1).Es = ComData.MyData.WireSyu(1).Es * 1000
             ComData.MyData.WireSyu(0).Es = CDbl(Sys.ConvertSn.TaniTrans(CDec(ComData.MyData.WireSyu(1).Es), Sys.ConvertSn.TaniTrans_Type.tanKG_cm2))
         End If
@@ -315,9 +315,13 @@ ItemNg:
 
 
         '終わる
-        ComData.MyData.WireSyu(1).Es = ComData.MyData.WireSyu(1).Es / 1000
-        ComData.MyData.WireFuku(1).Ef = ComData.MyData.WireFuku(1).Ef / 1000
-        ComData.MyData.WireEi(1).Ee = ComData.MyData.WireEi(1).Ee / 1000
+        ' Only a result screen's 前へ shows this screen again; after メインメニューへ the full value
+        ' stays for print all, as a saved study holds it.
+        If Me.Visible Then
+            ComData.MyData.WireSyu(1).Es = ComData.MyData.WireSyu(1).Es / 1000
+            ComData.MyData.WireFuku(1).Ef = ComData.MyData.WireFuku(1).Ef / 1000
+            ComData.MyData.WireEi(1).Ee = ComData.MyData.WireEi(1).Ee / 1000
+        End If
     End Sub
 
     '各所の参考図表示
