@@ -40,8 +40,8 @@ Module Module1
         re = Share.MSG_ProgramExit()
         ' Only Yes closes the open forms, the last opened first and the main form last: a modal
         ' screen disables the forms below it, and a disabled form does not close. The main form
-        ' closes once the screens' modal loops have ended and enabled it again: closed from inside
-        ' a modal loop, it would not end the program's message loop.
+        ' closes once every screen's modal loop has ended: closed from inside one, it would not end
+        ' the program's message loop.
         If re = DialogResult.Yes Then
             Dim mainform As Form = CType(My.Application.ApplicationContext.MainForm, Form)
             Dim forms As New ArrayList(My.Application.OpenForms)
@@ -51,7 +51,9 @@ Module Module1
             Next
             Dim closeMain As EventHandler = Nothing
             closeMain = Sub()
-                            If Not mainform.Enabled Then Exit Sub
+                            For Each f As Form In forms
+                                If f.Modal Then Exit Sub
+                            Next
                             RemoveHandler Application.Idle, closeMain
                             mainform.Close()
                         End Sub
