@@ -2,8 +2,8 @@
 ''' The wire report in SI units, printed through print all (一括印刷) as the top menu opens it, for
 ''' a computed study of two spans and two clearance points: its design-conditions page shows the
 ''' study's inputs, its clearance page one line per clearance point, and a sheet whose lost layout
-''' was taken from its other-unit twin prints its figure. In kgf, right after a wire study, it
-''' prints the rope modulus in full.
+''' was taken from its other-unit twin prints its figure. In kgf, after a wire study, it prints
+''' the rope modulus in full; after 新規 left uncalculated it offers nothing.
 ''' </summary>
 Public Class ReportTests
 
@@ -61,19 +61,57 @@ Public Class ReportTests
     End Function
 
     ''' <summary>
-    ''' Print all in kgf right after a wire study left through the results screen's メインメニューへ
-    ''' prints the rope modulus in full, as the results screen's report does: 98 kN/mm² is 9993 kgf/mm².
+    ''' Print all in kgf after a wire study prints the rope modulus in full, as the results screen's
+    ''' report does (98 kN/mm² is 9993 kgf/mm²), however RikakuMain is left after 計算: through the
+    ''' results screen's メインメニューへ, or back to the input screen (前へ) and then its 前へ or メインメニューへ.
     ''' </summary>
-    <Fact>
-    Public Sub WireReportInKgf_RightAfterTheStudy_PrintsTheFullRopeModulus()
+    <Theory>
+    <InlineData("results screen's メインメニューへ")>
+    <InlineData("前へ, 前へ")>
+    <InlineData("前へ, メインメニューへ")>
+    Public Sub WireReportInKgf_AfterTheStudy_PrintsTheFullRopeModulus(ByVal way As String)
         junkan.My.Settings.App_Unit = 0
         Using main As Form = TopMenuTests.MainMenu(), m As New Messages
             WireStudyTests.NewStudy(Sub(rm)
                                         WireStudyTests.EnterStudy(rm)
-                                        WireStudyTests.Calculate(Of RikakuResult)(rm, Sub(r) r.btnMainMenu.PerformClick())
+                                        If way.StartsWith("results") Then
+                                            WireStudyTests.Calculate(Of RikakuResult)(rm, Sub(r) r.btnMainMenu.PerformClick())
+                                        Else
+                                            WireStudyTests.Calculate(Of RikakuResult)(rm)
+                                            If way.EndsWith("メインメニューへ") Then rm.btnMeinMenu.PerformClick()
+                                        End If
                                     End Sub)
             Assert.Contains("9993", PrintAll(False).Find(Function(p) p.Contains("1. 設計条件")))
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' After a calculated wire and pole study, 新規 left without 計算: print all, opened as TopMenu
+    ''' opens it, offers neither report of the study replaced and says that nothing is calculated.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintAllAfterAnUncalculatedNewStudy_OffersNothing()
+        Dim offered As Boolean = False
+        Dim guard As EventHandler = Sub(s, e)
+                                        For Each a In Application.OpenForms.OfType(Of FrmAllPrint).Where(Function(f) f.Visible).ToList
+                                            offered = True : a.btnPre.PerformClick()
+                                        Next
+                                    End Sub
+        ' as RikakuMain and ShityuMain leave them after 計算
+        modPrint.PINF_setCalcFin(modPrint.calcType.WIRE, True)
+        modPrint.PINF_setCalcFin(modPrint.calcType.SHITU, True)
+        WireStudyTests.NewStudy(Sub(rm)
+                                End Sub)
+        AddHandler Application.Idle, guard
+        Try
+            Using owner As New Form, msgs As New Messages, f As New FrmAllPrint
+                f.ShowDialog(owner)
+                Assert.Equal({"一括印刷|計算が終了していないため、印刷できる項目がありません。"}, msgs.Shown)
+            End Using
+        Finally
+            RemoveHandler Application.Idle, guard
+        End Try
+        Assert.False(offered)
     End Sub
 
 End Class

@@ -156,8 +156,9 @@ ItemNg:
         If UNIT = 0 Then     'SI
             ComData.MyData.WireSyu(1).Es = CDbl(Sys.ConvertSn.TaniTrans(CDec(ComData.MyData.WireSyu(0).Es), Sys.ConvertSn.TaniTrans_Type.tanKG_mm2))
         Else                        'TALNENIX
-            ' Row-1 stiffness is scaled by 1000 here, and divided back by 1000 when the input screen
-            ' shows again; running this twice without that division scales it twice.
+            ' Row-1 stiffness is scaled by 1000 here, divided back by 1000 when the input screen
+            ' shows again, and set back when that screen closes; running this twice without that
+            ' division scales it twice.
             ComData.MyData.WireSyu(1).Es = ComData.MyData.WireSyu(1).Es * 1000
             ComData.MyData.WireSyu(0).Es = CDbl(Sys.ConvertSn.TaniTrans(CDec(ComData.MyData.WireSyu(1).Es), Sys.ConvertSn.TaniTrans_Type.tanKG_cm2))
         End If
@@ -264,6 +265,9 @@ ItemNg:
         chgUnit(Unit, False)
     End Sub
 
+    ' Row 1's Es/Ef/Ee as the last 計算 left them, before they were divided for this screen.
+    Private m_fullModulus As Double()
+
     Private Sub CalcClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         ' Owned windows such as the reference drawing are closed before this form is hidden.
@@ -318,9 +322,20 @@ ItemNg:
         ' Only a result screen's 前へ shows this screen again; after メインメニューへ the full value
         ' stays for print all, as a saved study holds it.
         If Me.Visible Then
+            m_fullModulus = {ComData.MyData.WireSyu(1).Es, ComData.MyData.WireFuku(1).Ef, ComData.MyData.WireEi(1).Ee}
             ComData.MyData.WireSyu(1).Es = ComData.MyData.WireSyu(1).Es / 1000
             ComData.MyData.WireFuku(1).Ef = ComData.MyData.WireFuku(1).Ef / 1000
             ComData.MyData.WireEi(1).Ee = ComData.MyData.WireEi(1).Ee / 1000
+        End If
+    End Sub
+
+    ' Leaving this screen after 前へ gives back the full values divided above, as メインメニューへ on
+    ' a result screen leaves them for print all.
+    Private Sub RikakuMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        If Me.Visible AndAlso m_fullModulus IsNot Nothing Then
+            ComData.MyData.WireSyu(1).Es = m_fullModulus(0)
+            ComData.MyData.WireFuku(1).Ef = m_fullModulus(1)
+            ComData.MyData.WireEi(1).Ee = m_fullModulus(2)
         End If
     End Sub
 

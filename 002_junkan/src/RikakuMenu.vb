@@ -21,6 +21,9 @@ Public Class RikakuMenu
         'データセットオブジェクトのインスタンス生成
 
         ComData.MyData = New DataSetJunkan
+        ' The results of the study replaced here are no longer printed: 計算 sets the flag again.
+        PINF_setCalcFin(calcType.WIRE, False)
+        PINF_setCalcFin(calcType.SHITU, False)
 
         Dim shinki As New RikakuMain
 
