@@ -3,7 +3,7 @@
 ''' a computed study of two spans and two clearance points: its design-conditions page shows the
 ''' study's inputs, its clearance page one line per clearance point, and a sheet whose lost layout
 ''' was taken from its other-unit twin prints its figure. In kgf, after a wire study, it prints
-''' the rope modulus in full; after 新規 left uncalculated it offers nothing.
+''' the rope modulus in full; after the study is cleared or replaced it offers nothing.
 ''' </summary>
 Public Class ReportTests
 
@@ -86,22 +86,59 @@ Public Class ReportTests
     End Sub
 
     ''' <summary>
-    ''' After a calculated wire and pole study, 新規 left without 計算: print all, opened as TopMenu
-    ''' opens it, offers neither report of the study replaced and says that nothing is calculated.
+    ''' After a calculated wire and pole study, the study replaced (新規, 登録データ使用's 選択) or
+    ''' cleared on the input screen (全解除, the unit switch, the rope master's 保存) and left without
+    ''' 計算: print all, opened as TopMenu opens it, offers neither report and says that nothing is
+    ''' calculated.
     ''' </summary>
-    <Fact>
-    Public Sub PrintAllAfterAnUncalculatedNewStudy_OffersNothing()
+    <Theory>
+    <InlineData("新規")>
+    <InlineData("全解除")>
+    <InlineData("単位系の切替")>
+    <InlineData("ワイヤ・ロープデータメンテナンスの保存")>
+    <InlineData("登録データ使用の選択")>
+    Public Sub PrintAllAfterTheStudyIsClearedOrReplaced_OffersNothing(ByVal way As String)
         Dim offered As Boolean = False
         Dim guard As EventHandler = Sub(s, e)
                                         For Each a In Application.OpenForms.OfType(Of FrmAllPrint).Where(Function(f) f.Visible).ToList
                                             offered = True : a.btnPre.PerformClick()
                                         Next
                                     End Sub
+        junkan.My.Settings.App_Unit = 0
+        If way = "登録データ使用の選択" Then junkan.My.Settings.App_Root = PoleTests.FolderWithStudy()
         ' as RikakuMain and ShityuMain leave them after 計算
         modPrint.PINF_setCalcFin(modPrint.calcType.WIRE, True)
         modPrint.PINF_setCalcFin(modPrint.calcType.SHITU, True)
-        WireStudyTests.NewStudy(Sub(rm)
-                                End Sub)
+        Using New Messages
+            If way = "登録データ使用の選択" Then
+                WireStudyTests.FromRikakuMenu(
+                    Sub(menu)
+                        FormDriver.WhenDialog()
+                        FormDriver.WhenShown(Of RikakuSansyo)(
+                            Sub(s)
+                                s.rdoTALNENIX.PerformClick()
+                                WireStudyTests.OnMain(s.btnSelect, Sub(rm)
+                                                                   End Sub)
+                                s.btnBack.PerformClick()
+                            End Sub)
+                        menu.btnTouroku.PerformClick()
+                    End Sub)
+            Else
+                WireStudyTests.NewStudy(
+                    Sub(rm)
+                        If way = "新規" Then Exit Sub
+                        ' as 計算 on this screen leaves it (新規 cleared it)
+                        modPrint.PINF_setCalcFin(modPrint.calcType.WIRE, True)
+                        Select Case way
+                            Case "全解除" : rm.msAllClear.PerformClick()
+                            Case "単位系の切替" : rm.msUnitChange.PerformClick()
+                            Case Else
+                                FormDriver.WhenShown(Of DMWire.FrmWireMainte)(Sub(f) f.btnSave.PerformClick())
+                                rm.msWireMente.PerformClick()
+                        End Select
+                    End Sub)
+            End If
+        End Using
         AddHandler Application.Idle, guard
         Try
             Using owner As New Form, msgs As New Messages, f As New FrmAllPrint

@@ -13,7 +13,7 @@ Public Class WireStudyTests
     ''' RikakuMenu as TopMenu opens it; the action works on the menu and must leave it closed. A
     ''' failure inside the action is raised once the menu has closed.
     ''' </summary>
-    Private Shared Sub FromRikakuMenu(ByVal action As Action(Of RikakuMenu))
+    Friend Shared Sub FromRikakuMenu(ByVal action As Action(Of RikakuMenu))
         Dim failure As Exception = Nothing
         Using owner As New Form, menu As New RikakuMenu
             FormDriver.WhenShown(Of RikakuMenu)(
@@ -36,7 +36,7 @@ Public Class WireStudyTests
     End Sub
 
     ''' <summary>Clicks the button that opens RikakuMain and runs the action on it; then 前へ.</summary>
-    Private Shared Sub OnMain(ByVal opener As Button, ByVal action As Action(Of RikakuMain))
+    Friend Shared Sub OnMain(ByVal opener As Button, ByVal action As Action(Of RikakuMain))
         Dim failure As Exception = Nothing
         FormDriver.WhenShown(Of RikakuMain)(
             Sub(main)

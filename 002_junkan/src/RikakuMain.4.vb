@@ -275,6 +275,7 @@ Partial Public Class RikakuMain
         MyData.WireSyu.valueClear()
         MyData.WireFuku.valueClear()
         MyData.WireEi.valueClear()
+        PINF_setCalcFin(calcType.WIRE, False)
 
         ' This only drops the local reference; ComData.MyData itself stays in place with its
         ' tables cleared.
@@ -320,6 +321,7 @@ Partial Public Class RikakuMain
             ComData.MyData.WireSyu.valueClear()
             ComData.MyData.WireFuku.valueClear()
             ComData.MyData.WireEi.valueClear()
+            PINF_setCalcFin(calcType.WIRE, False)
 
         End If
         ' FrmWireMainte is shown with ShowDialog, so it is not disposed on close and is released
@@ -502,6 +504,7 @@ Partial Public Class RikakuMain
             ComData.MyData.WireSyu.valueClear()
             ComData.MyData.WireFuku.valueClear()
             ComData.MyData.WireEi.valueClear()
+            PINF_setCalcFin(calcType.WIRE, False)
 
 
         Else

@@ -90,6 +90,8 @@ Public Class RikakuSansyo
         ' データセットへの読み込み
         ds.Clear()
         ds.ReadXml(srvName)
+        PINF_setCalcFin(calcType.WIRE, False)
+        PINF_setCalcFin(calcType.SHITU, False)
 
         ' This dialog is hidden and passed as owner, so RikakuMain can show it again.
         Me.Visible = False
