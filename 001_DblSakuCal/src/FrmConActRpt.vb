@@ -110,7 +110,6 @@ Public Class FrmConActRpt
             Exit Sub
         Finally
             sfd.Dispose()
-            m_report.Dispose()
             pdfe.Dispose()
         End Try
 
@@ -132,6 +131,10 @@ Public Class FrmConActRpt
         Catch ex As Exception
             Gslsn08.Win.Forms.MessageBoxCust.Show(ex.ToString)
         End Try
+    End Sub
+
+    Private Sub FrmConActRpt_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If m_report IsNot Nothing Then m_report.Dispose()
     End Sub
 
     Public Sub PrintData(ByRef Tani As Boolean, ByRef Anka As Boolean)
