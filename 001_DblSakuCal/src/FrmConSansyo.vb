@@ -77,6 +77,9 @@ Public Class FrmConSansyo
     Private Sub MenuBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSentaku.Click, btnMenu.Click
         Select Case sender.tag
             Case 1
+                If DataGridView_Cust1.CurrentRow Is Nothing Then
+                    Exit Sub
+                End If
                 'データのインポートに成功したとき 
                 If ModKansuu.CalFileImport(DataGridView_Cust1.Rows(DataGridView_Cust1.CurrentRow.Index).Cells(2).Value) = False Then
                     Exit Sub
@@ -189,7 +192,7 @@ Public Class FrmConSansyo
         For j = 1 To i
             strFilename = FilePass(j)
 
-            FileOpen = New FileStream(strFilename, FileMode.Open)
+            FileOpen = New FileStream(strFilename, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
             ReDim Preserve NeedValue_TALNENIX(2, k)
             ReDim Preserve NeedValue_SI(2, k)
             ReDim Preserve CalDataExist(k)
