@@ -296,7 +296,8 @@ Module ModKansuu
 
                 ' ファイルを閉じる
                 fs.Close()
-            Catch
+            Catch ex As Exception
+                MessageBoxCust.Show("ファイルの保存に失敗しました。" & Environment.NewLine & ex.Message, "ファイル保存エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End Using
 
