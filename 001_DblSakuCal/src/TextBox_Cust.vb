@@ -192,10 +192,10 @@ Public Class TextBox_Cust
 
         If m.Msg = WM_PASTE AndAlso Me.ImeMode = Windows.Forms.ImeMode.Disable Then
             'PasteEvent
-            If System.Windows.Forms.Clipboard.GetDataObject().GetData(DataFormats.Text).ToString().Length > Me.MaxLength Then
-                txtdata = System.Windows.Forms.Clipboard.GetDataObject().GetData(DataFormats.Text).ToString().Substring(0, Me.MaxLength)
+            If Convert.ToString(System.Windows.Forms.Clipboard.GetDataObject().GetData(DataFormats.Text)).Length > Me.MaxLength Then
+                txtdata = Convert.ToString(System.Windows.Forms.Clipboard.GetDataObject().GetData(DataFormats.Text)).Substring(0, Me.MaxLength)
             Else
-                txtdata = System.Windows.Forms.Clipboard.GetDataObject().GetData(DataFormats.Text).ToString()
+                txtdata = Convert.ToString(System.Windows.Forms.Clipboard.GetDataObject().GetData(DataFormats.Text))
             End If
 
             For TextCnt = 0 To txtdata.Length - 1
