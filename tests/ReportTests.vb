@@ -3,7 +3,8 @@
 ''' a computed study of two spans and two clearance points: its design-conditions page shows the
 ''' study's inputs, its clearance page one line per clearance point, and a sheet whose lost layout
 ''' was taken from its other-unit twin prints its figure. In kgf, after a wire study, it prints
-''' the rope modulus in full; after the study is cleared or replaced it offers nothing.
+''' the rope modulus in full; after the study is cleared or replaced it offers nothing, and after a
+''' pole calculation alone only the pole report.
 ''' </summary>
 Public Class ReportTests
 
@@ -149,6 +150,26 @@ Public Class ReportTests
             RemoveHandler Application.Idle, guard
         End Try
         Assert.False(offered)
+    End Sub
+
+    ''' <summary>
+    ''' A pole calculation on a saved study, with no wire calculation in this run: print all offers
+    ''' the pole report alone.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintAllAfterThePoleCalculationAlone_OffersThePoleReportAlone()
+        Dim offered As Boolean() = Nothing
+        modPrint.PINF_setCalcFin(modPrint.calcType.WIRE, False)
+        modPrint.PINF_setCalcFin(modPrint.calcType.SHITU, True)
+        Using owner As New Form, f As New FrmAllPrint
+            FormDriver.WhenShown(Of FrmAllPrint)(Sub(a)
+                                                    offered = {a.chkWire.Enabled, a.chkShityu.Enabled}
+                                                    a.btnPre.PerformClick()
+                                                End Sub)
+            f.ShowDialog(owner)
+        End Using
+
+        Assert.Equal({False, True}, offered)
     End Sub
 
 End Class

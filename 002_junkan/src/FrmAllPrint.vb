@@ -142,7 +142,7 @@ Public Class FrmAllPrint
             Me.chkShityu.Enabled = False
 
         ElseIf PINF_getCalcFin(calcType.SHITU) = True Then
-            Me.chkWire.Enabled = True
+            Me.chkShityu.Enabled = True
 
         End If
 
