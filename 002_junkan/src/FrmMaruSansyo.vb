@@ -93,7 +93,7 @@ Public Class FrmMaruSansyo
                 ' Each file is read on its own. A failure marks only that row as broken and leaves
                 ' its fileData at zero, so selecting it shows zero tensions.
                 Dim serialize As System.Xml.Serialization.XmlSerializer = New System.Xml.Serialization.XmlSerializer(GetType(DataSetJunkan))
-                Dim fs As System.IO.FileStream = New System.IO.FileStream(files(ii), System.IO.FileMode.Open)
+                Dim fs As System.IO.FileStream = New System.IO.FileStream(files(ii), System.IO.FileMode.Open, System.IO.FileAccess.Read)
                 Dim ds As DataSetJunkan
                 Try
                     ' The Finally closes the stream even when deserialization throws.
