@@ -134,7 +134,7 @@ Public Class FrmMaruta
         ' closes only through the confirmation. WM_CLOSE passes through to the base.
         Select Case m.Msg
             Case WM_SYSCOMMAND
-                If m.WParam.ToInt32 = SC_CLOSE Then
+                If (m.WParam.ToInt32 And &HFFF0) = SC_CLOSE Then
                     AppEnd()
                     Exit Sub
                 End If
