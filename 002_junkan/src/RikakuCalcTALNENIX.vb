@@ -32,11 +32,11 @@ Module RikakuCalcTALNENIX
                                 ' the /100. With tension in kgf and V per minute, 75 * 60 gives
                                 ' metric horsepower. Example: OTTM 1500, OTQM 500, V 120, ETA 80
                                 ' gives 1000*120/3600 = 33.3.
-                                .Ps = (.OTT - .OTQM) * ComData.MyData.RikakuInput(0).V _
-                                       / (75 * 60 * (ComData.MyData.RikakuInput(0).ETA / 100))
+                                .Ps = (.OTT - .OTQM) * ComData.MyData.RikakuInput(1).V _
+                                       / (75 * 60 * (ComData.MyData.RikakuInput(1).ETA / 100))
                             Else
-                                .Ps = (.OTTM - .OTQM) * ComData.MyData.RikakuInput(0).V _
-                                       / (75 * 60 * (ComData.MyData.RikakuInput(0).ETA / 100))
+                                .Ps = (.OTTM - .OTQM) * ComData.MyData.RikakuInput(1).V _
+                                       / (75 * 60 * (ComData.MyData.RikakuInput(1).ETA / 100))
                             End If
                         End With
                         'ケーブル計算（中間点通過時）
