@@ -23,7 +23,7 @@ Partial Public Class RikakuMain
             dgv.EndEdit()
             Return
         Else
-            If CDbl(e.FormattedValue) <= 0 OrElse CDbl(e.FormattedValue) > dgvJyudan.Rows.Count Then
+            If Not IsNumeric(e.FormattedValue) OrElse CDbl(e.FormattedValue) <= 0 OrElse CDbl(e.FormattedValue) > dgvJyudan.Rows.Count Then
                 MsgBox("索道の径間Noに不正なデータがあります。" & vbCrLf & _
                        "上記で入力したの索道径間に存在するか" & vbCrLf & _
                        "確認の上再度入力下さい。", MsgBoxStyle.Exclamation, "入力エラー")
@@ -416,6 +416,10 @@ ItemNg:
                 st.Close()
             End Try
         End If
+
+        ComData.MyData.WireSyu(1).Es = ComData.MyData.WireSyu(1).Es / 1000
+        ComData.MyData.WireFuku(1).Ef = ComData.MyData.WireFuku(1).Ef / 1000
+        ComData.MyData.WireEi(1).Ee = ComData.MyData.WireEi(1).Ee / 1000
 
     End Sub
 
