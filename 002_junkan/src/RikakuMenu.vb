@@ -31,6 +31,7 @@ Public Class RikakuMenu
 
         ' Passing Me makes this menu the dialog's owner.
         shinki.ShowDialog(Me)
+        shinki.Dispose()
 
     End Sub
 
@@ -58,6 +59,7 @@ Public Class RikakuMenu
         Me.Visible = False
 
         sansyo.ShowDialog(Me)
+        sansyo.Dispose()
 
     End Sub
 
