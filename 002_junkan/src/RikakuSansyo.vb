@@ -105,6 +105,7 @@ Public Class RikakuSansyo
 
         ' 引用モードでダイアログ表示
         YkFrom.ShowDialog(Me)
+        YkFrom.Dispose()
 
     End Sub
 #End Region
@@ -215,7 +216,7 @@ Public Class RikakuSansyo
             Case WM_SYSCOMMAND
                 ' The title-bar close ends the whole application through AppEnd. Returning early
                 ' skips the default close of this form only.
-                If m.WParam.ToInt32() = SC_CLOSE Then
+                If (m.WParam.ToInt32() And &HFFF0) = SC_CLOSE Then
                     AppEnd()
                     Exit Sub
                 End If
