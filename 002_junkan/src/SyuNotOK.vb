@@ -195,7 +195,7 @@ Public Class SyuNotOK
             Case WM_SYSCOMMAND
                 ' Only the close command is taken over; other system commands fall through to the
                 ' base handler.
-                If m.WParam.ToInt32 = SC_CLOSE Then
+                If (m.WParam.ToInt32 And &HFFF0) = SC_CLOSE Then
                     ' Closing from the title bar ends the whole application. Exit Sub keeps the
                     ' message from the base handler, so the form's own close never runs.
                     AppEnd()
