@@ -264,7 +264,7 @@ Public Partial Class TopMenu
                 ' The system sends SC_CLOSE for the title-bar close button, Alt+F4 and the system
                 ' menu's Close. Returning here skips MyBase.WndProc, so the default close never
                 ' runs and closing goes only through AppEnd.
-                If m.WParam.ToInt32() = SC_CLOSE Then
+                If (m.WParam.ToInt32() And &HFFF0) = SC_CLOSE Then
                     Call AppEnd()
                     Return
                 End If
