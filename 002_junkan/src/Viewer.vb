@@ -107,7 +107,7 @@ Public Class Viewer
         If (dlg.showDialog(Me, m_strTyu) = DialogResult.Cancel) Then
             Me.Close()
         Else
-            MyBase.ShowDialog(owner)
+            result = MyBase.ShowDialog(owner)
         End If
 
 
