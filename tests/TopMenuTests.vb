@@ -140,14 +140,19 @@ Public Class TopMenuTests
         Assert.True(program.Main.IsDisposed)
     End Sub
 
-    ''' <summary>The close box goes to AppEnd, which asks first; answered No, everything stays open.</summary>
-    <Fact>
-    Public Sub CloseBox_AsksFirst_AnsweredNoLeavesTheScreenOpen()
+    ''' <summary>
+    ''' The close box, or a double click on the window icon (its command carries low bits), goes to
+    ''' AppEnd, which asks first; answered No, everything stays open.
+    ''' </summary>
+    <Theory>
+    <InlineData(&HF060)>
+    <InlineData(&HF063)>
+    Public Sub CloseBox_AsksFirst_AnsweredNoLeavesTheScreenOpen(ByVal command As Integer)
         Using main As Form = MainMenu(), m As New Messages(DialogResult.No)
             Dim stayed As Boolean
             FormDriver.WhenShown(Of KisakuMenu)(
                 Sub(k)
-                    Dim msg As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(k.Handle, &H112, New IntPtr(&HF060), IntPtr.Zero)
+                    Dim msg As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(k.Handle, &H112, New IntPtr(command), IntPtr.Zero)
                     GetType(KisakuMenu).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(k, New Object() {msg})
                     stayed = k.Visible
                     k.btnPre.PerformClick()

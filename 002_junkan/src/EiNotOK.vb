@@ -121,7 +121,7 @@ Public Class EiNotOK
             Case WM_SYSCOMMAND   'X Click
                 ' Closing with the X button ends the whole application through AppEnd and skips
                 ' the base handler, so this form alone is never closed that way.
-                If m.WParam.ToInt32 = SC_CLOSE Then
+                If (m.WParam.ToInt32 And &HFFF0) = SC_CLOSE Then
                     AppEnd()
                     Exit Sub
                 End If

@@ -79,7 +79,7 @@ Public Class FrmConc
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         Select Case m.Msg
             Case WM_SYSCOMMAND
-                If m.WParam.ToInt32 = SC_CLOSE Then
+                If (m.WParam.ToInt32 And &HFFF0) = SC_CLOSE Then
                     AppEnd()
                     Exit Sub
                 End If

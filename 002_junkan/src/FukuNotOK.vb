@@ -158,7 +158,7 @@ Public Class FukuNotOK
             Case WM_SYSCOMMAND
                 ' Only the title-bar close command is intercepted; AppEnd runs instead and the
                 ' base handler is skipped, so the default close never happens for that message.
-                If m.WParam.ToInt32 = SC_CLOSE Then
+                If (m.WParam.ToInt32 And &HFFF0) = SC_CLOSE Then
                     ' WM_SYSCOMMANDで、パタメーターが SC_CLOSEつまり「閉じる」
                     AppEnd()
                     ' Returning here keeps MyBase.WndProc from also processing SC_CLOSE.

@@ -102,7 +102,7 @@ Public Class KisakuMenu
             Case WM_SYSCOMMAND
                 ' SC_CLOSE from the × button or Alt+F4 goes to AppEnd and returns without reaching
                 ' the base handler, so the form does not close itself this way.
-                If m.WParam.ToInt32 = SC_CLOSE Then
+                If (m.WParam.ToInt32 And &HFFF0) = SC_CLOSE Then
                     Call AppEnd()
                     Return
                 End If

@@ -386,7 +386,7 @@ ItemNg:
         Select Case m.Msg
             Case WM_SYSCOMMAND
                 '閉じる
-                If m.WParam.ToInt32() = SC_CLOSE Then
+                If (m.WParam.ToInt32() And &HFFF0) = SC_CLOSE Then
                     AppEnd()
                     Return
                 End If

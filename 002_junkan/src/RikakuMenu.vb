@@ -98,7 +98,7 @@ Public Class RikakuMenu
         Select Case (m.Msg)
             Case WM_SYSCOMMAND
                 'コントロール ボックスの [閉じる] が選択されたか調べる
-                If m.WParam.ToInt32() = SC_CLOSE Then
+                If (m.WParam.ToInt32() And &HFFF0) = SC_CLOSE Then
                     ' Handling SC_CLOSE here and leaving without calling the base handler means
                     ' the title bar close never closes just this menu; it always goes through
                     ' AppEnd instead.

@@ -48,7 +48,7 @@ Public Class RikakuNotOK
             Case WM_SYSCOMMAND
                 ' Closing from the title bar or system menu ends the application; Exit Sub stops
                 ' the base handler from closing only this form.
-                If m.WParam.ToInt32 = SC_CLOSE Then
+                If (m.WParam.ToInt32 And &HFFF0) = SC_CLOSE Then
                     Call AppEnd()
                     Exit Sub
                 End If

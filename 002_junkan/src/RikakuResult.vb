@@ -290,7 +290,7 @@ Public Class RikakuResult
             ' skips the base handler, so this screen never closes on its own by that route.
             Case WM_SYSCOMMAND
 
-                If m.WParam.ToInt32 = SC_CLOSE Then
+                If (m.WParam.ToInt32 And &HFFF0) = SC_CLOSE Then
                     'ボタンが押された
                     Call AppEnd()
                     Exit Sub

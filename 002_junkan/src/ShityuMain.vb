@@ -549,7 +549,7 @@ Public Class ShityuMain
             Case WM_SYSCOMMAND
                 ' The close button runs AppEnd and returns without calling the base procedure, so
                 ' the default close never happens for it.
-                If m.WParam.ToInt32() = SC_CLOSE Then
+                If (m.WParam.ToInt32() And &HFFF0) = SC_CLOSE Then
                     ' 閉じるボタンをクリックした
                     AppEnd()
                     Exit Sub

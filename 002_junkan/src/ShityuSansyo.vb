@@ -190,7 +190,7 @@ Public Class ShityuSansyo
     Select Case m.Msg
       Case WM_SYSCOMMAND
         '閉じるボタンがクリックされた時
-        If m.WParam.ToInt32 = SC_CLOSE Then
+        If (m.WParam.ToInt32 And &HFFF0) = SC_CLOSE Then
           ' The close button ends the application and skips the base handler, so the form is not
           ' closed normally here.
           Call AppEnd()
