@@ -130,7 +130,7 @@ Public Class RikakuSansyo
 
                 ' 破損ファイルはシリアライズのときに例外発生するんだって！！！
                 Dim Myserializer As New XmlSerializer(GetType(DataSetJunkan))
-                Dim MyFilestream As New FileStream(filePath(i), FileMode.Open)
+                Dim MyFilestream As New FileStream(filePath(i), FileMode.Open, FileAccess.Read)
                 Try
                     ds = CType(Myserializer.Deserialize(MyFilestream), DataSetJunkan)
                 Finally

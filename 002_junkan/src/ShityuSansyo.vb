@@ -103,7 +103,7 @@ Public Class ShityuSansyo
       Try
         Dim myData As DataSetJunkan
         Dim mySer As Xml.Serialization.XmlSerializer = New Xml.Serialization.XmlSerializer(GetType(DataSetJunkan))
-        Dim MyStream As FileStream = New FileStream(fileList(i), FileMode.Open)
+        Dim MyStream As FileStream = New FileStream(fileList(i), FileMode.Open, FileAccess.Read)
 
         Try
           myData = CType(mySer.Deserialize(MyStream), DataSetJunkan)
