@@ -36,7 +36,7 @@ Partial Public Class Wire_5_3_TALNENIX
             End If
         End With
         ' ETA is held as a percentage and printed as a decimal, e.g. 85 prints as "0.85".
-        lblETA.Text = Format((MyData.RikakuInput(0).ETA / 100), "0.00")
+        lblETA.Text = Format((MyData.RikakuInput(1).ETA / 100), "0.00")
     End Sub
     Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
 
