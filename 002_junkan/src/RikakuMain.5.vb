@@ -296,25 +296,30 @@ ItemNg:
                 frmRet.setUnit(UNIT)
                 Me.Visible = False
                 frmRet.ShowDialog(Me)
+                frmRet.Dispose()
             Case eWIRERESULT.SYU_NOT_OK     '主索
                 Dim frmRet As New SyuNotOK
                 frmRet.setUnit(UNIT)
                 Me.Visible = False
                 frmRet.ShowDialog(Me)
+                frmRet.Dispose()
             Case eWIRERESULT.FUKU_NOT_OK    '副索
                 Dim frmRet As New FukuNotOK
                 frmRet.setUnit(UNIT)
                 Me.Visible = False
                 frmRet.ShowDialog(Me)
+                frmRet.Dispose()
             Case eWIRERESULT.EI_NOT_OK      '曳索
                 Dim frmRet As New EiNotOK
                 frmRet.setUnit(UNIT)
                 Me.Visible = False
                 frmRet.ShowDialog(Me)
+                frmRet.Dispose()
             Case eWIRERESULT.RIKAKU_NOT_OK  '離隔距離
                 Dim frmRet As New RikakuNotOK
                 Me.Visible = False
                 frmRet.ShowDialog(Me)
+                frmRet.Dispose()
         End Select
 
 

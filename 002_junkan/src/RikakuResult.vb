@@ -214,6 +214,7 @@ Public Class RikakuResult
 
         ' The viewer is modal, so this screen waits until it is closed.
         frmViewer.showDialog(Nothing)
+        frmViewer.Dispose()
 
     End Sub
 
