@@ -1,6 +1,6 @@
 Public Class EiNotOK
 
-    Private Sub SyuNotOK_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub EiNotOK_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'フォームを中央に表示
         CenterToScreen()
         If (m_Unit = 0) Then

@@ -16,7 +16,7 @@ Public Class FukuNotOK
     Private Const SC_CLOSE As Integer = &HF060
 
 #Region "初期処理(フォームロード)"
-    Private Sub SyuNotOK_Load(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Private Sub FukuNotOK_Load(ByVal sender As Object, ByVal e As System.EventArgs) _
                 Handles MyBase.Load
         CenterToScreen()
 

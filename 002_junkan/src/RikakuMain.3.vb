@@ -33,7 +33,7 @@ Partial Public Class RikakuMain
 
     End Sub
 
-    Private Sub RikakuMaire_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub RikakuMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim x As Binding
         ' Bound controls are never refreshed from the data source, so a value the user typed stays

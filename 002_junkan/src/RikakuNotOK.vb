@@ -10,7 +10,7 @@ Public Class RikakuNotOK
     Const WM_SYSCOMMAND As Integer = &H112
     Const SC_CLOSE As Integer = &HF060
 
-    Private Sub SyuNotOK_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub RikakuNotOK_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CenterToScreen()
         Dim I As Integer
 
