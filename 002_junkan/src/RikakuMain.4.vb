@@ -525,7 +525,7 @@ Partial Public Class RikakuMain
 
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, _
+    Private Sub cmbJyudan_SelectedIndexChanged(ByVal sender As System.Object, _
                                                ByVal e As System.EventArgs) _
                                Handles cmbJyudan.SelectedIndexChanged
 
