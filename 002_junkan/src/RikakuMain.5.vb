@@ -395,7 +395,7 @@ ItemNg:
                     AppEnd()
                     Return
                 End If
-            Case 16
+            Case WM_CLOSE
         End Select
         MyBase.WndProc(m)
     End Sub
