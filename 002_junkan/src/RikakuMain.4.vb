@@ -405,7 +405,7 @@ Partial Public Class RikakuMain
                        ByVal e As System.EventArgs) Handles rdoTALNENIX.Click
 
         '単位系切替メニュー
-        chgUnit(1)
+        chgUnit(TALNENIX)
 
     End Sub
 
@@ -416,7 +416,7 @@ Partial Public Class RikakuMain
                      ByVal e As System.EventArgs) Handles rdoSI.Click
 
         '単位系切替メニュー
-        chgUnit(0)
+        chgUnit(SI)
 
     End Sub
 
@@ -424,10 +424,10 @@ Partial Public Class RikakuMain
                                   ByVal e As System.EventArgs) Handles msUnitChange.Click
 
         '単位切替チェンジ
-        If UNIT = 0 Then
-            chgUnit(1)
+        If UNIT = SI Then
+            chgUnit(TALNENIX)
         Else
-            chgUnit(0)
+            chgUnit(SI)
         End If
 
     End Sub
@@ -449,7 +449,7 @@ Partial Public Class RikakuMain
         End If
 
         If Msg = True Then
-            If UNIT = 0 Then
+            If UNIT = SI Then
                 res = MSG_UnitChange("CGS単位系[kgf]")
             Else
                 res = MSG_UnitChange("SI単位系[KN]")
@@ -459,7 +459,7 @@ Partial Public Class RikakuMain
         ' The radio button's Click has already checked the clicked button, so a No answer must
         ' re-check the button for the unit still in force before leaving.
         If res = Windows.Forms.DialogResult.No Then
-            If UNIT = 0 Then
+            If UNIT = SI Then
                 rdoSI.Checked = True
             Else
                 rdoTALNENIX.Checked = True
@@ -472,7 +472,7 @@ Partial Public Class RikakuMain
 
         'ペアとなるDataRowを作成
         ComData.g_bsRikakuInput.Position = setUnit
-        If UNIT = 0 Then
+        If UNIT = SI Then
             ComData.g_bsRikakuInput.Position = 0
             ' RikakuInput holds a pair of rows, row 0 for SI and row 1 for TALNENIX. The row being left
             ' is copied whole into the row being entered, so every number typed so far keeps its
@@ -517,7 +517,7 @@ Partial Public Class RikakuMain
         dgvEi.CurrentCell = Nothing
         dgvSyu.CurrentCell = Nothing
 
-        If UNIT = 0 Then
+        If UNIT = SI Then
             rdoSI.Checked = True
         Else
             rdoTALNENIX.Checked = True

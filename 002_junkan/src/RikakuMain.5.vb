@@ -143,7 +143,7 @@ ItemNg:
     Private Sub inptPre()
         Dim src As Integer
         Dim dst As Integer
-        If UNIT = 0 Then
+        If UNIT = SI Then
             src = 0
             dst = 1
         Else
@@ -153,7 +153,7 @@ ItemNg:
         ' Row 0 holds SI values and row 1 TALNENIX values; the row for the active UNIT is the source
         ' and is copied over the other.
         ComData.MyData.RikakuInput(dst).ItemArray = ComData.MyData.RikakuInput(src).ItemArray
-        If UNIT = 0 Then     'SI
+        If UNIT = SI Then     'SI
             ComData.MyData.WireSyu(1).Es = CDbl(Sys.ConvertSn.TaniTrans(CDec(ComData.MyData.WireSyu(0).Es), Sys.ConvertSn.TaniTrans_Type.tanKG_mm2))
         Else                        'TALNENIX
             ' Row-1 stiffness is scaled by 1000 here, divided back by 1000 when the input screen
@@ -163,14 +163,14 @@ ItemNg:
             ComData.MyData.WireSyu(0).Es = CDbl(Sys.ConvertSn.TaniTrans(CDec(ComData.MyData.WireSyu(1).Es), Sys.ConvertSn.TaniTrans_Type.tanKG_cm2))
         End If
 
-        If UNIT = 0 Then     'SI
+        If UNIT = SI Then     'SI
             ComData.MyData.WireFuku(1).Ef = CDbl(Sys.ConvertSn.TaniTrans(CDec(ComData.MyData.WireFuku(0).Ef), Sys.ConvertSn.TaniTrans_Type.tanKG_mm2))
         Else                        'TALNENIX
             ComData.MyData.WireFuku(1).Ef = ComData.MyData.WireFuku(1).Ef * 1000
             ComData.MyData.WireFuku(0).Ef = CDbl(Sys.ConvertSn.TaniTrans(CDec(ComData.MyData.WireFuku(1).Ef), Sys.ConvertSn.TaniTrans_Type.tanKG_cm2))
         End If
 
-        If UNIT = 0 Then     'SI
+        If UNIT = SI Then     'SI
             ComData.MyData.WireEi(1).Ee = CDbl(Sys.ConvertSn.TaniTrans(CDec(ComData.MyData.WireEi(0).Ee), Sys.ConvertSn.TaniTrans_Type.tanKG_mm2))
         Else                        'TALNENIX
             ComData.MyData.WireEi(1).Ee = ComData.MyData.WireEi(1).Ee * 1000
