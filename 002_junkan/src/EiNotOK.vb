@@ -3,7 +3,7 @@ Public Class EiNotOK
     Private Sub EiNotOK_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'フォームを中央に表示
         CenterToScreen()
-        If (m_Unit = 0) Then
+        If (m_Unit = SI) Then
             Call showSI()
         Else
             Call showTALNENIX()
@@ -49,7 +49,7 @@ Public Class EiNotOK
     Private Sub setState()
         Dim wTani As String
 
-        If (m_Unit = 0) Then
+        If (m_Unit = SI) Then
             wTani = "[kN]"
         Else
             wTani = "[kgf]"

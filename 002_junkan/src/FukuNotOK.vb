@@ -21,7 +21,7 @@ Public Class FukuNotOK
         CenterToScreen()
 
         '測定単位に合わせて表示
-        If m_Unit = 0 Then
+        If m_Unit = SI Then
             showSI()
         Else
             showTALNENIX()
@@ -74,7 +74,7 @@ Public Class FukuNotOK
     Private Sub setState()
         Dim strTani As String
 
-        If m_Unit = 0 Then
+        If m_Unit = SI Then
             strTani = "[kN]"
         Else
             strTani = "[kgf]"

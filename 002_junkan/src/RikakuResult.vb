@@ -35,7 +35,7 @@ Public Class RikakuResult
 
         ' Setting Checked from code does not raise Click, so the values and unit labels are shown
         ' here through changeUnit. Any nonzero Unit selects TALNENIX.
-        If Unit = 0 Then
+        If Unit = SI Then
             rdoSI.Checked = True
         Else
             rdoTALNENIX.Checked = True
@@ -54,7 +54,7 @@ Public Class RikakuResult
 
         '単位変更
         '0:SI単位系,1:CGS単位系
-        changeUnit(0)
+        changeUnit(SI)
 
     End Sub
 
@@ -68,7 +68,7 @@ Public Class RikakuResult
 
         '単位変更
         '0:SI単位系,1:CGS単位系
-        changeUnit(1)
+        changeUnit(TALNENIX)
 
     End Sub
 
@@ -83,7 +83,7 @@ Public Class RikakuResult
 
         ' Row 0 of each result table holds SI values and row 1 holds TALNENIX values. showSI and
         ' showTALNENIX read only their own row.
-        If Unit = 0 Then
+        If Unit = SI Then
             TANI = "[kN]"
             showSI()
         Else

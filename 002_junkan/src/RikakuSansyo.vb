@@ -78,9 +78,9 @@ Public Class RikakuSansyo
         ' Neither button starts checked, so the user must pick a unit. 0 means SI and 1 means TALNENIX
         ' when passed to setUnit.
         If rdoSI.Checked = True Then
-            unit = 0
+            unit = SI
         ElseIf rdoTALNENIX.Checked = True Then
-            unit = 1
+            unit = TALNENIX
         Else
             Gslsn08.Win.Forms.MessageBoxCust.Show("引用データの単位を選択して下さい。", "引用データ単位選択", MessageBoxButtons.OK, _
                                              MessageBoxIcon.Question)

@@ -18,7 +18,7 @@ Public Class SyuNotOK
         Me.CenterToScreen()
 
         '初期表示
-        If m_Unit = 0 Then
+        If m_Unit = SI Then
             showSI()
         Else
             showTALNENIX()
@@ -92,7 +92,7 @@ Public Class SyuNotOK
         'ラベル
         Dim strLabel As String
 
-        If m_Unit = 0 Then
+        If m_Unit = SI Then
             strLabel = "[kN]"
         Else
             strLabel = "[kgf]"
