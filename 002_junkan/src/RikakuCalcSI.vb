@@ -83,9 +83,9 @@ Module RikakuCalcSI
             ' WWSakuS and the other terms here come from the main cable; the auxiliary cable
             ' values are not used in this check.
             .WSSak = .WWSakuS * .L5
-            ' Weights are multiplied by 0.00980665, standard gravity 9.80665 over 1000, so an
+            ' Weights are multiplied by G_SI (0.00980665), standard gravity 9.80665 over 1000, so an
             ' input of 100 becomes 0.980665.
-            .W2N = ei.We * 0.00980665
+            .W2N = ei.We * G_SI
             '(4.1.11)式で,不等号が生じた場合でも支索の両端の延長が同一であり,(4.1.14)式で計算するものとする
             .NSaku = .PSakuS / .WSSakuS
             '(4.1.34)式　式(4.1.24)を式(4.1.11)に代入し,写像関数(4.1.20)、(4.1.23)を用いる
@@ -101,16 +101,16 @@ Module RikakuCalcSI
             '(4.1.38)式
             .OFT = 1.2 * inp.S2 * .L3
             '(4.1.39)式
-            .OTQ = ei.We * 0.00980665 * .L3 ^ 2 / (8 * .OFT)
+            .OTQ = ei.We * G_SI * .L3 ^ 2 / (8 * .OFT)
             '(4.1.40)式
-            .OHT = ei.We * 0.00980665 * inp.HT
+            .OHT = ei.We * G_SI * inp.HT
             '(4.1.41)式
             .OTT = .OTP + .OTU + .OTQ + .OHT
             '(4.1.42)式
             .SFM = ei.Te / .OTT
-            .P2UN = inp.P2U * 0.00980665
-            .P2HN = inp.P2H * 0.00980665
-            .W2N = ei.We * 0.00980665
+            .P2UN = inp.P2U * G_SI
+            .P2HN = inp.P2H * G_SI
+            .W2N = ei.We * G_SI
             '(4.1.43)式
             .OPTM = .P2UN + .P2HN + .W2N * inp.L2
             '(4.1.44)式から(4.1.53)式のIN+1 の直前まで
@@ -235,12 +235,12 @@ Module RikakuCalcSI
             .L5 = .Beta * .L4
             If sak = 1 Then
                 '  (3.4.3)式
-                .W1MS = AppWeight * 0.00980665
+                .W1MS = AppWeight * G_SI
                 '(3.4.7)式
                 .Ws1S = .W1MS * .L5
             Else
                 '  (3.4.3)式
-                .W1MF = AppWeight * 0.00980665
+                .W1MF = AppWeight * G_SI
                 '(3.4.7)式
                 .Ws1F = .W1MF * .L5
             End If
@@ -264,9 +264,9 @@ Module RikakuCalcSI
                 .WWChuF = ((1.02 * .W1MF) ^ 2 + (0.199 * Ahin * 0.001) ^ 2) ^ 0.5
             End If
             '索の有効張力（空荷重時の有効張力の場合）　　(3.4.28)式
-            .P1UN = inp.P1U * 0.00980665
-            .P1HN = inp.P1H * 0.00980665
-            .W2N = We * 0.00980665
+            .P1UN = inp.P1U * G_SI
+            .P1HN = inp.P1H * G_SI
+            .W2N = We * G_SI
             '(3.4.29)式
             .LK1 = .L5 / 2
             .Wp = 0.166
@@ -283,8 +283,8 @@ Module RikakuCalcSI
                 .PSakuSF = Math.Sqrt((.P1HN + .W2N * .LK1) ^ 2 + (.Wh * .AH + .D2N * .LK1) ^ 2)
                 .PChuSF = Math.Sqrt((1.02 * (.P1HN + .W2N * .LK1)) ^ 2 + (.Wh * .AH + .D2N * .LK1) ^ 2)
             End If
-            .P2UN = inp.P2U * 0.00980665
-            .P2HN = inp.P2H * 0.00980665
+            .P2UN = inp.P2U * G_SI
+            .P2HN = inp.P2H * G_SI
             .WP2N = .P2UN * 0.1
             '索の有効張力（空荷重時の最も不利な有効張力の場合）　(3.4.36)式
             If sak = 1 Then

@@ -15,10 +15,10 @@ Module ShityuCalcSI
         shityuIn = ComData.MyData.ShityuInput.Item(0)
         With ComData.MyData.ShityuPrint.Item(0)
 
-            ' 0.00980665 is 9.80665 N per kgf divided by 1000, which turns a kgf value into kN;
+            ' G_SI (0.00980665) is 9.80665 N per kgf divided by 1000, which turns a kgf value into kN;
             ' 1.5 per metre becomes about 0.0147. W2M and W3M use the same factor, so all three
             ' weights share one unit.
-            .W1M = ComData.MyData.WireSyu(0).Ws * 0.00980665
+            .W1M = ComData.MyData.WireSyu(0).Ws * G_SI
 
             '電線自重
             rikakuPr.Ws1S = .W1M * rikakuPr.L5
@@ -48,7 +48,7 @@ Module ShityuCalcSI
             .HBTmax = .HBB * Math.Sqrt(1 + Math.Pow(4 * rikakuIn.S2 + Math.Tan(rikakuPr.Arufa1), 2))
 
             .HTMmax = (rikakuPr.Ws1S + rikakuPr.I2 * rikakuPr.PChuMS) / (8 * rikakuPr.HSChuMS)
-            .W3M = ComData.MyData.WireFuku(0).Wf * 0.00980665
+            .W3M = ComData.MyData.WireFuku(0).Wf * G_SI
 
             '複導体の自重
 
@@ -64,7 +64,7 @@ Module ShityuCalcSI
 
             '噴風固定時
 
-            .W2M = ComData.MyData.WireEi(0).We * 0.00980665
+            .W2M = ComData.MyData.WireEi(0).We * G_SI
             '横風時は垂直に設置されるものとする
             .WBEM = Math.Sqrt(Math.Pow(.W2M, 2) + Math.Pow(2.35 * ComData.MyData.WireEi(0).De * 0.001, 2))
             ' The gust tension is not divided by an EEB factor.
