@@ -57,8 +57,8 @@ Module RikakuCalcTALNENIX
             ComData.MyData.RikakuInput(1)
         Dim prt As DataSetJunkan.RikakuPrintRow = _
             ComData.MyData.RikakuPrint.Item(1)
-        Dim yorganku As String
-        Dim SSG As Double, SYUshu As Double
+        Dim msg As String
+        Dim fSF2 As Double, fSF3 As Double
         Dim D0 As Double, tmp As Double, tmp2 As Double, WM As Double
         Dim Df As Double, Af As Double, Tf As Double, Wf As Double, Ef As Double
         '引数によって使用するケーブル仕様を変える
@@ -222,8 +222,8 @@ Module RikakuCalcTALNENIX
         ' with a message and ERR rather than carry an infinity or NaN forward.
         If prt.L6 >= 1 Then
             '離隔計算を続行できません。径間減少量L0を再検討して下さい。
-            yorganku = "離隔計算を続行できません。径間減少量L0を再検討して下さい。"
-            MsgBox(yorganku, , "循環式索道（離隔検討）")
+            msg = "離隔計算を続行できません。径間減少量L0を再検討して下さい。"
+            MsgBox(msg, , "循環式索道（離隔検討）")
             Return eWIRERESULT.ERR
         End If
         'εd
@@ -343,13 +343,13 @@ Module RikakuCalcTALNENIX
             ComData.MyData.WireKekaFuku(1).Tmaxi_f = prt.HSakuTmaxMF
         End If
         If sak = 1 Then
-            ' tmp and tmp2 hold the main-rope factors and SSG and SYUshu the sub-rope ones. Only
+            ' tmp and tmp2 hold the main-rope factors and fSF2 and fSF3 the sub-rope ones. Only
             ' the pair for the current sak is set.
             tmp = D0 / prt.HSakuTmaxS
             tmp2 = D0 / prt.HSakuTmaxM
         Else
-            SSG = D0 / prt.HSakuTmaxSF
-            SYUshu = D0 / prt.HSakuTmaxMF
+            fSF2 = D0 / prt.HSakuTmaxSF
+            fSF3 = D0 / prt.HSakuTmaxMF
         End If
         If sak = 1 Then
             '安全率 (1)Tmax1
@@ -358,19 +358,19 @@ Module RikakuCalcTALNENIX
             ComData.MyData.WireKekaSyu(1).SF3s = tmp2
         Else
             '安全率 (1)Tmax1
-            ComData.MyData.WireKekaFuku(1).SF2f = SSG
+            ComData.MyData.WireKekaFuku(1).SF2f = fSF2
             '安全率 (2)Tmaxi
-            ComData.MyData.WireKekaFuku(1).SF3f = SYUshu
+            ComData.MyData.WireKekaFuku(1).SF3f = fSF3
         End If
         ' The static factor is checked before the reversal one, though both are already stored.
         ' The main rope is compared with SyuSF and the sub rope with FukuSF.
         If sak = 1 And tmp < syu.SyuSF Then
             Return eWIRERESULT.SYU_NOT_OK
-        ElseIf sak = 2 And SSG < syu.FukuSF Then
+        ElseIf sak = 2 And fSF2 < syu.FukuSF Then
             Return eWIRERESULT.FUKU_NOT_OK
         ElseIf sak = 1 And tmp2 < syu.SyuSF Then
             Return eWIRERESULT.SYU_NOT_OK
-        ElseIf sak = 2 And SYUshu < syu.FukuSF Then
+        ElseIf sak = 2 And fSF3 < syu.FukuSF Then
             Return eWIRERESULT.FUKU_NOT_OK
         End If
         Return eWIRERESULT.OK
