@@ -53,7 +53,7 @@ Module RikakuCalcTALNENIX
         ' sak = 1 selects the main rope (WireSyu, fields ending S); any other value selects the
         ' sub rope (WireFuku, fields ending F). Arufa1, L4, L5, Fai0, Z2, Ed, Et, Q2 and I2 don't
         ' depend on sak, so the second call rewrites them with the same values.
-        Dim syu As DataSetJunkan.RikakuInputRow = _
+        Dim inp As DataSetJunkan.RikakuInputRow = _
             ComData.MyData.RikakuInput(1)
         Dim prt As DataSetJunkan.RikakuPrintRow = _
             ComData.MyData.RikakuPrint.Item(1)
@@ -89,7 +89,7 @@ Module RikakuCalcTALNENIX
         '補正径間L4
         prt.L4 = prt.L3 / Math.Cos(prt.Arufa1)
         'β
-        prt.Beta = 1 + 8 / 3 * (syu.S2 ^ 2) * (Math.Cos(prt.Arufa1) ^ 4)
+        prt.Beta = 1 + 8 / 3 * (inp.S2 ^ 2) * (Math.Cos(prt.Arufa1) ^ 4)
         '必要径間
         prt.L5 = prt.Beta * prt.L4
         '１ｍ当たり重量W1M
@@ -101,7 +101,7 @@ Module RikakuCalcTALNENIX
             prt.Ws1F = prt.W1MF * prt.L5
         End If
         'φ0
-        prt.Fai0 = Math.Sqrt(1 + (4 * syu.S2 + Math.Tan(prt.Arufa1)) ^ 2) / 8 / syu.S2
+        prt.Fai0 = Math.Sqrt(1 + (4 * inp.S2 + Math.Tan(prt.Arufa1)) ^ 2) / 8 / inp.S2
         'Tws
         If sak = 1 Then
             ' tmp first holds the no-load tension Fai0 × rope weight, stored as Tmax0 below. It is
@@ -123,9 +123,9 @@ Module RikakuCalcTALNENIX
             prt.WWChuF = ((1.02 * prt.W1MF) ^ 2 + (20.3 * Df * 0.001) ^ 2) ^ 0.5
         End If
         'P1UN
-        prt.P1UN = syu.P1U
+        prt.P1UN = inp.P1U
         'P1HN
-        prt.P1HN = syu.P1H
+        prt.P1HN = inp.P1H
         '搬器走行重量W2N
         '静止
         prt.W2N = Ws
@@ -136,7 +136,7 @@ Module RikakuCalcTALNENIX
         prt.WP1N = ((prt.P1UN) * 0.001)
         'Wh(ピンの自重)
         prt.Wh = 22
-        prt.AH = syu.AH
+        prt.AH = inp.AH
         'D2N
         prt.D2N = 20.3 * Ds * 0.001
         '静止
@@ -152,20 +152,20 @@ Module RikakuCalcTALNENIX
             prt.PChuSF = Math.Sqrt((1.02 * (prt.P1HN + prt.W2N * prt.LK1)) ^ 2 + (prt.Wh * prt.AH + prt.D2N * prt.LK1) ^ 2)
         End If
         'P2UN
-        prt.P2UN = syu.P2U
+        prt.P2UN = inp.P2U
         'P2HN
-        prt.P2HN = syu.P2H
+        prt.P2HN = inp.P2H
         'WP2N = P2UN * 0.001
         prt.WP2N = (prt.P2UN * 0.001)
         '逆転
         If sak = 1 Then
             ' Reversal loads use the P2 inputs and the carrier spacing L2 in place of the half
             ' span LK1.
-            prt.PSakuMS = Math.Sqrt((prt.P2UN + prt.P2HN + prt.W2N * syu.L2) ^ 2 + (prt.Wp * prt.WP2N + prt.Wh * prt.AH + prt.D2N * syu.L2) ^ 2) '主ロープ
-            prt.PChuMS = Math.Sqrt((1.12 * prt.P2UN + 1.02 * (prt.P2HN + prt.W2N * syu.L2)) ^ 2 + (prt.Wp * prt.WP2N + prt.Wh * prt.AH + prt.D2N * syu.L2) ^ 2)
+            prt.PSakuMS = Math.Sqrt((prt.P2UN + prt.P2HN + prt.W2N * inp.L2) ^ 2 + (prt.Wp * prt.WP2N + prt.Wh * prt.AH + prt.D2N * inp.L2) ^ 2) '主ロープ
+            prt.PChuMS = Math.Sqrt((1.12 * prt.P2UN + 1.02 * (prt.P2HN + prt.W2N * inp.L2)) ^ 2 + (prt.Wp * prt.WP2N + prt.Wh * prt.AH + prt.D2N * inp.L2) ^ 2)
         Else
-            prt.PSakuMF = Math.Sqrt((prt.P2HN + prt.W2N * syu.L2) ^ 2 + (prt.Wh * prt.AH + prt.D2N * syu.L2) ^ 2) '副ロープ
-            prt.PChuMF = Math.Sqrt((1.02 * (prt.P2HN + prt.W2N * syu.L2)) ^ 2 + (prt.Wh * prt.AH + prt.D2N * syu.L2) ^ 2)
+            prt.PSakuMF = Math.Sqrt((prt.P2HN + prt.W2N * inp.L2) ^ 2 + (prt.Wh * prt.AH + prt.D2N * inp.L2) ^ 2) '副ロープ
+            prt.PChuMF = Math.Sqrt((1.02 * (prt.P2HN + prt.W2N * inp.L2)) ^ 2 + (prt.Wh * prt.AH + prt.D2N * inp.L2) ^ 2)
         End If
         '＊＊＊＊＊＊＊　無　荷　時　＊＊＊＊＊＊＊
         If sak = 1 Then
@@ -184,7 +184,7 @@ Module RikakuCalcTALNENIX
             'Ｚ
             prt.ZSakuS = (1 + prt.NSakuS) / (Math.Sqrt(1 + 3 * prt.NSakuS + 3 * (prt.NSakuS ^ 2)))
             'Ｓ
-            prt.SSakuS = syu.S2 * prt.ZSakuS
+            prt.SSakuS = inp.S2 * prt.ZSakuS
             'Ｍ
             prt.MSakuS = (Math.Sqrt((1 + (4 * prt.SSakuS + Math.Tan(prt.Arufa1)) ^ 2))) / (8 * prt.SSakuS)
             '張力Tmax1は、Mが頂点に達する時に働く。'張力Tmax1
@@ -199,12 +199,12 @@ Module RikakuCalcTALNENIX
             ' 8S.
             prt.NSakuF = prt.PSakuSF / prt.WSSakuF
             prt.ZSakuF = (1 + prt.NSakuF) / (Math.Sqrt(1 + 3 * prt.NSakuF + 3 * (prt.NSakuF ^ 2)))
-            prt.SSakuF = syu.S2 * prt.ZSakuF
+            prt.SSakuF = inp.S2 * prt.ZSakuF
             prt.MSakuF = (Math.Sqrt((1 + (4 * prt.SSakuF + Math.Tan(prt.Arufa1)) ^ 2))) / (8 * prt.SSakuF)
             prt.Tmax1F = (prt.WSSakuF + prt.PSakuSF) * prt.MSakuF '副ロープ
         End If
         '伸び計算用釣合定数Z２
-        prt.Z2 = 3 / (8 * (syu.S2 ^ 2) * (Math.Cos(prt.Arufa1) ^ 4))
+        prt.Z2 = 3 / (8 * (inp.S2 ^ 2) * (Math.Cos(prt.Arufa1) ^ 4))
         '静止伸長
         If sak = 1 Then
             ' This is the strain from tension above the no-load tension TW, and Ee is 1 when that
@@ -217,7 +217,7 @@ Module RikakuCalcTALNENIX
             prt.EeF = (1 + Math.Sqrt(1 + (1 + prt.Z2) * prt.DeleF)) / 2
         End If
         'L6
-        prt.L6 = syu.DL1 / prt.L3
+        prt.L6 = inp.DL1 / prt.L3
         ' L6 must stay below 1, because Ed divides by 1 - L6 under a square root. The run stops
         ' with a message and ERR rather than carry an infinity or NaN forward.
         If prt.L6 >= 1 Then
@@ -229,19 +229,19 @@ Module RikakuCalcTALNENIX
         'εd
         prt.Ed = Math.Sqrt((1 + prt.Z2 * prt.L6) / (1 - prt.L6))
         'εｔ
-        prt.Et = 1 + (prt.Z2 / 2) * syu.C1 * 11 * 0.000001
+        prt.Et = 1 + (prt.Z2 / 2) * inp.C1 * 11 * 0.000001
         '静止張力Tmax
         '静止
         If sak = 1 Then
             ' The total strain factor is the product of Ed, Ee and Et. S grows with it, and the
             ' tension is recomputed with the new M.
             prt.E0S = prt.Ed * prt.EeS * prt.Et
-            prt.HSSaku = syu.S2 * prt.ZSakuS * prt.E0S
+            prt.HSSaku = inp.S2 * prt.ZSakuS * prt.E0S
             prt.HMSaku = Math.Sqrt(1 + ((4 * prt.HSSaku + Math.Tan(prt.Arufa1)) ^ 2)) / (8 * prt.HSSaku)
             prt.HSakuTmaxS = (prt.WSSakuS + prt.PSakuS) * prt.HMSaku
         Else
             prt.E0F = prt.Ed * prt.EeF * prt.Et
-            prt.HSSakuF = syu.S2 * prt.ZSakuF * prt.E0F
+            prt.HSSakuF = inp.S2 * prt.ZSakuF * prt.E0F
             prt.HMSakuF = Math.Sqrt(1 + ((4 * prt.HSSakuF + Math.Tan(prt.Arufa1)) ^ 2)) / (8 * prt.HSSakuF)
             prt.HSakuTmaxSF = (prt.WSSakuF + prt.PSakuSF) * prt.HMSakuF
         End If
@@ -268,7 +268,7 @@ Module RikakuCalcTALNENIX
             prt.NsakuMF = prt.PSakuMF / prt.WSSakuF
         End If
         'q2
-        prt.Q2 = syu.L2 / prt.L4
+        prt.Q2 = inp.L2 / prt.L4
         '入力数
         If prt.Q2 > 0.72 Then
             ' I2 is the carrier count taken from Q2 = L2/L4. The bands join without gaps from 0.15
@@ -286,14 +286,14 @@ Module RikakuCalcTALNENIX
         ElseIf prt.Q2 <= 0.18 And prt.Q2 >= 0.15 Then
             prt.I2 = 6
         Else
-            prt.I2 = Int(prt.L4 / syu.L2) + 1
+            prt.I2 = Int(prt.L4 / inp.L2) + 1
         End If
         'iPを作用させる場合の釣合い定数Zm
         If sak = 1 Then
             ' With I2 = 1 the (I2 - 1) terms vanish and Zm equals the static Z.
             prt.ZsakuM = (1 + prt.I2 * prt.NsakuM) / Sqrt(1 + prt.NsakuM * (3 * prt.I2 - prt.I2 * (prt.I2 - 1) * (prt.I2 + 1) * prt.Q2 ^ 2) + prt.NsakuM ^ 2 * (3 * prt.I2 ^ 2 - 2 * prt.I2 * (prt.I2 - 1) * (prt.I2 + 1) * prt.Q2))
             'S1の計算
-            prt.SSakuM = syu.S2 * prt.ZsakuM
+            prt.SSakuM = inp.S2 * prt.ZsakuM
             'M0の計算
             prt.MSakuM = (Sqrt((1 + (4 * prt.SSakuM + Math.Tan(prt.Arufa1)) ^ 2))) / (8 * prt.SSakuM)
             '張力T0の計算
@@ -305,7 +305,7 @@ Module RikakuCalcTALNENIX
             'ε0
             prt.E0M = prt.EEM * prt.Ed * prt.Et
             'S0
-            prt.HSSakuM = syu.S2 * prt.ZsakuM * prt.E0M
+            prt.HSSakuM = inp.S2 * prt.ZsakuM * prt.E0M
             'M0
             prt.HMSakuM = Math.Sqrt(1 + ((4 * prt.HSSakuM + Math.Tan(prt.Arufa1)) ^ 2)) / (8 * prt.HSSakuM)
         Else
@@ -313,7 +313,7 @@ Module RikakuCalcTALNENIX
             (prt.I2 + 1) * prt.Q2 ^ 2) + prt.NsakuMF ^ 2 * (3 * prt.I2 ^ 2 - _
             2 * prt.I2 * (prt.I2 - 1) * (prt.I2 + 1) * prt.Q2))
             'S1の計算
-            prt.SSakuMF = syu.S2 * prt.ZSakuMF
+            prt.SSakuMF = inp.S2 * prt.ZSakuMF
             'M0の計算
             prt.MSakuMF = (Math.Sqrt((1 + (4 * prt.SSakuMF + Math.Tan(prt.Arufa1)) ^ 2))) / (8 * prt.SSakuMF)
             '張力T0の計算
@@ -325,7 +325,7 @@ Module RikakuCalcTALNENIX
             'ε0
             prt.E0MF = prt.EEMF * prt.Ed * prt.Et
             'S0
-            prt.HSSakuMF = syu.S2 * prt.ZSakuMF * prt.E0MF
+            prt.HSSakuMF = inp.S2 * prt.ZSakuMF * prt.E0MF
             'M0
             prt.HMSakuMF = Math.Sqrt(1 + ((4 * prt.HSSakuMF + Math.Tan(prt.Arufa1)) ^ 2)) / (8 * prt.HSSakuMF)
         End If
@@ -364,13 +364,13 @@ Module RikakuCalcTALNENIX
         End If
         ' The static factor is checked before the reversal one, though both are already stored.
         ' The main rope is compared with SyuSF and the sub rope with FukuSF.
-        If sak = 1 And tmp < syu.SyuSF Then
+        If sak = 1 And tmp < inp.SyuSF Then
             Return eWIRERESULT.SYU_NOT_OK
-        ElseIf sak = 2 And fSF2 < syu.FukuSF Then
+        ElseIf sak = 2 And fSF2 < inp.FukuSF Then
             Return eWIRERESULT.FUKU_NOT_OK
-        ElseIf sak = 1 And tmp2 < syu.SyuSF Then
+        ElseIf sak = 1 And tmp2 < inp.SyuSF Then
             Return eWIRERESULT.SYU_NOT_OK
-        ElseIf sak = 2 And fSF3 < syu.FukuSF Then
+        ElseIf sak = 2 And fSF3 < inp.FukuSF Then
             Return eWIRERESULT.FUKU_NOT_OK
         End If
         Return eWIRERESULT.OK
@@ -380,7 +380,7 @@ Module RikakuCalcTALNENIX
     Private Function EisakuCalc() As eWIRERESULT
         ' This reads WWSakuS, L5, PSakuS, WSSakuS, P1UN and P1HN as left by WireCalc(1), so it
         ' must run after the main-rope call.
-        Dim syu As DataSetJunkan.RikakuInputRow = ComData.MyData.RikakuInput(1)
+        Dim inp As DataSetJunkan.RikakuInputRow = ComData.MyData.RikakuInput(1)
         Dim prt As DataSetJunkan.RikakuPrintRow = ComData.MyData.RikakuPrint.Item(1)
         Dim ee As DataSetJunkan.WireEiRow = ComData.MyData.WireEi(1)
         Dim N As Integer
@@ -392,7 +392,7 @@ Module RikakuCalcTALNENIX
         prt.NSaku = prt.PSakuS / prt.WSSakuS
 
         'OTtanaka
-        prt.OTanS = Math.Tan(prt.Arufa1) + 4 * syu.S2 * (1 + prt.NSaku)
+        prt.OTanS = Math.Tan(prt.Arufa1) + 4 * inp.S2 * (1 + prt.NSaku)
         'OSita
         prt.OSita = Atan(prt.OTanS) * 180 / Math.PI
         'OPT
@@ -402,11 +402,11 @@ Module RikakuCalcTALNENIX
         'OTU
         prt.OTU = 0.05 * prt.OPT
         'OFT
-        prt.OFT = 1.2 * syu.S2 * prt.L3
+        prt.OFT = 1.2 * inp.S2 * prt.L3
         'OTQ
         prt.OTQ = ee.We * prt.L3 ^ 2 / (8 * prt.OFT)
         'OHT
-        prt.OHT = ee.We * syu.HT
+        prt.OHT = ee.We * inp.HT
         'OTT
         prt.OTT = prt.OTP + prt.OTU + prt.OTQ + prt.OHT '10.1
 
@@ -416,24 +416,24 @@ Module RikakuCalcTALNENIX
 
         '#########################逆転時#####################################
         'P2UN
-        prt.P2UN = syu.P2U
+        prt.P2UN = inp.P2U
         'P2HN
-        prt.P2HN = syu.P2H
+        prt.P2HN = inp.P2H
         '搬器走行重量W2N
         prt.W2N = ee.We
         'OPTM
-        prt.OPTM = prt.P2UN + prt.P2HN + prt.W2N * syu.L2
+        prt.OPTM = prt.P2UN + prt.P2HN + prt.W2N * inp.L2
         ' IN1 and OTPM are running sums kept on the print row. They are zeroed here so that a
         ' repeated run does not add to old totals.
         prt.IN1 = 0
         prt.OTPM = 0
         ' There is one pass per span, so Jyudan and EiSekkeiTALNENIX need at least NO rows. With NO = 0
         ' the loop is skipped and OTPM stays 0.
-        For N = 0 To CInt(syu.NO) - 1
+        For N = 0 To CInt(inp.NO) - 1
             'L0
             ComData.MyData.EiSekkeiTALNENIX(N).L0 = ComData.MyData.Jyudan(N).L / Math.Cos(ComData.MyData.Jyudan(N).AR * Math.PI / 180)
             'Q0
-            ComData.MyData.EiSekkeiTALNENIX(N).Q0 = syu.L2 / ComData.MyData.EiSekkeiTALNENIX(N).L0
+            ComData.MyData.EiSekkeiTALNENIX(N).Q0 = inp.L2 / ComData.MyData.EiSekkeiTALNENIX(N).L0
             '入力数
             If ComData.MyData.EiSekkeiTALNENIX(N).Q0 > 0.72 Then
                 ComData.MyData.EiSekkeiTALNENIX(N).I0 = 1
@@ -450,7 +450,7 @@ Module RikakuCalcTALNENIX
             Else
                 ' These are the same carrier-count bands as I2 in WireCalc, applied per span with
                 ' its slope length L0.
-                ComData.MyData.EiSekkeiTALNENIX(N).I0 = Int(ComData.MyData.EiSekkeiTALNENIX(N).L0 / syu.L2) + 1
+                ComData.MyData.EiSekkeiTALNENIX(N).I0 = Int(ComData.MyData.EiSekkeiTALNENIX(N).L0 / inp.L2) + 1
             End If
             prt.IN1 = prt.IN1 + ComData.MyData.EiSekkeiTALNENIX(N).I0
             'TpL
@@ -462,11 +462,11 @@ Module RikakuCalcTALNENIX
         'OTUM
         prt.OTUM = 0.05 * prt.IN1 * prt.OPTM
         'OFTM
-        prt.OFTM = 1.2 * syu.S2 * prt.L3
+        prt.OFTM = 1.2 * inp.S2 * prt.L3
         'OTQM
         prt.OTQM = prt.W2N * prt.L3 ^ 2 / (8 * prt.OFTM)
         'OHTM
-        prt.OHTM = prt.W2N * syu.HT
+        prt.OHTM = prt.W2N * inp.HT
         'OTTM
         prt.OTTM = prt.OTPM + prt.OTUM + prt.OTQM + prt.OHTM '11.1
 
@@ -482,10 +482,10 @@ Module RikakuCalcTALNENIX
         End With
         ' The full-speed and reversal factors must both reach EiSF; either one below it returns
         ' EI_NOT_OK.
-        If (ComData.MyData.WireKekaEi(1).SF2e < syu.EiSF) Then
+        If (ComData.MyData.WireKekaEi(1).SF2e < inp.EiSF) Then
             Return eWIRERESULT.EI_NOT_OK
         End If
-        If (ComData.MyData.WireKekaEi(1).SF3e < syu.EiSF) Then
+        If (ComData.MyData.WireKekaEi(1).SF3e < inp.EiSF) Then
             Return eWIRERESULT.EI_NOT_OK
         End If
         Return eWIRERESULT.OK
@@ -499,14 +499,14 @@ Module RikakuCalcTALNENIX
         ' Any runtime error in this function jumps to ErrQuit and returns ERR. L6 >= 1 also
         ' returns ERR here, without a message.
         On Error GoTo ErrQuit
-        Dim syu As DataSetJunkan.RikakuInputRow = ComData.MyData.RikakuInput(1)
+        Dim inp As DataSetJunkan.RikakuInputRow = ComData.MyData.RikakuInput(1)
         Dim prt As DataSetJunkan.RikakuPrintRow = ComData.MyData.RikakuPrint.Item(1)
 
         Dim ZZ2 As Integer, tmp As String
         'Z2
-        prt.Z2 = 3 / (8 * (syu.S2 ^ 2) * (Math.Cos(prt.Arufa1) ^ 4))
+        prt.Z2 = 3 / (8 * (inp.S2 ^ 2) * (Math.Cos(prt.Arufa1) ^ 4))
         'L6
-        prt.L6 = syu.DL1 / prt.L3
+        prt.L6 = inp.DL1 / prt.L3
         If prt.L6 >= 1 Then
             '離隔計算を続行できません。径間減少量L0を再検討してください。
             tmp = "離隔計算を続行できません。径間減少量L0を再検討してください。"
@@ -521,11 +521,11 @@ Module RikakuCalcTALNENIX
         'εe
         prt.Ee = (1 + Sqrt(1 + (1 + prt.Z2) * prt.Dele)) / 2
         'εｔ
-        prt.Et = 1 + (prt.Z2 / 2) * syu.C1 * 11 * 0.000001
+        prt.Et = 1 + (prt.Z2 / 2) * inp.C1 * 11 * 0.000001
         'ε0
         prt.E0 = 1 + (prt.Ed - 1) + (prt.Ee - 1) + (prt.Et - 1)
         'Hos
-        prt.Hos = syu.S2 * prt.E0S
+        prt.Hos = inp.S2 * prt.E0S
         '＊＊＊＊＊＊＊　ローラー間吊下張力　静　止　時　＊＊＊＊＊＊＊
         For ZZ2 = 1 To 20
             ' Twenty points sit at K1 = 0.05, 0.10 ... 1.00 along L3. M1 = 4(K1 - K1²) peaks at 1
@@ -538,7 +538,7 @@ Module RikakuCalcTALNENIX
                 '(2)　M1
                 .M1 = 4 * (.K1 - (.K1 ^ 2))
                 '(3)　Fx
-                .Fx = (syu.S2 * (ComData.MyData.RikakuPrint(1).L3)) * .M1
+                .Fx = (inp.S2 * (ComData.MyData.RikakuPrint(1).L3)) * .M1
                 '(4)　V1
                 .V1 = (1 + 2 * ComData.MyData.RikakuPrint(1).NSakuS) / Sqrt(1 + 3 * (ComData.MyData.RikakuPrint(1).NSakuS + ComData.MyData.RikakuPrint(1).NSakuS ^ 2) * .M1)
                 '(5)　Ff
@@ -547,14 +547,14 @@ Module RikakuCalcTALNENIX
             End With
         Next
         '静止時張力
-        If syu.KEI1 = Nothing Then
+        If inp.KEI1 = Nothing Then
             ' This branch is taken when KEI1 holds its type's default value. The function then
             ' exits with its result never assigned, i.e. the enum's zero value.
             Exit Function '計算不要
         Else
             RikakuKentoCalc = eWIRERESULT.OK
             '＊＊＊＊＊＊＊　ローラー間吊下張力　逆　転　時　＊＊＊＊＊＊＊
-            For ZZ2 = 1 To syu.KEI1
+            For ZZ2 = 1 To inp.KEI1
                 With ComData.MyData.RikakuKeka(ZZ2 - 1)
                     ' Rikaku.No is a 1-based span number into Jyudan. K2 is the point's distance
                     ' LS as a fraction of that span's length L.
@@ -562,7 +562,7 @@ Module RikakuCalcTALNENIX
                     '(2)　M2
                     .M2 = 4 * (.K2 - (.K2 ^ 2))
                     '(3)　Fx2
-                    .Fx2 = (ComData.MyData.Jyudan(CInt(ComData.MyData.Rikaku(ZZ2 - 1).No) - 1).L * syu.S2) * .M2
+                    .Fx2 = (ComData.MyData.Jyudan(CInt(ComData.MyData.Rikaku(ZZ2 - 1).No) - 1).L * inp.S2) * .M2
                     '(4)　V2
                     .V2 = (1 + 2 * ComData.MyData.RikakuPrint(1).NSakuS) / Sqrt(1 + 3 * (ComData.MyData.RikakuPrint(1).NSakuS + ComData.MyData.RikakuPrint(1).NSakuS ^ 2) * .M2)
                     '(5)　FF2
@@ -592,7 +592,7 @@ ErrQuit:
         ' This computes the midpoint-pass tensions for both ropes from the Chu loads. It reuses
         ' Fai0, I2, Q2, Z2, Ed and Et from earlier steps, so it runs last. StartCalcTALNENIX does not
         ' check its return value.
-        Dim syu As DataSetJunkan.RikakuInputRow = ComData.MyData.RikakuInput(1)
+        Dim inp As DataSetJunkan.RikakuInputRow = ComData.MyData.RikakuInput(1)
         Dim prt As DataSetJunkan.RikakuPrintRow = ComData.MyData.RikakuPrint.Item(1)
         Dim b As Boolean
         Dim syush As DataSetJunkan.WireSyuRow = ComData.MyData.WireSyu(1)
@@ -607,7 +607,7 @@ ErrQuit:
         'Ｚ
         prt.ZChuS = (1 + prt.NChuS) / Sqrt(1 + 3 * prt.NChuS + 3 * prt.NChuS ^ 2)
         'Ｓ
-        prt.SChuS = syu.S2 * prt.ZChuS
+        prt.SChuS = inp.S2 * prt.ZChuS
         'Ｍ
         prt.MChuS = Math.Sqrt(1 + (4 * prt.SChuS + Math.Tan(prt.Arufa1)) ^ 2) / (8 * prt.SChuS)
         '張力Tmaxは、Mが頂点に達する時に働く。
@@ -619,7 +619,7 @@ ErrQuit:
         'ε0
         prt.E0ChuS = prt.EEChuS * prt.Ed * prt.Et
         'S0
-        prt.HSChuS = syu.S2 * prt.ZChuS * prt.E0ChuS
+        prt.HSChuS = inp.S2 * prt.ZChuS * prt.E0ChuS
         'M0
         prt.HMChuS = Math.Sqrt(1 + (4 * prt.HSChuS + Math.Tan(prt.Arufa1)) ^ 2) / (8 * prt.HSChuS)
         'T0
@@ -630,7 +630,7 @@ ErrQuit:
         prt.ZChuMS = (1 + prt.I2 * prt.NChuMS) / Math.Sqrt(1 + prt.NChuMS * (3 * prt.I2 - prt.I2 * (prt.I2 - 1) * (prt.I2 + 1) * prt.Q2 ^ 2) + _
         prt.NChuMS ^ 2 * (3 * prt.I2 ^ 2 - 2 * prt.I2 * (prt.I2 - 1) * (prt.I2 + 1) * prt.Q2))
         'Ｓm
-        prt.SChuMS = syu.S2 * prt.ZChuMS
+        prt.SChuMS = inp.S2 * prt.ZChuMS
         'Mm
         prt.MChuMS = Math.Sqrt(1 + (4 * prt.SChuMS + Math.Tan(prt.Arufa1)) ^ 2) / (8 * prt.SChuMS)
         'tmaxi
@@ -642,7 +642,7 @@ ErrQuit:
         'ε0
         prt.E0ChuMS = prt.EEChuMS * prt.Ed * prt.Et
         'S0
-        prt.HSChuMS = syu.S2 * prt.ZChuMS * prt.E0ChuMS
+        prt.HSChuMS = inp.S2 * prt.ZChuMS * prt.E0ChuMS
         'M0
         prt.HMChuMS = Math.Sqrt(1 + (4 * prt.HSChuMS + Math.Tan(prt.Arufa1)) ^ 2) / (8 * prt.HSChuMS)
         'TmaxL0
@@ -658,7 +658,7 @@ ErrQuit:
         'Ｚ
         prt.ZChuF = (1 + prt.NChuF) / Sqrt(1 + 3 * prt.NChuF + 3 * prt.NChuF ^ 2)
         'Ｓ
-        prt.SChuF = syu.S2 * prt.ZChuF
+        prt.SChuF = inp.S2 * prt.ZChuF
         'Ｍ
         prt.MChuF = Math.Sqrt(1 + (4 * prt.SChuF + Math.Tan(prt.Arufa1)) ^ 2) / (8 * prt.SChuF)
         '張力Tmaxは、Mが頂点に達する時に働く。
@@ -670,7 +670,7 @@ ErrQuit:
         'ε0
         prt.E0ChuF = prt.EEChuF * prt.Ed * prt.Et
         'S0
-        prt.HSChuF = syu.S2 * prt.ZChuF * prt.E0ChuF
+        prt.HSChuF = inp.S2 * prt.ZChuF * prt.E0ChuF
         'M0
         prt.HMChuF = Math.Sqrt(1 + (4 * prt.HSChuF + Math.Tan(prt.Arufa1)) ^ 2) / (8 * prt.HSChuF)
         'T0
@@ -681,7 +681,7 @@ ErrQuit:
         prt.ZChuMF = (1 + prt.I2 * prt.NChuMF) / Math.Sqrt(1 + prt.NChuMF * (3 * prt.I2 - prt.I2 * (prt.I2 - 1) * (prt.I2 + 1) * prt.Q2 ^ 2) + _
         prt.NChuMF ^ 2 * (3 * prt.I2 ^ 2 - 2 * prt.I2 * (prt.I2 - 1) * (prt.I2 + 1) * prt.Q2))
         'Ｓm
-        prt.SChuMF = syu.S2 * prt.ZChuMF
+        prt.SChuMF = inp.S2 * prt.ZChuMF
         'Mm
         prt.MChuMF = Math.Sqrt(1 + (4 * prt.SChuMF + Math.Tan(prt.Arufa1)) ^ 2) / (8 * prt.SChuMF)
         'tmaxi
@@ -693,7 +693,7 @@ ErrQuit:
         'ε0
         prt.E0ChuMF = prt.EEChuMF * prt.Ed * prt.Et
         'S0
-        prt.HSChuMF = syu.S2 * prt.ZChuMF * prt.E0ChuMF
+        prt.HSChuMF = inp.S2 * prt.ZChuMF * prt.E0ChuMF
         'M0
         prt.HMChuMF = Math.Sqrt(1 + (4 * prt.HSChuMF + Math.Tan(prt.Arufa1)) ^ 2) / (8 * prt.HSChuMF)
         'TmaxL0
