@@ -60,15 +60,15 @@ Public Class RikakuSansyo
 
 #Region " 選択 "
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
-        Dim YkFrom As New RikakuMain
+        Dim frmMain As New RikakuMain
         Dim ds As New DataSetJunkan
 
         ' Column 2 is the hidden full-path column. It holds Nothing for rows that failed to load
         ' in loadDir_DGV.
-        Dim srvName As String = dgvFiles.CurrentRow.Cells(2).Value
+        Dim filePath As String = dgvFiles.CurrentRow.Cells(2).Value
 
         ' 該当行のパスが nothing のときは終了
-        If srvName = Nothing Then
+        If filePath = Nothing Then
             PLCMessage.Share.MSG_DamageFileOpen()
             Exit Sub
         End If
@@ -89,7 +89,7 @@ Public Class RikakuSansyo
 
         ' データセットへの読み込み
         ds.Clear()
-        ds.ReadXml(srvName)
+        ds.ReadXml(filePath)
         PINF_setCalcFin(calcType.WIRE, False)
         PINF_setCalcFin(calcType.SHITU, False)
 
@@ -98,14 +98,14 @@ Public Class RikakuSansyo
 
         ' 単位系を引き渡す
         ' setUnit clears the rope lists' choice, so it comes before the data that sets the rope names.
-        YkFrom.setUnit(unit)
+        frmMain.setUnit(unit)
 
         ' DB に保存されているデータを引数で渡す
-        YkFrom.setSansyoData(ds)
+        frmMain.setSansyoData(ds)
 
         ' 引用モードでダイアログ表示
-        YkFrom.ShowDialog(Me)
-        YkFrom.Dispose()
+        frmMain.ShowDialog(Me)
+        frmMain.Dispose()
 
     End Sub
 #End Region
