@@ -128,9 +128,7 @@ Public Class ClsCH
 
     'readOnly色
     Public Shared ReadOnly readOnlyColor As System.Drawing.Color = _
-           System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), _
-                                         CType(CType(251, Byte), Integer), _
-                                         CType(CType(223, Byte), Integer))
+           System.Drawing.Color.FromArgb(255, 251, 223)
 
     ''' <summary>
     ''' The private constructor keeps the class from being instantiated, so every member is reached
