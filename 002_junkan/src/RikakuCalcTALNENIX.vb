@@ -77,10 +77,10 @@ Module RikakuCalcTALNENIX
             Wf = ComData.MyData.WireFuku(1).Wf
             Ef = ComData.MyData.WireFuku(1).Ef
         End If
-        Dim Ds As Double = ComData.MyData.WireEi(1).De
+        Dim De As Double = ComData.MyData.WireEi(1).De
         Dim Ae As Double = ComData.MyData.WireEi(1).Ae
-        Dim Ts As Double = ComData.MyData.WireEi(1).Te
-        Dim Ws As Double = ComData.MyData.WireEi(1).We
+        Dim Te As Double = ComData.MyData.WireEi(1).Te
+        Dim We As Double = ComData.MyData.WireEi(1).We
 
         ' D0 keeps the selected rope's Tf/Ts as the numerator of both safety factors below.
         WM = Wf : D0 = Tf
@@ -128,7 +128,7 @@ Module RikakuCalcTALNENIX
         prt.P1HN = inp.P1H
         '搬器走行重量W2N
         '静止
-        prt.W2N = Ws
+        prt.W2N = We
         'LK1
         prt.LK1 = prt.L5 / 2
         'WP1N
@@ -138,7 +138,7 @@ Module RikakuCalcTALNENIX
         prt.Wh = 22
         prt.AH = inp.AH
         'D2N
-        prt.D2N = 20.3 * Ds * 0.001
+        prt.D2N = 20.3 * De * 0.001
         '静止
         If sak = 1 Then
             ' The point load is a vector sum of vertical terms (P1UN, P1HN, running weight over
