@@ -433,8 +433,7 @@ ItemNg:
         Dim filePath As String() = CType(e.Data.GetData(System.Windows.Forms.DataFormats.FileDrop), String())
 
         ' DragEnter lets only a single existing file through, so the first path is the only one.
-        Dim sFilePath As String = filePath(0)
-        loadData(sFilePath)
+        loadData(filePath(0))
 
 
     End Sub
