@@ -25,7 +25,7 @@ Public Class ShityuSansyo
   ''' <summary>
   ''' 読み込み時
   ''' </summary>
-  Private Sub RikakuSansyo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub ShityuSansyo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
     Call setFileState(0)
   End Sub
 #End Region
