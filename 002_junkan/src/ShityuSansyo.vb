@@ -50,7 +50,7 @@ Public Class ShityuSansyo
 
     Dim myForm As RikakuMain = New RikakuMain
 
-    Dim myDate As DataSetJunkan = New DataSetJunkan
+    Dim fileData As DataSetJunkan = New DataSetJunkan
 
     Dim filePath As String = CType(dgvFiles.CurrentRow.Cells(2).Value, String)
     If filePath = Nothing Then
@@ -58,14 +58,14 @@ Public Class ShityuSansyo
       Exit Sub
     End If
 
-    myDate.Clear()
-    myDate.ReadXml(filePath)
+    fileData.Clear()
+    fileData.ReadXml(filePath)
 
     ' Shared data is cleared first so rows from a previously opened file do not remain after the
     ' merge.
     ComData.MyData.Clear()
 
-    ComData.MyData.Merge(myDate)
+    ComData.MyData.Merge(fileData)
     ' The pole result shown before belongs to the study replaced here: 計算 sets the flag again.
     PINF_setCalcFin(calcType.SHITU, False)
 
