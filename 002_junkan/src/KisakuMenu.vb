@@ -36,7 +36,7 @@ Public Class KisakuMenu
 
     End Sub
 
-    Private Sub btnTouroku_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConc.Click
+    Private Sub btnConc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConc.Click
 
         ' コンクリートブロック帳票メニュー画面を隠す
         Using frm As New FrmConc
