@@ -27,7 +27,7 @@ Public Class FrmAllPrint
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click, btnPre.Click
+    Private Sub btnPrintOrPre_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click, btnPre.Click
         Dim btnName As String = CType(sender, System.Windows.Forms.Button).Name
 
         Select Case btnName
