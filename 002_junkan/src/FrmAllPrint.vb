@@ -110,10 +110,10 @@ Public Class FrmAllPrint
     Private Function checkRadio() As Integer
 
         If Me.rdoKgf.Checked = True Then
-            Return 1
+            Return TALNENIX
 
         ElseIf Me.rdoKn.Checked = True Then
-            Return 0
+            Return SI
 
         Else
             Return -1
