@@ -147,7 +147,7 @@ Public Class FrmMaruSansyo
         End Select
     End Sub
     Private Sub setLblTani()
-        If Me.m_unitType = 1 Then
+        If Me.m_unitType = TALNENIX Then
             If TypeOf Me.Owner Is FrmConc Then
                 Me.lblTani1.Text = "[tf]"
                 Me.lblTani2.Text = "[tf]"
@@ -187,7 +187,7 @@ Public Class FrmMaruSansyo
         Dim Sum1 As Double
         Dim Sum2 As Double
         Dim ii As Integer = RowIndex
-        If Me.m_unitType = 0 Then
+        If Me.m_unitType = SI Then
             Sum1 = Me.m_fileData(ii).Ts1Max_SI + Me.m_fileData(ii).Tf1Max_SI + Me.m_fileData(ii).Te1Max_SI * 2
             Sum2 = Me.m_fileData(ii).TsiMax_SI + Me.m_fileData(ii).TfiMax_SI + Me.m_fileData(ii).TeiMax_SI * 2
         Else
@@ -195,7 +195,7 @@ Public Class FrmMaruSansyo
             Sum2 = Me.m_fileData(ii).TsiMax_TALNENIX + Me.m_fileData(ii).TfiMax_TALNENIX + Me.m_fileData(ii).TeiMax_TALNENIX * 2
         End If
         Dim r_Index As Integer = RowIndex
-        If Me.m_unitType = 0 Then
+        If Me.m_unitType = SI Then
             If Sum1 > Sum2 Then
                 Me.lblTsmax.Text = Format(Me.m_fileData(r_Index).Ts1Max_SI, "0.0")
                 Me.lblTomax.Text = Format(Me.m_fileData(r_Index).Tf1Max_SI, "0.0")
