@@ -133,7 +133,6 @@ Public Class FrmMaruSansyo
     End Sub
 
     Public Sub show(ByVal owner As IWin32Window, ByVal unitType As Integer)
-        Dim tt As Decimal = Nothing
         Me.m_unitType = unitType
         MyBase.Show(owner)
         ' setLblTani reads Owner, which is only set by the Show call above.

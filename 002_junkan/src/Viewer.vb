@@ -100,7 +100,6 @@ Public Class Viewer
     Public Function showDialog(Optional ByVal owner As System.Windows.Forms.IWin32Window = Nothing) As System.Windows.Forms.DialogResult
         Dim dlg As New dlgTyuusyaku
         Dim result As New DialogResult
-        Dim str As String = String.Empty
 
         ' On Cancel the form is closed without ever being shown, so Load does not run and no
         ' report is built.
