@@ -128,7 +128,7 @@ Public Class Viewer
 
 #Region "Event"
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Viewer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim rpt As ActiveReport3 = Nothing
         Select Case (m_rptype)
             Case RPT_TYPE.WIRE_TALNENIX
