@@ -63,13 +63,13 @@ Public Class BaseForm
         End Set
     End Property
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub BaseForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' A dialog closes without validating its boxes, as on .NET; Mono validates them all, and an
         ' empty bound box would keep it open.
         If Me.Modal Then e.Cancel = False
     End Sub
 
-    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub BaseForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Shift+Enter moves focus backward and plain Enter moves it forward. Wrapping is on,
             ' so focus goes from the last stop back to the first.
