@@ -73,11 +73,11 @@ Public Class BaseForm
         If e.KeyCode = Keys.Enter Then
             ' Shift+Enter moves focus backward and plain Enter moves it forward. Wrapping is on,
             ' so focus goes from the last stop back to the first.
-            Dim b As Boolean = Not (e.Modifiers = Keys.Shift)
+            Dim forward As Boolean = Not (e.Modifiers = Keys.Shift)
             '↓DataGridView内ではエンターキー効かないようにする
 
             If ActiveControl.GetType IsNot GetType(DataGridView_Cust) Then
-                SelectNextControl(ActiveControl, b, True, True, True)
+                SelectNextControl(ActiveControl, forward, True, True, True)
             End If
         End If
     End Sub
