@@ -44,7 +44,7 @@ Public Class BaseForm
     Private m_dgvInput As Dictionary(Of DataGridViewColumn, S_LIMIT) = New Dictionary(Of DataGridViewColumn, S_LIMIT)
 
 
-    Private m_Scope_TALNENIX As Dictionary(Of Control, S_SCOPE) = New Dictionary(Of Control, S_SCOPE)
+    Private m_txtScope As Dictionary(Of Control, S_SCOPE) = New Dictionary(Of Control, S_SCOPE)
     Private m_dgvSope As Dictionary(Of String, S_SCOPE) = New Dictionary(Of String, S_SCOPE)
 
     ''' <summary>
@@ -146,7 +146,7 @@ Public Class BaseForm
         scope.maxSI = max_SI
 
 
-        m_Scope_TALNENIX(txtBox) = scope
+        m_txtScope(txtBox) = scope
 
         ' The allowed keys come only from the min string: a "-" allows the minus key and a "."
         ' allows the decimal point. Example: min "-10.5" gives MINUS_POINT, while min "0" gives
@@ -226,7 +226,7 @@ Public Class BaseForm
 
 
         ' The key is always present because this handler is attached only by setScope.
-        Dim scope As S_SCOPE = m_Scope_TALNENIX(sender)
+        Dim scope As S_SCOPE = m_txtScope(sender)
 
         'UNIT=SIの時,指定された小数桁丸め
         If m_unit = SI AndAlso scope.roundSI <> 0 Then
@@ -302,10 +302,10 @@ Public Class BaseForm
         ' This reformats with the current unit's places but does no rounding or range test. CDbl
         ' throws on non-numeric text, so the boxes are expected to hold values that already passed
         ' checkScope.
-        For Each ctrl In m_Scope_TALNENIX.Keys
+        For Each ctrl In m_txtScope.Keys
 
             txtBox = DirectCast(ctrl, TextBox)
-            scope = m_Scope_TALNENIX(txtBox)
+            scope = m_txtScope(txtBox)
 
             If txtBox.Text = String.Empty Then
                 Continue For
@@ -479,7 +479,7 @@ Public Class BaseForm
         End If
 
 
-        If m_Scope_TALNENIX.TryGetValue(sender, scope) Then
+        If m_txtScope.TryGetValue(sender, scope) Then
             If m_unit = SI AndAlso scope.minSI <> Nothing Then
                 msg = Replace(msg, "$MAX$", scope.maxSI)
                 msg = Replace(msg, "$MIN$", scope.minSI)
