@@ -45,7 +45,7 @@ Public Class BaseForm
 
 
     Private m_txtScope As Dictionary(Of Control, S_SCOPE) = New Dictionary(Of Control, S_SCOPE)
-    Private m_dgvSope As Dictionary(Of String, S_SCOPE) = New Dictionary(Of String, S_SCOPE)
+    Private m_dgvScope As Dictionary(Of String, S_SCOPE) = New Dictionary(Of String, S_SCOPE)
 
     ''' <summary>
     ''' -1 matches neither constant. Every branch below tests only for SI, so an unset unit behaves
@@ -447,7 +447,7 @@ Public Class BaseForm
 
         ' $MIN$ and $MAX$ in the message are replaced with the active unit's bounds. Example:
         ' "$MIN$ to $MAX$" with TALNENIX "0"/"100" gives "0 to 100".
-        If m_dgvSope.TryGetValue(clm, scope) Then
+        If m_dgvScope.TryGetValue(clm, scope) Then
             If m_unit = SI AndAlso scope.minSI <> Nothing Then
                 msg = Replace(msg, "$MAX$", scope.maxSI)
                 msg = Replace(msg, "$MIN$", scope.minSI)
@@ -519,7 +519,7 @@ Public Class BaseForm
 
         ' The range is keyed by column Name, while the key kind in m_dgvInput is keyed by the
         ' column object.
-        m_dgvSope(dgvClm.Name) = scope
+        m_dgvScope(dgvClm.Name) = scope
 
 
         If InStr(min_TALNENIX, "-") > 0 Then
@@ -571,7 +571,7 @@ Public Class BaseForm
         Dim dgv As DataGridView = DirectCast(sender, DataGridView)
 
 
-        If Not m_dgvSope.ContainsKey(dgv.Columns(e.ColumnIndex).Name) Then Return
+        If Not m_dgvScope.ContainsKey(dgv.Columns(e.ColumnIndex).Name) Then Return
 
         If e.Value Is Nothing Then
             Return
@@ -583,7 +583,7 @@ Public Class BaseForm
             Return
         End If
 
-        Dim scope As S_SCOPE = m_dgvSope(dgv.Columns(e.ColumnIndex).Name)
+        Dim scope As S_SCOPE = m_dgvScope(dgv.Columns(e.ColumnIndex).Name)
         Dim str As String = "0."
 
 
@@ -614,7 +614,7 @@ Public Class BaseForm
         Dim OK As Boolean = True
 
         '設定されていない列は外す
-        If Not m_dgvSope.ContainsKey(dgv.Columns(dgv.CurrentCell.ColumnIndex).Name) Then Return
+        If Not m_dgvScope.ContainsKey(dgv.Columns(dgv.CurrentCell.ColumnIndex).Name) Then Return
 
         '空の場合,何もして欲しくないのでリターン
         If chk_str = "" Then Return
@@ -641,7 +641,7 @@ Public Class BaseForm
         End If
 
 
-        Dim scope As S_SCOPE = m_dgvSope(dgv.Columns(dgv.CurrentCell.ColumnIndex).Name)
+        Dim scope As S_SCOPE = m_dgvScope(dgv.Columns(dgv.CurrentCell.ColumnIndex).Name)
 
 
         'UNIT=SIの時,指定された小数桁丸め
