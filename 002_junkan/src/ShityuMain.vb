@@ -408,15 +408,15 @@ Public Class ShityuMain
         Dim ctrls As New List(Of Control)
         ' GetNextControl with Me and forward=True starts the walk at the first control in tab
         ' order, including controls nested in group boxes.
-        Dim ctrlParent As Control = Me.GetNextControl(Me, True)
+        Dim ctrl As Control = Me.GetNextControl(Me, True)
 
         While True
             ' The first result is added before the Nothing check, so a form with no controls would
             ' return one Nothing entry.
-            ctrls.Add(ctrlParent)
+            ctrls.Add(ctrl)
 
-            ctrlParent = Me.GetNextControl(ctrlParent, True)
-            If ctrlParent Is Nothing Then
+            ctrl = Me.GetNextControl(ctrl, True)
+            If ctrl Is Nothing Then
                 Exit While
             End If
         End While
