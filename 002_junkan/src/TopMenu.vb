@@ -166,14 +166,14 @@ Public Partial Class TopMenu
     Private Sub btnShityuu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShityuu.Click
 
         '参照フォルダを選択するフォームの表示
-        Dim strFilePath As String = String.Empty
-        strFilePath = selectFolder("「ワイヤ及び離隔検討」を行った際、検討結果の画面で" & vbCrLf & "入力・結果データ（JSK）を保存したフォルダを選択してください。")
+        Dim strFolderPath As String = String.Empty
+        strFolderPath = selectFolder("「ワイヤ及び離隔検討」を行った際、検討結果の画面で" & vbCrLf & "入力・結果データ（JSK）を保存したフォルダを選択してください。")
         ' An empty path means no folder was chosen, so nothing opens and the menu stays visible.
-        If strFilePath = String.Empty Then
+        If strFolderPath = String.Empty Then
             Return
         End If
         ''選択されたパスより、拡張子可ファイル名を取得する
-        Dim strFullPath() As String = System.IO.Directory.GetFiles(strFilePath, "*.jsk", IO.SearchOption.TopDirectoryOnly)
+        Dim strFullPath() As String = System.IO.Directory.GetFiles(strFolderPath, "*.jsk", IO.SearchOption.TopDirectoryOnly)
         '選択されたフォルダに存在するファイルがあるか
         If strFullPath.Length <= 0 Then
             ' Only .jsk files directly in the chosen folder count. Subfolders are not searched, so
@@ -184,7 +184,7 @@ Public Partial Class TopMenu
 
         '参照フォルダを選択し「OK」が押された場合「支柱の荷重計算」を起動
         'メニューアクティブ
-        Using frmSansyou As New ShityuSansyo(strFilePath)
+        Using frmSansyou As New ShityuSansyo(strFolderPath)
 
             ' 自分自身は非表示
             Me.Visible = False
