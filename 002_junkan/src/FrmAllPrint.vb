@@ -44,10 +44,10 @@ Public Class FrmAllPrint
     Private Function startPrint() As Boolean
         ' Static keeps its value between calls; it is 1 while the viewer dialog is open, so
         ' another print request returns False instead of opening a second viewer.
-        Static i As Integer = 0
+        Static viewerOpen As Integer = 0
         Dim result As Boolean = True
 
-        If i = 1 Then
+        If viewerOpen = 1 Then
             Return False
         End If
 
@@ -66,7 +66,7 @@ Public Class FrmAllPrint
         End If
 
 
-        i = 1
+        viewerOpen = 1
         Using vw As Viewer = New Viewer()
 
             If Me.chkShityu.Checked = True AndAlso Me.chkWire.Checked = True Then
@@ -100,7 +100,7 @@ Public Class FrmAllPrint
 
         End Using
 
-        i = 0
+        viewerOpen = 0
         If Not result Then
             result = False
         End If
