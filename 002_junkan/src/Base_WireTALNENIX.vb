@@ -15,7 +15,7 @@ Public Class Base_WireTALNENIX
     End Sub
 
     '**************************************************************************
-    Protected Sub Base_WireSI_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.DataInitialize
+    Protected Sub Base_WireTALNENIX_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.DataInitialize
 
 
         ' Runs before FetchData. Each Me.Fields(...) lookup in FetchData depends on the field
@@ -34,7 +34,7 @@ Public Class Base_WireTALNENIX
 
     End Sub
     '***************************************************************************
-    Private Sub Base_WireSI_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles MyBase.FetchData
+    Private Sub Base_WireTALNENIX_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles MyBase.FetchData
         '鋼線データ
         Dim wSyuRow As DataSetJunkan.WireSyuRow = ComData.MyData.WireSyu.Item(1)
         ' Nothing in this handler reads eArgs. Every call writes the same values from the same

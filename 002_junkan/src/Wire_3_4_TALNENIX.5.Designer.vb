@@ -15,7 +15,7 @@ Partial Public Class Wire_3_4_TALNENIX
         InitializeComponent()
 
         'InitializeComponent() 呼び出しの後で初期化を追加します。
-        AddHandler Me.DataInitialize, AddressOf Me.Base_WireSI_DataInitialize
+        AddHandler Me.DataInitialize, AddressOf Me.Base_WireTALNENIX_DataInitialize
     End Sub
 #End Region
 End Class

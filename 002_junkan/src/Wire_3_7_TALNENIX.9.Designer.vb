@@ -10,7 +10,7 @@ Partial Public Class Wire_3_7_TALNENIX
 
         InitializeComponent()
 
-        AddHandler DataInitialize, AddressOf Base_WireSI_DataInitialize
+        AddHandler DataInitialize, AddressOf Base_WireTALNENIX_DataInitialize
     End Sub
 
 End Class

@@ -12,7 +12,7 @@ Partial Public Class Wire_4_1_TALNENIX
 
         'InitializeComponent() 呼び出しの後で初期化を追加します。
         '# ActiveReports 接続時に文字列を挿入しました。（この情報は変更しないでください）
-        AddHandler Me.DataInitialize, New System.EventHandler(AddressOf Me.Base_WireSI_DataInitialize)
+        AddHandler Me.DataInitialize, New System.EventHandler(AddressOf Me.Base_WireTALNENIX_DataInitialize)
     End Sub
 
     Friend WithEvents Label34 As DataDynamics.ActiveReports.Label

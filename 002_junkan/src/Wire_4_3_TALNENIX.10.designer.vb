@@ -3,6 +3,6 @@ Partial Public Class Wire_4_3_TALNENIX
 
     Public Sub New()
         InitializeComponent()
-        AddHandler DataInitialize, AddressOf Base_WireSI_DataInitialize
+        AddHandler DataInitialize, AddressOf Base_WireTALNENIX_DataInitialize
     End Sub
 End Class

@@ -16,7 +16,7 @@ Inherits Base_WireTALNENIX
         ' この呼び出しは、Windows フォーム デザイナで必要です。
         InitializeComponent()
         ' InitializeComponent() 呼び出しの後で初期化処理を追加します。
-        AddHandler Me.DataInitialize, AddressOf Base_WireSI_DataInitialize   '参照Baseクラス
+        AddHandler Me.DataInitialize, AddressOf Base_WireTALNENIX_DataInitialize   '参照Baseクラス
 
     End Sub
 

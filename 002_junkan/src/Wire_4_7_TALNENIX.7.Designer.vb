@@ -9,7 +9,7 @@ Partial Public Class Wire_4_7_TALNENIX
         'この呼び出しは、Windows フォーム デザイナで必要です。
         InitializeComponent()
         
-        AddHandler Me.DataInitialize, New System.EventHandler(AddressOf Me.Base_WireSI_DataInitialize)
+        AddHandler Me.DataInitialize, New System.EventHandler(AddressOf Me.Base_WireTALNENIX_DataInitialize)
         
     End Sub
     

@@ -14,6 +14,6 @@ Partial Public Class Wire_5_1_TALNENIX
         ' subscription is made here, once per instance. Adding it a second time would make it run
         ' twice on every DataInitialize. Hooking it in the constructor puts it in place before the
         ' report is run, which is when ActiveReports raises DataInitialize.
-        AddHandler Me.DataInitialize, AddressOf Me.Base_WireSI_DataInitialize
+        AddHandler Me.DataInitialize, AddressOf Me.Base_WireTALNENIX_DataInitialize
     End Sub
 End Class

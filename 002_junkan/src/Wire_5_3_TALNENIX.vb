@@ -6,7 +6,7 @@ Partial Public Class Wire_5_3_TALNENIX
         'この呼び出しはデザイナで必要です。
         InitializeComponent()
         'InitializeComponent() 呼び出しの後で初期化処理を追加します。
-        AddHandler Me.DataInitialize, AddressOf Base_WireSI_DataInitialize
+        AddHandler Me.DataInitialize, AddressOf Base_WireTALNENIX_DataInitialize
     End Sub
 
     Private Sub Wire_5_3_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.DataInitialize
