@@ -36,7 +36,7 @@ Public Class ShiTop_TALNENIX
         m_strTyu = str
     End Sub
 
-    Private Sub ShiTop_DataInitialize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.DataInitialize
+    Private Sub ShiTop_TALNENIX_DataInitialize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.DataInitialize
         '１－１ページのデータセット（中間でのサブレポート）
         SubReport1.Report = New Shityu_1_TALNENIX
         ' setTyusyaku must be called before the report runs, or SubReport1 receives Nothing.

@@ -12,7 +12,7 @@ Partial Public Class Shityu_6_3_M_TALNENIX
     ''' Sets header visibility, the range verdict and field bindings once before the data is read,
     ''' so every printed record uses the same choice.
     ''' </summary>
-    Private Sub Shityu_6_3_M_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.DataInitialize
+    Private Sub Shityu_6_3_M_TALNENIX_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.DataInitialize
         ' Only SS = 1 selects the Tyuukan header. Any other value, including 0, shows Ryoutan, so
         ' exactly one of the two is always visible.
         If MyData.ShityuInput(0).SS = 1 Then

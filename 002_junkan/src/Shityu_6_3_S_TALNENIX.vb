@@ -11,7 +11,7 @@ Partial Public Class Shityu_6_3_S_TALNENIX
     ''' <summary>
     ''' Needs at least two ShityuPrint rows, because the range check reads row 1, not row 0.
     ''' </summary>
-    Private Sub Shityu_6_3_S_DataInitialize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.DataInitialize
+    Private Sub Shityu_6_3_S_TALNENIX_DataInitialize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.DataInitialize
         '範囲内チェック
         If 0.39 <= MyData.ShityuPrint(1).SEK0 AndAlso MyData.ShityuPrint(1).SEK0 <= 0.63 Then
             lblHani.Text = "範囲内"

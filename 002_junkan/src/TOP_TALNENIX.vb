@@ -553,7 +553,7 @@ Public Class TOP_TALNENIX
 
     ' データ初期化時にサブレポートを関連付ける
     'UPGRADE_WARNING: イベント ActiveRpt.DataInitialize は、新しい既定のインスタンスにデータを作成できます。詳しくは、'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="88B12AE1-6DE0-48A0-86F1-60C0686C026A"' をクリックしてください。
-    Private Sub TOP_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.DataInitialize
+    Private Sub TOP_TALNENIX_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.DataInitialize
 
         ' Each subreport's print order comes from its Top position in the layout, not from the
         ' order of these lines. SubReportN sits N-1 slots down, 0.39 inch apart.
