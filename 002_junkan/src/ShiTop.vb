@@ -406,9 +406,7 @@ Public Class ShiTop
 
         ' gg is the era name and yy the two-digit era year, so year 5 prints as 05; month and day
         ' have no leading zero.
-        Dim str As String = (System.DateTime.Now.ToString("ggyy年M月d日", judate))
-
-        Return str
+        Return System.DateTime.Now.ToString("ggyy年M月d日", judate)
 
     End Function
 

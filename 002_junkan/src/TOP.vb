@@ -601,8 +601,7 @@ Option Explicit On
         jpn.DateTimeFormat.Calendar = New System.Globalization.JapaneseCalendar()
 
         ' gg is the era name and yy the two-digit era year, so year 5 of an era prints as 05.
-        Dim str As String = DateTime.Now.ToString("ggyy年M月d日", jpn)
-        Return str
+        Return DateTime.Now.ToString("ggyy年M月d日", jpn)
 
     End Function
 End Class

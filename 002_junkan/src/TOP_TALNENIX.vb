@@ -613,10 +613,7 @@ Public Class TOP_TALNENIX
         ci.DateTimeFormat.Calendar = New JapaneseCalendar()
         ' "yy" pads the era year to two digits, so era year 3 prints as "03". M and d are not
         ' padded.
-        Dim str As String = DateTime.Now.ToString("ggyy年M月d日", ci)
-
-        DateTimeJpn = str
-        Return DateTimeJpn
+        Return DateTime.Now.ToString("ggyy年M月d日", ci)
     End Function
 
 End Class
