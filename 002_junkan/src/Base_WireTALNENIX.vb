@@ -48,8 +48,8 @@ Public Class Base_WireTALNENIX
         Dim wEiRow As DataSetJunkan.WireEiRow = ComData.MyData.WireEi.Item(1)
         Dim wEi As DataSetJunkan.WireEiDataTable = ComData.MyData.WireEi
         '利用客交差データ
-        Dim KekaRow As DataSetJunkan.RikakuInputRow = ComData.MyData.RikakuInput.Item(1)
-        Dim KekaData As DataSetJunkan.RikakuInputDataTable = ComData.MyData.RikakuInput
+        Dim rikakuInputRow As DataSetJunkan.RikakuInputRow = ComData.MyData.RikakuInput.Item(1)
+        Dim rikakuInput As DataSetJunkan.RikakuInputDataTable = ComData.MyData.RikakuInput
         '利用客データ
         Dim riyoRow As DataSetJunkan.RikakuPrintRow = ComData.MyData.RikakuPrint.Item(1)
         Dim riyo As DataSetJunkan.RikakuPrintDataTable = ComData.MyData.RikakuPrint
@@ -91,22 +91,22 @@ Public Class Base_WireTALNENIX
         Me.Fields(wEiKeka.SF2eColumn.ColumnName).Value = Format(wEiKekaRow.SF2e, "0.0")
         Me.Fields(wEiKeka.SF3eColumn.ColumnName).Value = Format(wEiKekaRow.SF3e, "0.0")
         '利用客交差データ
-        Me.Fields(KekaData.NameColumn.ColumnName).Value = "索道名：" & KekaRow.Name
-        Me.Fields(KekaData.S2Column.ColumnName).Value = Format(KekaRow.S2, "0.000")
-        Me.Fields(KekaData.P1UColumn.ColumnName).Value = Format(KekaRow.P1U, "0")
-        Me.Fields(KekaData.P1HColumn.ColumnName).Value = Format(KekaRow.P1H, "0.0")
-        Me.Fields(KekaData.P2UColumn.ColumnName).Value = Format(KekaRow.P2U, "0")
-        Me.Fields(KekaData.P2HColumn.ColumnName).Value = Format(KekaRow.P2H, "0.0")
-        Me.Fields(KekaData.HTColumn.ColumnName).Value = Format(KekaRow.HT, "0.00")
-        Me.Fields(KekaData.L2Column.ColumnName).Value = Format(KekaRow.L2, "0.0")
-        Me.Fields(KekaData.DL1Column.ColumnName).Value = Format(KekaRow.DL1, "0.00")
-        Me.Fields(KekaData.C1Column.ColumnName).Value = Format(KekaRow.C1, "0")
-        Me.Fields(KekaData.AHColumn.ColumnName).Value = Format(KekaRow.AH, "0.00")
-        Me.Fields(KekaData.VColumn.ColumnName).Value = Format(KekaRow.V, "0")
-        Me.Fields(KekaData.ETAColumn.ColumnName).Value = Format(KekaRow.ETA, "0")
-        Me.Fields(KekaData.SyuSFColumn.ColumnName).Value = Format(KekaRow.SyuSF, "0.0")
-        Me.Fields(KekaData.FukuSFColumn.ColumnName).Value = Format(KekaRow.FukuSF, "0.0")
-        Me.Fields(KekaData.EiSFColumn.ColumnName).Value = Format(KekaRow.EiSF, "0.0")
+        Me.Fields(rikakuInput.NameColumn.ColumnName).Value = "索道名：" & rikakuInputRow.Name
+        Me.Fields(rikakuInput.S2Column.ColumnName).Value = Format(rikakuInputRow.S2, "0.000")
+        Me.Fields(rikakuInput.P1UColumn.ColumnName).Value = Format(rikakuInputRow.P1U, "0")
+        Me.Fields(rikakuInput.P1HColumn.ColumnName).Value = Format(rikakuInputRow.P1H, "0.0")
+        Me.Fields(rikakuInput.P2UColumn.ColumnName).Value = Format(rikakuInputRow.P2U, "0")
+        Me.Fields(rikakuInput.P2HColumn.ColumnName).Value = Format(rikakuInputRow.P2H, "0.0")
+        Me.Fields(rikakuInput.HTColumn.ColumnName).Value = Format(rikakuInputRow.HT, "0.00")
+        Me.Fields(rikakuInput.L2Column.ColumnName).Value = Format(rikakuInputRow.L2, "0.0")
+        Me.Fields(rikakuInput.DL1Column.ColumnName).Value = Format(rikakuInputRow.DL1, "0.00")
+        Me.Fields(rikakuInput.C1Column.ColumnName).Value = Format(rikakuInputRow.C1, "0")
+        Me.Fields(rikakuInput.AHColumn.ColumnName).Value = Format(rikakuInputRow.AH, "0.00")
+        Me.Fields(rikakuInput.VColumn.ColumnName).Value = Format(rikakuInputRow.V, "0")
+        Me.Fields(rikakuInput.ETAColumn.ColumnName).Value = Format(rikakuInputRow.ETA, "0")
+        Me.Fields(rikakuInput.SyuSFColumn.ColumnName).Value = Format(rikakuInputRow.SyuSF, "0.0")
+        Me.Fields(rikakuInput.FukuSFColumn.ColumnName).Value = Format(rikakuInputRow.FukuSF, "0.0")
+        Me.Fields(rikakuInput.EiSFColumn.ColumnName).Value = Format(rikakuInputRow.EiSF, "0.0")
         ' Names are copied as stored, with no formatting. Whatever text the row holds, including
         ' any spacing, is printed unchanged.
         Me.Fields(wSyu.NameSColumn.ColumnName).Value = wSyuRow.NameS '総合：曲線部SFLoretyへの対応 2010/05/27
