@@ -400,13 +400,13 @@ Public Class ShiTop
     Public Function DateTimeJpn() As String
 
         'カルチャー情報を作成する(和暦を表示するため)
-        Dim judate As New System.Globalization.CultureInfo("ja-JP", True)
+        Dim jpn As New System.Globalization.CultureInfo("ja-JP", True)
         '日付を和暦にする
-        judate.DateTimeFormat.Calendar = New System.Globalization.JapaneseCalendar()
+        jpn.DateTimeFormat.Calendar = New System.Globalization.JapaneseCalendar()
 
         ' gg is the era name and yy the two-digit era year, so year 5 prints as 05; month and day
         ' have no leading zero.
-        Return System.DateTime.Now.ToString("ggyy年M月d日", judate)
+        Return System.DateTime.Now.ToString("ggyy年M月d日", jpn)
 
     End Function
 
