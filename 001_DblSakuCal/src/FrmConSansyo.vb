@@ -110,7 +110,7 @@ Public Class FrmConSansyo
     ''' </summary>
     ''' <param name="sender">通知された対象オブジェクト</param>
     ''' <param name="e">通知された内容のクラス</param>
-    Private Sub FrmDataTouroku_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub FrmConSansyo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         '何でも返り時エンター可
         If e.KeyCode = Keys.Enter Then
             '入力中のテキストがネクストに行くのを防ぐ
