@@ -13,7 +13,7 @@ Public Class FrmConActRpt
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub ActRptForm_Load(ByVal sender As Object, _
+    Private Sub FrmConActRpt_Load(ByVal sender As Object, _
         ByVal e As System.EventArgs) Handles MyBase.Load
         ' AddExportMenu must run before ChangeMenu, because the indices removed and relabelled
         ' there count the PDF button inserted at position 3.
