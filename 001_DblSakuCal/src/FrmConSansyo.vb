@@ -84,8 +84,8 @@ Public Class FrmConSansyo
                 If ModKansuu.CalFileImport(DataGridView_Cust1.Rows(DataGridView_Cust1.CurrentRow.Index).Cells(2).Value) = False Then
                     Exit Sub
                 End If
-                Dim FrmM As FrmConInput = Me.Owner
-                FrmM.NecesarryDataServing(lblKaju.Text)
+                Dim frmInput As FrmConInput = Me.Owner
+                frmInput.NecesarryDataServing(lblKaju.Text)
                 Me.Hide()
             Case 2
                 Close()
