@@ -147,30 +147,30 @@ Public Class FrmConSansyo
     ''' <summary>
     '''索道名等を取って来る場所にあるファイルを取って来る
     ''' </summary>
-    ''' <param name="FolderPass">取って来たい場所</param>
+    ''' <param name="FolderPath">取って来たい場所</param>
     ''' <returns>取って来たパスが返ってくる</returns>
     ''' <remarks></remarks>
-    Public Function GetInsideFolderFilePass(ByVal FolderPass As String, ByRef i As Integer) As String()
+    Public Function GetInsideFolderFilePass(ByVal FolderPath As String, ByRef i As Integer) As String()
         Dim fn As String
-        Dim FilePass(0) As String
+        Dim FilePaths(0) As String
         i = 0
         Try
-            For Each fn In Directory.GetFiles(FolderPass, "*.ent")
+            For Each fn In Directory.GetFiles(FolderPath, "*.ent")
                 i += 1
-                ReDim Preserve FilePass(i)
-                FilePass(i) = fn
+                ReDim Preserve FilePaths(i)
+                FilePaths(i) = fn
             Next fn
             If i = 0 Then
 
-                GetInsideFolderFilePass = FilePass
+                GetInsideFolderFilePass = FilePaths
             Else
-                GetInsideFolderFilePass = FilePass
+                GetInsideFolderFilePass = FilePaths
             End If
 
         Catch ex As Exception
             S008DblEndless.MSG_FolderErr(ex)
-            FilePass(0) = "エラー"
-            GetInsideFolderFilePass = FilePass
+            FilePaths(0) = "エラー"
+            GetInsideFolderFilePass = FilePaths
         End Try
 
     End Function
@@ -178,19 +178,19 @@ Public Class FrmConSansyo
     ''' <summary>
     '''索道名を表示する
     ''' </summary>
-    ''' <param name="FilePass">取ってき得たいファイルの場所</param>
+    ''' <param name="FilePaths">取ってき得たいファイルの場所</param>
     ''' <param name="i">取って来たファイルの数</param>
     ''' <remarks></remarks>
-    Public Sub SakudouNameShow(ByVal FilePass() As String, ByVal i As Integer)
+    Public Sub SakudouNameShow(ByVal FilePaths() As String, ByVal i As Integer)
         Dim FileOpen As FileStream
         Dim bf As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
 
         Dim k As Integer = 1
         Dim j As Integer = 1
-        Dim strFilename As String = FilePass(1)
+        Dim strFilename As String = FilePaths(1)
 
         For j = 1 To i
-            strFilename = FilePass(j)
+            strFilename = FilePaths(j)
 
             FileOpen = New FileStream(strFilename, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
             ReDim Preserve NeedValue_TALNENIX(2, k)

@@ -281,15 +281,15 @@ Module ModKansuu
     ''' <summary>全てのデータを保存</summary>
     Public Sub CalResultFileSave()
         ' フォーマッタを作成する
-        Dim filePass As String = ""
+        Dim filePath As String = ""
         Dim binaryFormatter As New BinaryFormatter
-        filePass = DataSaveDialog()
-        If filePass = "" Then
+        filePath = DataSaveDialog()
+        If filePath = "" Then
             Exit Sub
         End If
 
         ' ファイルストリームを作る
-        Using fs As New FileStream(filePass, FileMode.Create, IO.FileAccess.Write)
+        Using fs As New FileStream(filePath, FileMode.Create, IO.FileAccess.Write)
             Try
                 ' コンテキストのシリアライズ
                 binaryFormatter.Serialize(fs, DS)
@@ -303,15 +303,15 @@ Module ModKansuu
 
     End Sub
 
-    Public Function CalFileImport(ByVal FilePass As String) As Boolean
+    Public Function CalFileImport(ByVal FilePath As String) As Boolean
         ' フォーマッタを作成する
         Dim binaryFormatter As New BinaryFormatter
 
-        If FilePass = "" Then
+        If FilePath = "" Then
             Return False
         End If
         ' ファイルストリームを作る
-        Using fs As New FileStream(FilePass, FileMode.Open, FileAccess.Read)
+        Using fs As New FileStream(FilePath, FileMode.Open, FileAccess.Read)
             Try
                 ' グローバルコンテキストにデシリアライズしたコンテキストを設定
                 DS = CType(binaryFormatter.Deserialize(fs), DataSet)
