@@ -245,7 +245,7 @@ Public Class AnchorTests
         End Using
         Using s As New FrmConSansyo
             Dim cnt As Integer
-            s.SakudouNameShow(s.GetInsideFolderFilePass(folder, cnt), cnt)
+            s.SakudouNameShow(s.GetInsideFolderFilePaths(folder, cnt), cnt)
             Assert.Equal("ファイルが壊れています。", s.DataGridView_Cust1(1, 0).Value)
         End Using
     End Sub

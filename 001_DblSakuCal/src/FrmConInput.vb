@@ -68,7 +68,7 @@ Public Class FrmConInput
 
         Dim frm As New FrmConSansyo
         Dim cnt As Integer
-        Dim files() As String = frm.GetInsideFolderFilePass(folder, cnt)
+        Dim files() As String = frm.GetInsideFolderFilePaths(folder, cnt)
         If cnt = 0 Then
             'フォルダが読めないときはメッセージ表示済み
             If files(0) <> "エラー" Then

@@ -150,7 +150,7 @@ Public Class FrmConSansyo
     ''' <param name="FolderPath">取って来たい場所</param>
     ''' <returns>取って来たパスが返ってくる</returns>
     ''' <remarks></remarks>
-    Public Function GetInsideFolderFilePass(ByVal FolderPath As String, ByRef i As Integer) As String()
+    Public Function GetInsideFolderFilePaths(ByVal FolderPath As String, ByRef i As Integer) As String()
         Dim fn As String
         Dim FilePaths(0) As String
         i = 0
@@ -162,15 +162,15 @@ Public Class FrmConSansyo
             Next fn
             If i = 0 Then
 
-                GetInsideFolderFilePass = FilePaths
+                GetInsideFolderFilePaths = FilePaths
             Else
-                GetInsideFolderFilePass = FilePaths
+                GetInsideFolderFilePaths = FilePaths
             End If
 
         Catch ex As Exception
             S008DblEndless.MSG_FolderErr(ex)
             FilePaths(0) = "エラー"
-            GetInsideFolderFilePass = FilePaths
+            GetInsideFolderFilePaths = FilePaths
         End Try
 
     End Function
