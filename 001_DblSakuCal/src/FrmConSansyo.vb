@@ -150,17 +150,17 @@ Public Class FrmConSansyo
     ''' <param name="FolderPath">取って来たい場所</param>
     ''' <returns>取って来たパスが返ってくる</returns>
     ''' <remarks></remarks>
-    Public Function GetInsideFolderFilePaths(ByVal FolderPath As String, ByRef i As Integer) As String()
+    Public Function GetInsideFolderFilePaths(ByVal FolderPath As String, ByRef FileCount As Integer) As String()
         Dim fn As String
         Dim FilePaths(0) As String
-        i = 0
+        FileCount = 0
         Try
             For Each fn In Directory.GetFiles(FolderPath, "*.ent")
-                i += 1
-                ReDim Preserve FilePaths(i)
-                FilePaths(i) = fn
+                FileCount += 1
+                ReDim Preserve FilePaths(FileCount)
+                FilePaths(FileCount) = fn
             Next fn
-            If i = 0 Then
+            If FileCount = 0 Then
 
                 GetInsideFolderFilePaths = FilePaths
             Else
@@ -179,9 +179,9 @@ Public Class FrmConSansyo
     '''索道名を表示する
     ''' </summary>
     ''' <param name="FilePaths">取ってき得たいファイルの場所</param>
-    ''' <param name="i">取って来たファイルの数</param>
+    ''' <param name="FileCount">取って来たファイルの数</param>
     ''' <remarks></remarks>
-    Public Sub SakudouNameShow(ByVal FilePaths() As String, ByVal i As Integer)
+    Public Sub SakudouNameShow(ByVal FilePaths() As String, ByVal FileCount As Integer)
         Dim FileOpen As FileStream
         Dim bf As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
 
@@ -189,7 +189,7 @@ Public Class FrmConSansyo
         Dim j As Integer = 1
         Dim strFilename As String = FilePaths(1)
 
-        For j = 1 To i
+        For j = 1 To FileCount
             strFilename = FilePaths(j)
 
             FileOpen = New FileStream(strFilename, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
