@@ -182,7 +182,7 @@ Public Class FrmConSansyo
     ''' <param name="FileCount">取って来たファイルの数</param>
     ''' <remarks></remarks>
     Public Sub SakudouNameShow(ByVal FilePaths() As String, ByVal FileCount As Integer)
-        Dim FileOpen As FileStream
+        Dim fs As FileStream
         Dim bf As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
 
         Dim k As Integer = 1
@@ -192,14 +192,14 @@ Public Class FrmConSansyo
         For j = 1 To FileCount
             strFilename = FilePaths(j)
 
-            FileOpen = New FileStream(strFilename, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+            fs = New FileStream(strFilename, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
             ReDim Preserve NeedValue_TALNENIX(2, k)
             ReDim Preserve NeedValue_SI(2, k)
             ReDim Preserve CalDataExist(k)
 
             Try
                 DS.Clear()
-                DS = bf.Deserialize(FileOpen)
+                DS = bf.Deserialize(fs)
 
                 If DS.Tables("索道名") IsNot Nothing AndAlso _
                     DS.Tables("索道名").Rows.Count > 0 AndAlso _
@@ -232,7 +232,7 @@ Public Class FrmConSansyo
                 k = k + 1
             End Try
 
-            FileOpen.Close()
+            fs.Close()
         Next
 
     End Sub
