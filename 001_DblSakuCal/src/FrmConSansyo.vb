@@ -114,12 +114,12 @@ Public Class FrmConSansyo
         '何でも返り時エンター可
         If e.KeyCode = Keys.Enter Then
             '入力中のテキストがネクストに行くのを防ぐ
-            Dim bl As Boolean = False
+            Dim inGrid As Boolean = False
             If TypeOf Me.ActiveControl Is DataGridView_Cust OrElse _
                 TypeOf Me.ActiveControl Is DataGridViewComboBoxEditingControl Then _
-                bl = True
+                inGrid = True
 
-            If Not bl Then
+            If Not inGrid Then
                 'シフト＋エンターで連動して戻る
                 Dim enterFlg As Boolean
                 enterFlg = (e.Modifiers <> Keys.Shift)
@@ -129,12 +129,12 @@ Public Class FrmConSansyo
 
         If e.KeyCode = (Keys.Shift Or Keys.Enter) Then
             '入力中のテキストがネクストに行くのを防ぐ
-            Dim bl As Boolean = False
+            Dim inGrid As Boolean = False
             If TypeOf Me.ActiveControl Is DataGridView_Cust OrElse _
                 TypeOf Me.ActiveControl Is DataGridViewComboBoxEditingControl Then _
-                bl = True
+                inGrid = True
 
-            If Not bl Then
+            If Not inGrid Then
                 'シフト＋エンターで連動して戻る
                 Dim enterFlg As Boolean
                 enterFlg = (e.Modifiers <> Keys.Shift)
