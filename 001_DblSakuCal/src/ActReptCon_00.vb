@@ -74,8 +74,7 @@ Public Class ActReptCon_00
         Dim ci As New System.Globalization.CultureInfo("ja-JP", True)
         ci.DateTimeFormat.Calendar = New System.Globalization.JapaneseCalendar()
         ' gg gives the era name and yy the two-digit year within that era.
-        Dim Jpn_Str As String = Date.Now.ToString("ggyy年M月d日", ci)
-        Return Jpn_Str
+        Return Date.Now.ToString("ggyy年M月d日", ci)
     End Function
 
     Private Sub PageHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageHeader.Format
