@@ -121,8 +121,7 @@ Public Class FrmConActRpt
 
     Private Sub Viewer1_ToolClick(ByVal sender As Object, ByVal e As DataDynamics.ActiveReports.Toolbar.ToolClickEventArgs) Handles Viewer1.ToolClick
         Try
-            Dim cmd As Long = e.Tool.Id
-            Select Case cmd
+            Select Case e.Tool.Id
                 Case 1000
                     PdfExport()
 
