@@ -1,4 +1,0 @@
-Partial Public Class Shityu_6_2_M_TALNENIX
-    Inherits junkan.Base_ShityuTALNENIX
-
-End Class

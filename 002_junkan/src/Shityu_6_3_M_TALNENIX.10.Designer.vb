@@ -1,4 +1,0 @@
-Partial Public Class Shityu_6_3_M_TALNENIX
-    Inherits Base_ShityuTALNENIX
-
-End Class

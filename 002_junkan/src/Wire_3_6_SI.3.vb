@@ -1,4 +1,0 @@
-Partial Public Class Wire_3_6_SI
-    Inherits junkan.Base_WireSI
-
-End Class

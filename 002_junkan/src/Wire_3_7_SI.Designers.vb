@@ -1,4 +1,0 @@
-Partial Public Class Wire_3_7_SI
-    Inherits junkan.Base_WireSI
-
-End Class

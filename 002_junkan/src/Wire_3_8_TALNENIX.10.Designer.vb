@@ -1,4 +1,0 @@
-Partial Public Class Wire_3_8_TALNENIX
-    Inherits junkan.Base_WireTALNENIX
-
-End Class

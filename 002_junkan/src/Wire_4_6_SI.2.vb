@@ -1,3 +1,0 @@
-Partial Public Class Wire_4_6_SI
-    Inherits Base_WireSI
-End Class

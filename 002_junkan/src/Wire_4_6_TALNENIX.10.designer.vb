@@ -1,4 +1,0 @@
-Partial Public Class Wire_4_6_TALNENIX
-    Inherits junkan.Base_WireTALNENIX
-
-End Class

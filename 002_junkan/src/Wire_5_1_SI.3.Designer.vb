@@ -1,4 +1,0 @@
-Partial Public Class Wire_5_1_SI
-    Inherits junkan.Base_WireSI
-
-End Class
