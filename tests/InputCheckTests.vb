@@ -5,7 +5,7 @@
 Public Class InputCheckTests
 
     ''' <summary>
-    ''' A screen on BaseForm with the sag-ratio box S registered as RikakuMain.3.vb's iniScope
+    ''' A screen on BaseForm with the sag-ratio box S registered as RikakuMain.Initialization.vb's iniScope
     ''' registers it, and a second box to move the focus to.
     ''' </summary>
     Private Class ScopeForm
