@@ -211,10 +211,8 @@ Module RikakuCalcSI
             EAcable = ComData.MyData.WireFuku(0).Ef
         End If
 
-        Dim Dcable, Dleng, Erope As Double
+        Dim Dcable As Double
         Dcable = ComData.MyData.WireEi(0).De
-        Dleng = ComData.MyData.WireEi(0).Ae
-        Erope = ComData.MyData.WireEi(0).Te
         Dim We = ComData.MyData.WireEi(0).We
 
         'Apparent Weight
