@@ -26,8 +26,9 @@ Public Class ReportTests
         Dim conditions As List(Of String) = pages.Find(Function(p) p.Contains("1. 設計条件"))
         Dim clearance As List(Of String) = pages.Find(Function(p) p.Contains("b)障害物との離隔検討結果"))
         With ComData.MyData
-            ' ⊿ℓ, and the spans' lengths one line each.
+            ' ⊿ℓ, and the spans' lengths one line each; ⊿ℓ once on the main rope's tension page too.
             Assert.Contains(Format(.RikakuInput(0).DL1, "0.00"), conditions)
+            Assert.Single(pages.Find(Function(p) p.Contains("(2)主索強度検討のための高支持点張力")), Function(t) t = Format(.RikakuInput(0).DL1, "0.00"))
             Assert.Contains("200.0" & vbCrLf & "100.0" & vbCrLf, conditions)
             ' The clearances C1 of both points, one line each, and both judged OK.
             Assert.Contains(Format(.RikakuKeka(0).C1, "0.00") & vbCrLf & Format(.RikakuKeka(1).C1, "0.00") & vbCrLf, clearance)
@@ -63,8 +64,8 @@ Public Class ReportTests
 
     ''' <summary>
     ''' Print all in kgf after a wire study prints the rope modulus in full, as the results screen's
-    ''' report does (98 kN/mm² is 9993 kgf/mm²), however RikakuMain is left after 計算: through the
-    ''' results screen's メインメニューへ, or back to the input screen (前へ) and then its 前へ or メインメニューへ.
+    ''' report does (98 kN/mm² is 9993 kgf/mm²), and ⊿ℓ once on the main rope's tension page, however
+    ''' RikakuMain is left after 計算: through the results screen's メインメニューへ, or back to the input screen (前へ) and then its 前へ or メインメニューへ.
     ''' </summary>
     <Theory>
     <InlineData("results screen's メインメニューへ")>
@@ -82,7 +83,9 @@ Public Class ReportTests
                                             If way.EndsWith("メインメニューへ") Then rm.btnMeinMenu.PerformClick()
                                         End If
                                     End Sub)
-            Assert.Contains("9993", PrintAll(False).Find(Function(p) p.Contains("1. 設計条件")))
+            Dim pages As List(Of List(Of String)) = PrintAll(False)
+            Assert.Contains("9993", pages.Find(Function(p) p.Contains("1. 設計条件")))
+            Assert.Single(pages.Find(Function(p) p.Contains("(2)主索強度検討のための高支持点張力")), Function(t) t = Format(ComData.MyData.RikakuInput(1).DL1, "0.00"))
         End Using
     End Sub
 
