@@ -250,6 +250,46 @@ Public Class AnchorTests
         End Using
     End Sub
 
+    ''' <summary>Some other object than a DataSet, saved by BinaryFormatter: counts each time it is made again from a file.</summary>
+    <Serializable>
+    Private Class NotADataSet
+        Public Shared Made As Integer
+        <Runtime.Serialization.OnDeserialized>
+        Private Sub Deserialized(ByVal context As Runtime.Serialization.StreamingContext)
+            Made += 1
+        End Sub
+    End Class
+
+    ''' <summary>
+    ''' A reference .ent or a .cal that holds some other object than a DataSet: the reference list
+    ''' marks it broken, 開く refuses it, and the object is never made.
+    ''' </summary>
+    <Fact>
+    Public Sub FilesOfAnotherObjectAreRefusedUnread()
+        Dim folder As String = NewFolder("anchor")
+        For Each name As String In {"other.ent", "other.cal"}
+            Using fs As New FileStream(Path.Combine(folder, name), FileMode.Create)
+                Call New BinaryFormatter().Serialize(fs, New NotADataSet)
+            End Using
+        Next
+        NotADataSet.Made = 0
+        Using s As New FrmConSansyo
+            Dim cnt As Integer
+            s.SakudouNameShow(s.GetInsideFolderFilePaths(folder, cnt), cnt)
+            Assert.Equal("ファイルが壊れています。", s.DataGridView_Cust1(1, 0).Value)
+        End Using
+        Using msgs As New Messages
+            FromKisakuMenu(Of FrmConc)(
+                Sub(c)
+                    FormDriver.WhenDialog(Path.Combine(folder, "other.cal"))
+                    MenuItem(c, "tsmOpen").PerformClick()
+                    c.btnPre.PerformClick()
+                End Sub)
+            Assert.Equal({"ファイル選択エラー|ファイルが壊れているか、関連性のないENTファイルを選択しています。"}, msgs.Shown)
+        End Using
+        Assert.Equal(0, NotADataSet.Made)
+    End Sub
+
     <Fact>
     Public Sub FolderWithoutReferenceFilesSaysSo()
         Dim folder As String = NewFolder("anchor")

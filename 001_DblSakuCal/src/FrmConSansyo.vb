@@ -184,6 +184,7 @@ Public Class FrmConSansyo
     Public Sub SakudouNameShow(ByVal FilePaths() As String, ByVal FileCount As Integer)
         Dim fs As FileStream
         Dim bf As New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        bf.Binder = New DataSetBinder
 
         Dim k As Integer = 1
         Dim j As Integer = 1

@@ -306,6 +306,7 @@ Module ModKansuu
     Public Function CalFileImport(ByVal FilePath As String) As Boolean
         ' フォーマッタを作成する
         Dim binaryFormatter As New BinaryFormatter
+        binaryFormatter.Binder = New DataSetBinder
 
         If FilePath = "" Then
             Return False
